@@ -1,0 +1,215 @@
+Partial Public Class Form12
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim ogretmen_kodu, donem, ogretmen_adi, brans As String
+        Dim i, j, k As Integer
+        ' An empty list stops before anything is shown or written.
+        If DataGridView1.Rows.Count = 0 Then MsgBox("          Listenizde Hicbir Ogretmen Bulunamadi.", MsgBoxStyle.OkOnly, "Liste Bos") : Exit Sub
+        ExcelBekle.Visible = True
+        ' The work below runs on the UI thread, so Refresh forces the label to paint before the
+        ' long save blocks the form.
+        ExcelBekle.Refresh()
+
+        Dim CurrentApplication As DAO.DBEngine
+        Dim CurrentDatabase As DAO.Database
+        Dim DestinationTable As DAO.Recordset
+        ' Eleven slots are declared but only 0 to 9 are filled with field objects.
+        Dim kriter(10) As DAO.Field
+        ' The picker text is converted to Date with the current culture's format.
+        Dim baslangic_tarihi As Date = DateTimePicker1.Text
+        Dim bitis_tarihi As Date = DateTimePicker2.Text
+
+        If bitis_tarihi < baslangic_tarihi Then
+            MsgBox("          Ders Programinin Gecerli Olacagi Tarih Araliginda Hata Var. Bitis Tarihi, Baslangic Tarihinden Daha Onceki Bir Tarih Olarak Secilmis.", MsgBoxStyle.OkOnly, "Tarih Secim Hatasi")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End If
+        ' Both ends must hold: for example, a Monday start and the Sunday of the following week
+        ' give a valid two-week range, but a Tuesday start fails even with a Sunday end.
+        If baslangic_tarihi.DayOfWeek <> DayOfWeek.Monday Or bitis_tarihi.DayOfWeek <> DayOfWeek.Sunday Then
+            MsgBox("          Ders Programlari 1 veya Birkac Haftalik Olarak Sisteme Islenmektedir. Bu Sebeple Ders Programinin Gecerlilik Tarih Araligini Secerken, Baslangic Tarihi Olarak PAZARTESI Gunune Ait Bir Tarih, Bitis Tarihi Olarak PAZAR Gunune Ait Bir Tarih Secilmelidir.", MsgBoxStyle.OkOnly, "Tarih Secimini Duzeltin")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End If
+
+        Dim uygun As Boolean
+        uygun = True
+
+        ' Only the start date is checked here and the end date below. The result is read through
+        ' the grid's row count, so the grid must reflect the table just filled.
+        Ders_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.ders_programlari, baslangic_tarihi, baslangic_tarihi, baslangic_tarihi, baslangic_tarihi)
+        If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
+
+        Ders_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.ders_programlari, bitis_tarihi, bitis_tarihi, bitis_tarihi, bitis_tarihi)
+        ' uygun is never set back to True, so a hit on either date blocks the save.
+        If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
+
+        If uygun = False Then
+            MsgBox("          Secmis Oldugunuz Ders Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Ders Programi Var. Ayni Gunlere Ait Farkli Ders Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End If
+
+        Dim kurum_adi, mevcut_dizin, veritabani_yolu, sil, kopyala, kohort_kodu, yeni_sene As String
+        Dim baslangic, bitis, persembe_saati, pazar_saati, satir As Integer
+        Try
+            ' Cell 6 of the first institution row is the scheduling database path. With no row,
+            ' the index throws and the catch reports the path as missing.
+            kurum_adi = Trim(KurumDataGridView.Rows(0).Cells(6).Value)
+        Catch ex As Exception
+            MsgBox("          Kasif Veritabaninin Bulundugu (Peryod.mdb) Yolu Sisteme Girmemissiniz. Lutfen Ana Sayfadaki (Sabit Bilgiler) Bolumune Gidip Veritabaninizin Yolunu Kaydedin", MsgBoxStyle.OkOnly, "Veri Yolu Bulunamadi")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
+        mevcut_dizin = My.Computer.FileSystem.CurrentDirectory() & "\"
+
+        Try
+            sil = mevcut_dizin & "Tampon\peryod.mdb"
+            ' Any error here is swallowed, and the copy below overwrites its target because its
+            ' overwrite flag is True.
+            My.Computer.FileSystem.DeleteDirectory(sil, FileIO.DeleteDirectoryOption.DeleteAllContents)
+        Catch ex As Exception
+
+        End Try
+
+        Try
+            kopyala = mevcut_dizin & "Tampon\peryod.mdb"
+            My.Computer.FileSystem.CopyFile(Trim(kurum_adi), kopyala, True)
+        Catch ex As Exception
+            MsgBox("          Sectiginiz Kasif Veritabani Dosyasi Ile Baglanti Kurulamadi. Yanlis Bir Veritabani Dosyasi Secmis Olabilirsiniz veya Veritabaniniz Okumaya veya Yazmaya Kapali Bir Klasor Icinde Bulunuyor Olabilir", MsgBoxStyle.OkOnly, "Okuma Hatasi")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End Try
+        ' The teacher grid's row count is used as the result of this fill, as with the overlap
+        ' check.
+        TABLO_OGRETMENTableAdapter.Fill(PeryodDataSet.TABLO_OGRETMEN)
+
+        If TABLO_OGRETMENDataGridView.Rows.Count = 0 Then
+            MsgBox("Kasif Veritabaninizda Hicbir Ogretmen Bulunamadi.", MsgBoxStyle.OkOnly, "Ogretmen Bulunamadi")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End If
+
+        ' Teachers are matched by code: unknown codes are inserted with fixed default values,
+        ' while known ones only get name and branch updated, so their other stored columns are
+        ' kept. These writes persist even if a later step aborts.
+        For i = 0 To TABLO_OGRETMENDataGridView.Rows.Count - 1 Step 1
+            ogretmen_kodu = Trim(TABLO_OGRETMENDataGridView.Rows(i).Cells(0).Value)
+            ogretmen_adi = Trim(TABLO_OGRETMENDataGridView.Rows(i).Cells(1).Value)
+            brans = Trim(TABLO_OGRETMENDataGridView.Rows(i).Cells(3).Value)
+
+            OgretmenlerTableAdapter.Ogretmen_Bul(VerilerDataSet.ogretmenler, ogretmen_kodu)
+            If OgretmenlerDataGridView.Rows.Count = 0 Then
+                OgretmenlerTableAdapter.Insert(ogretmen_kodu, ogretmen_adi, brans, 15, "", "", "", "", 0, "yok", "H", "yok", "H", "E")
+            Else
+                OgretmenlerTableAdapter.Ad_Brans_Guncelle(ogretmen_adi, brans, ogretmen_kodu)
+            End If
+
+        Next
+
+        Dim hata As String
+        hata = ""
+
+        ' Each timetable name is looked up in the synced teacher table, and its code is written
+        ' into column 0, which is later saved as ogretmen_kodu. If several teachers share a name,
+        ' the first row found wins.
+        For i = 0 To DataGridView1.Rows.Count - 1 Step 1
+            ogretmen_adi = Trim(DataGridView1.Rows(i).Cells(1).Value)
+            OgretmenlerTableAdapter.Ada_Gore_Bul(VerilerDataSet.ogretmenler, ogretmen_adi)
+            If OgretmenlerDataGridView.Rows.Count > 0 Then
+                DataGridView1.Rows(i).Cells(0).Value = Trim(OgretmenlerDataGridView.Rows(0).Cells(0).Value)
+            Else
+                ' Unmatched names build a list such as "A, B, " for the message below.
+                hata = hata & ogretmen_adi & ", "
+            End If
+        Next
+
+        ' One unmatched name stops the whole save before the header or any detail row is written.
+        If Len(Trim(hata)) > 0 Then
+            MsgBox("          " & hata & vbCr & vbCr & "          Yukarida Adi Gecen Ogretmen veya Ogretmenler, Ek Ders Puantaj Programinin ve Kasif Programinin Veritabanina Kayitli Degildir. Bunun 2 Sebebi Olabilir. Ogretmen Carsaf Listesi Olusturulduktan Sonra Ya, Bu Ogretmenlerin Ad veya Soyadinda Bir Guncelleme Yapilmis Ya da Bu Ogretmenler Kasif Programindan Silinmistir. Cozum Olarak Kasif Programiniza Girip Guncel Bir Ogretmen Carsaf Listesi Excel Dosyasi Almaniz Onerilir.", MsgBoxStyle.OkOnly, "Kayitli Olmayan Ogretmenler Var")
+            ExcelBekle.Visible = False
+            Exit Sub
+        End If
+
+        ' The program key is the current time's parts joined as text with no separators or
+        ' padding. The same key ties the header row to every detail row.
+        kohort_kodu = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
+
+        ' The header row is written first. If a detail row fails later, the header and any earlier
+        ' detail rows stay saved.
+        Ders_programlariTableAdapter.Insert(kohort_kodu, baslangic_tarihi, bitis_tarihi)
+
+        veritabani_yolu = My.Computer.FileSystem.CurrentDirectory() & "\veriler.MDB"
+
+        CurrentApplication = New DAO.DBEngine
+        ' The detail table is written through DAO on veriler.MDB in the current directory, not
+        ' through a table adapter.
+        CurrentDatabase = CurrentApplication.OpenDatabase(veritabani_yolu)
+
+        DestinationTable = CurrentDatabase.OpenRecordset("ders_programlari_detay")
+
+        ' The field objects are taken once and reused. Setting their Value after AddNew fills the
+        ' pending new record.
+        kriter(0) = DestinationTable.Fields("program_kodu")
+        kriter(1) = DestinationTable.Fields("ogretmen_kodu")
+        kriter(2) = DestinationTable.Fields("pazartesi")
+        kriter(3) = DestinationTable.Fields("sali")
+        kriter(4) = DestinationTable.Fields("carsamba")
+        kriter(5) = DestinationTable.Fields("persembe")
+        kriter(6) = DestinationTable.Fields("cuma")
+        kriter(7) = DestinationTable.Fields("cumartesi")
+        kriter(8) = DestinationTable.Fields("pazar")
+        kriter(9) = DestinationTable.Fields("rehberlik_gunu")
+
+        ' Cells 10 to 16 go to kriter(2) to kriter(8) in Monday to Sunday order. The variable
+        ' names don't follow the day: i carries Friday and k Saturday, and i and j are reused from
+        ' the loops above.
+        For satir = 0 To DataGridView1.Rows.Count - 1 Step 1
+            ' A cell whose value can't convert to Integer throws here and ends the save with
+            ' earlier rows already stored.
+            baslangic = DataGridView1.Rows(satir).Cells(10).Value
+            bitis = DataGridView1.Rows(satir).Cells(11).Value
+            j = DataGridView1.Rows(satir).Cells(12).Value
+            persembe_saati = DataGridView1.Rows(satir).Cells(13).Value
+            i = DataGridView1.Rows(satir).Cells(14).Value
+            k = DataGridView1.Rows(satir).Cells(15).Value
+            pazar_saati = DataGridView1.Rows(satir).Cells(16).Value
+            donem = Trim(DataGridView1.Rows(satir).Cells(17).Value)
+            ' The guidance day name maps to a two-letter code, for example "Persembe" to "Pr". Any
+            ' other text, including empty, stores "yok".
+            yeni_sene = "yok"
+            If donem = "Pazartesi" Then yeni_sene = "Pt"
+            If donem = "Sali" Then yeni_sene = "Sl"
+            If donem = "Carsamba" Then yeni_sene = "Cr"
+            If donem = "Persembe" Then yeni_sene = "Pr"
+            If donem = "Cuma" Then yeni_sene = "Cu"
+            If donem = "Cumartesi" Then yeni_sene = "Ct"
+            If donem = "Pazar" Then yeni_sene = "Pz"
+
+            DestinationTable.AddNew()
+
+            kriter(0).Value = kohort_kodu
+            kriter(1).Value = Trim(DataGridView1.Rows(satir).Cells(0).Value)
+            kriter(2).Value = baslangic
+            kriter(3).Value = bitis
+            kriter(4).Value = j
+            kriter(5).Value = persembe_saati
+            kriter(6).Value = i
+            kriter(7).Value = k
+            kriter(8).Value = pazar_saati
+            kriter(9).Value = yeni_sene
+
+            ' Update commits the pending record, so each timetable row is saved as soon as it is
+            ' filled.
+            DestinationTable.Update()
+        Next
+
+        ' Closing the database also releases the open recordset.
+        CurrentDatabase.Close()
+        ExcelBekle.Visible = False
+
+        MsgBox("          Ders Programiniz, " & baslangic_tarihi & " - " & bitis_tarihi & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")
+    End Sub
+
+End Class
