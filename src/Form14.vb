@@ -35,8 +35,8 @@ Public Class Form14
     Private Sub Form14_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Dim simdi As Date = Now
         ' Each change runs the date handler, so the holiday bar is built for the current month.
-        DateTimePicker2.Text = New Date(simdi.Year, simdi.Month, DateTime.DaysInMonth(simdi.Year, simdi.Month))
-        DateTimePicker1.Text = New Date(simdi.Year, simdi.Month, 1)
+        DateTimePicker2.Value = New Date(simdi.Year, simdi.Month, DateTime.DaysInMonth(simdi.Year, simdi.Month))
+        DateTimePicker1.Value = New Date(simdi.Year, simdi.Month, 1)
     End Sub
 
     Private Sub DateTimePicker1_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker1.ValueChanged, DateTimePicker2.ValueChanged
@@ -355,6 +355,9 @@ Public Class Form14
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        ' Closed before it is disposed: under Mono a modal form that is only disposed leaves its
+        ' owner disabled.
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -39,8 +39,8 @@ Partial Public Class Form16
         ' Form14 is the VB default instance. This flag is set before the date pickers are
         ' assigned.
         Form14.Otomatik_Dolum = True
-        Form14.DateTimePicker1.Text = Yedek_bilgiDataGridView.CurrentRow.Cells(2).Value
-        Form14.DateTimePicker2.Text = Yedek_bilgiDataGridView.CurrentRow.Cells(3).Value
+        Form14.DateTimePicker1.Value = Yedek_bilgiDataGridView.CurrentRow.Cells(2).Value
+        Form14.DateTimePicker2.Value = Yedek_bilgiDataGridView.CurrentRow.Cells(3).Value
 
         Form14.DataGridView1.Rows.Clear()
         Form14.DataGridView1.ColumnCount = HesapSayisi
@@ -184,6 +184,7 @@ Partial Public Class Form16
         ExcelBekle.Visible = False
         MsgBox("Yedeginiz Basariyla Geri Getirildi.!", MsgBoxStyle.OkOnly, "Geri Yukleme Basarili")
 
+        Me.Close()
         Me.Dispose()
 
     End Sub
