@@ -78,8 +78,8 @@ Public Class Form14
             DataGridView2.Columns(Sutun).Width = 20
 
             Dim Aktuel_Gun = Bas_Tar.AddDays(Sutun)
-            Dim Aktuel_Gun_No = Aktuel_Gun.Day
-            Dim Aktuel_Ay_No = Aktuel_Gun.Month
+            Dim Aktuel_Gun_No = DateAndTime.Day(Aktuel_Gun)
+            Dim Aktuel_Ay_No = Month(Aktuel_Gun)
             Dim Aktuel_Hafta_Gunu = Weekday(Aktuel_Gun, vbSunday)
             DataGridView1.Rows(0).Cells(Sutun).Value = Aktuel_Gun_No
             DataGridView2.Rows(0).Cells(Sutun).Value = Gun_Adlari(Aktuel_Hafta_Gunu)
