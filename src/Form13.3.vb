@@ -264,9 +264,7 @@ Partial Public Class Form13
         Dim Yol As String : Yol = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         Dim CLSID_DBENGINE As New Guid("00000100-0000-0010-8000-00AA006D2EA4")
         Dim DBEngine As DAO.DBEngine
-        ' Creating the engine from this class id throws if that COM class is not registered on the
-        ' machine.
-        DBEngine = CType(Activator.CreateInstance(Type.GetTypeFromCLSID(CLSID_DBENGINE)), DAO.DBEngine)
+        DBEngine = New DAO.DBEngine
         Dim db1 As DAO.Database : db1 = DBEngine.OpenDatabase(Yol)
         ' The array has slots 0 to 10; only 0 to 9 are bound, in the same order as the grid
         ' columns they receive.

@@ -70,11 +70,10 @@ Partial Public Class Form18
         Dim rs As Recordset
 
         Dim i, j, k, l, m, n, o, p, q, r, s, t, u, v, w, x, y As Integer
-        ' The DAO engine is created from this class ID at run time and then used as DAO.DBEngine,
-        ' so that COM class must be registered on the machine. Otherwise the import stops here,
-        ' after the tables above were already emptied.
+        ' If the DAO engine cannot open the file, the import stops here, after the tables above
+        ' were already emptied.
         Dim dbID As New System.Guid("00000100-0000-0010-8000-00AA006D2EA4")
-        dbE = Activator.CreateInstance(Type.GetTypeFromCLSID(dbID))
+        dbE = New DAO.DBEngine
         DB = dbE.OpenDatabase(yol)
 
         ' One field array serves every table below, so it must be at least as long as the widest

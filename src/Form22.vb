@@ -187,13 +187,13 @@ Public Class Form22
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(Kaynak_Yolu & "blttampon2")
             indirilen = foundFile
         Next
-        My.Computer.FileSystem.CopyFile(indirilen, Kaynak_Yolu & "veriler.mdb", True)
+        My.Computer.FileSystem.CopyFile(indirilen, Kaynak_Yolu & "veriler.MDB", True)
         Tamponlari_Temizle()
         If checkField("ogretmenler", "rehberlik_kulup_isle") = False Then
             Dim dbeGuid As New Guid("{00000100-0000-0010-8000-00AA006D2EA4}")
             Dim dbeType As Type = Type.GetTypeFromCLSID(dbeGuid)
-            Dim daoEngine As DAO.DBEngine = DirectCast(Activator.CreateInstance(dbeType), DAO.DBEngine)
-            Dim myDatabase As DAO.Database = daoEngine.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\veriler.mdb", False, False, "MS Access")
+            Dim daoEngine As DAO.DBEngine = New DAO.DBEngine()
+            Dim myDatabase As DAO.Database = daoEngine.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB", False, False, "MS Access")
             myDatabase.Execute("ALTER TABLE ogretmenler ADD COLUMN rehberlik_kulup_isle " & "TEXT(2);")
             myDatabase.Close()
             Me.OgretmenlerTableAdapter.rk_isle("E") 'Bütün öğretmenlerin rehberlik kulübü işleyebilmesine şimdilik ayar
@@ -208,7 +208,7 @@ Public Class Form22
         Dim myConnect As System.Data.OleDb.OleDbConnection
         myConnect = New System.Data.OleDb.OleDbConnection _
            ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" _
-            & "|DataDirectory|\veriler.mdb")
+            & "|DataDirectory|\veriler.MDB")
         myConnect.Open()
 
         Dim schemaColumns As Object()

@@ -53,9 +53,9 @@ Public Class Form8
         ' the working directory changes, OpenDatabase cannot find the file.
         Kurum_Yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         Guid_Yapisi = New Guid("00000100-0000-0010-8000-00AA006D2EA4")
-        ' Creates the DAO engine through COM from its class ID. The dgv6, dgv7 and main tables are
+        ' Creates the DAO engine. The dgv6, dgv7 and main tables are
         ' written through this engine, and the other tables through the typed adapters.
-        engine = Activator.CreateInstance(System.Type.GetTypeFromCLSID(Guid_Yapisi))
+        engine = New DAO.DBEngine
         db = engine.OpenDatabase(Kurum_Yolu)
         ReDim Alan(55)
         Array.Clear(Verial, 0, Verial.Length)
