@@ -128,7 +128,7 @@ Partial Public Class Form18
 
     End Sub
 
-    Private Sub Form18_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form18_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ExcelBekle.Visible = False
         DataGridView1.Rows.Clear()
