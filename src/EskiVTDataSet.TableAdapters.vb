@@ -6,281 +6,301 @@ Namespace EskiVTDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class ders_programlariTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("ders_programlari", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("ders_programlari", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class ders_programlari_detayTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("ders_programlari_detay", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("ders_programlari_detay", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class ek_ders_bilgileriTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("ek_ders_bilgileri", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("ek_ders_bilgileri", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class kurulum_bilgiTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("kurulum_bilgi", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("kurulum_bilgi", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class kurumTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("kurum", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("kurum", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class ogretmenlerTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("ogretmenler", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("ogretmenler", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class yedek_bilgiTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("yedek_bilgi", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("yedek_bilgi", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class yedek_dagilimTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("yedek_dagilim", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("yedek_dagilim", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class Planlama_KalemleriTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("Planlama_Kalemleri", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("Planlama_Kalemleri", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class dyk_programlariTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("dyk_programlari", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("dyk_programlari", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class dyk_programlari_detayTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("dyk_programlari_detay", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("dyk_programlari_detay", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class yedek2_ana_tabloTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("yedek2_ana_tablo", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("yedek2_ana_tablo", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class yedek2_bilgiTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("yedek2_bilgi", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("yedek2_bilgi", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class yedek2_dgv6TableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("yedek2_dgv6", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("yedek2_dgv6", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class yedek2_dgv7TableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("yedek2_dgv7", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("yedek2_dgv7", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class yedek2_isleme_kapali_satirlarTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("yedek2_isleme_kapali_satirlar", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("yedek2_isleme_kapali_satirlar", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class yedek2_tatilTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("yedek2_tatil", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("yedek2_tatil", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class devamsizlikTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("devamsizlik", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("devamsizlik", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class devamsizlik_detayTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("devamsizlik_detay", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("devamsizlik_detay", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class acik_lise_programiTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("acik_lise_programi", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("acik_lise_programi", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class acik_lise_programi_detayTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("acik_lise_programi_detay", Global.Ekderspuantaj.My.MySettings.Default.EskiVTConnectionString)
+            MyBase.New("acik_lise_programi_detay", My.Settings.EskiVTConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class TableAdapterManager
         Inherits Global.System.ComponentModel.Component
         
@@ -330,6 +350,8 @@ Namespace EskiVTDataSetTableAdapters
         
         Public Property acik_lise_programi_detayTableAdapter As acik_lise_programi_detayTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function UpdateAll(ByVal dataSet As Global.Ekderspuantaj.EskiVTDataSet) As Integer
             If (dataSet Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("dataSet")

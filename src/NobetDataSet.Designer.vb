@@ -106,21 +106,21 @@ Namespace NobetDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class ogretmen_bilgiTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("ogretmen_bilgi", Global.Ekderspuantaj.My.MySettings.Default.NobetConnectionString)
+            MyBase.New("ogretmen_bilgi", My.Settings.NobetConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class TableAdapterManager
         Inherits Global.System.ComponentModel.Component
         
@@ -130,6 +130,8 @@ Namespace NobetDataSetTableAdapters
         
         Public Property ogretmen_bilgiTableAdapter As ogretmen_bilgiTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function UpdateAll(ByVal dataSet As Global.Ekderspuantaj.NobetDataSet) As Integer
             If (dataSet Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("dataSet")

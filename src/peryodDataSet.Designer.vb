@@ -210,15 +210,18 @@ Namespace peryodDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class TABLO_OGRETMENTableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("TABLO_OGRETMEN", Global.Ekderspuantaj.My.MySettings.Default.peryodConnectionString)
+            MyBase.New("TABLO_OGRETMEN", My.Settings.peryodConnectionString)
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Fill(ByVal dataTable As Global.System.Data.DataTable) As Integer
             Return Me.Doldur(dataTable, "SELECT [INDEX], ADI, KODU, BRANSI, UNVAN_ID, NOBET_GUN_ID, NOBET_YERI, SAGP FROM TABLO_OGRETMEN")
         End Function
@@ -227,21 +230,21 @@ Namespace peryodDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class OGRETMEN_HAFTALIK_DERS_PROGRAMITableAdapter
         Inherits Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
-            MyBase.New("OGRETMEN_HAFTALIK_DERS_PROGRAMI", Global.Ekderspuantaj.My.MySettings.Default.peryodConnectionString)
+            MyBase.New("OGRETMEN_HAFTALIK_DERS_PROGRAMI", My.Settings.peryodConnectionString)
         End Sub
     End Class
     
     '''<summary>
     '''TableAdapterManager is used to coordinate TableAdapters in the dataset to enable Hierarchical Update scenarios
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     Global.System.ComponentModel.ToolboxItem(true)>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Partial Public Class TableAdapterManager
         Inherits Global.System.ComponentModel.Component
         
@@ -290,6 +293,8 @@ Namespace peryodDataSetTableAdapters
         
         Public Property TABLO_SODTableAdapter As Global.Ekderspuantaj.verilerDataSetTableAdapters.OrtakTableAdapter
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function UpdateAll(ByVal dataSet As Global.Ekderspuantaj.peryodDataSet) As Integer
             If (dataSet Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("dataSet")
