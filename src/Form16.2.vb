@@ -210,7 +210,7 @@ Partial Public Class Form16
         ' so the deleted entry disappears.
         Yedek_bilgiTableAdapter.Sil(Trim(Secilen_Yedek_adi))
         Yedek_dagilimTableAdapter.Sil(Trim(Secilen_Yedek_adi))
-        Yedek_bilgiTableAdapter.Fill(VerilerDataSet.yedek_bilgi)
+        Yedek_bilgiTableAdapter.Ture_Gore_Bul(VerilerDataSet.yedek_bilgi, "D")
 
         ExcelBekle.Visible = False
         MsgBox("Yedeginiz Sistemden Basariyla Silindi.!", MsgBoxStyle.OkOnly, "Silme Islemi Basarili")

@@ -562,7 +562,7 @@ Partial Class Form16
         '
         'rehberlik
         '
-        Me.rehberlik.DataPropertyName = "rehberlik"
+        Me.rehberlik.DataPropertyName = "nobet"
         Me.rehberlik.HeaderText = "rehberlik"
         Me.rehberlik.Name = "rehberlik"
         '
