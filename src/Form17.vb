@@ -84,7 +84,7 @@ Public Class Form17
         Tahakkuk_Cetveli.Columns(sutun_say).columnwidth = 9
         Tahakkuk_Cetveli.Range(Tahakkuk_Cetveli.Cells(1, 1), Tahakkuk_Cetveli.Cells(1, sutun_say)).Merge()
         Tahakkuk_Cetveli.Cells(2, 1).Value = "KURUMU : " & UCase(KurumDataGridView.Rows(0).Cells(0).Value)
-        Tahakkuk_Cetveli.Cells(3, 1).Value = "AIT OLDUGU AY : " & Day(Form14.DateTimePicker1.Text) & "." & Month(Form14.DateTimePicker1.Text) & " - " & Day(Form14.DateTimePicker2.Text) & "." & Month(Form14.DateTimePicker2.Text) & "." & Year(Form14.DateTimePicker2.Text)
+        Tahakkuk_Cetveli.Cells(3, 1).Value = "AIT OLDUGU AY : " & DateAndTime.Day(Form14.DateTimePicker1.Text) & "." & Month(Form14.DateTimePicker1.Text) & " - " & DateAndTime.Day(Form14.DateTimePicker2.Text) & "." & Month(Form14.DateTimePicker2.Text) & "." & Year(Form14.DateTimePicker2.Text)
         Tahakkuk_Cetveli.Cells(1, 1).Value = "ÜCRETLİ ÖĞRETMEN EK DERS PUANTAJ CETVELİ"
 
         Tahakkuk_Cetveli.Cells(4, 1).Value = "S.N."
