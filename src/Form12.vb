@@ -212,4 +212,111 @@ Partial Public Class Form12
         MsgBox("          Ders Programiniz, " & baslangic_tarihi & " - " & bitis_tarihi & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")
     End Sub
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If OpenFD.ShowDialog() = DialogResult.OK Then TextBox1.Text = OpenFD.FileName
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If Len(Trim(TextBox1.Text)) = 0 Then MsgBox("          Kasif Programinizdan Aldiginiz Ogretmen Carsaf Listesi Excel Dosyanizi Secmemissiniz. Lutfen Once (Gozat) Butonuna Basarak Dosyanizi Bulun.", MsgBoxStyle.OkOnly, "Dosya Secilmemis") : Exit Sub
+        ExcelBekle.Visible = True
+        ExcelBekle.Refresh()
+        ' Button2_Click reads the Kasif database path (veriyolu) from cell 6 of the kurum row.
+        KurumTableAdapter.Fill(VerilerDataSet.kurum)
+
+        Dim gunler() As DataGridView = {PAZARTESI, SALI, CARSAMBA, PERSEMBE, CUMA, CUMARTESI, PAZAR}
+        Dim rehberlik As New DataGridViewComboBoxColumn
+        rehberlik.HeaderText = "Rehberlik Gunu"
+        rehberlik.Items.AddRange("Yok", "Pazartesi", "Sali", "Carsamba", "Persembe", "Cuma", "Cumartesi", "Pazar")
+        ' The cells Button2_Click reads: 0 the teacher code (it fills it in), 1 the name, 10 to 16 the
+        ' hours of Monday to Sunday, 17 the guidance day. Cells 2 to 9 are not used and stay hidden.
+        DataGridView1.Rows.Clear()
+        DataGridView1.Columns.Clear()
+        DataGridView1.ColumnCount = 17
+        DataGridView1.Columns.Add(rehberlik)
+        For s As Integer = 0 To 9
+            DataGridView1.Columns(s).Visible = (s = 1)
+        Next
+        DataGridView1.Columns(1).HeaderText = "ADI SOYADI"
+        DataGridView1.Columns(1).Width = 150
+        DataGridView1.Columns(1).ReadOnly = True
+        For s As Integer = 0 To 6
+            DataGridView1.Columns(s + 10).HeaderText = Split("P.TESI SALI CARS. PERS. CUMA C.TESI PAZAR")(s)
+            DataGridView1.Columns(s + 10).Width = 50
+            DataGridView1.Columns(s + 10).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+            CType(DataGridView1.Columns(s + 10), DataGridViewTextBoxColumn).MaxInputLength = 3
+        Next
+
+        ' The Ogretmen Carsaf Listesi is read from its first sheet:
+        '   row 1       the day names, each over the first hour column of its day, Pazartesi to Pazar in
+        '               order (each filled cell starts the next day; the text itself is not read);
+        '   row 2       the lesson hours (1, 2, 3 ...), one column per hour, from column B up to the
+        '               first empty cell;
+        '   row 3 on    one teacher per row: the name in column A and, under each hour, the lesson
+        '               given then (empty when free), down to the first empty name.
+        ' A teacher's hours on a day are the filled cells under that day's hours. The day on which a
+        ' lesson named REHBERLIK is given is the guidance day, otherwise "Yok".
+        ' The day grids PAZARTESI to PAZAR keep the column numbers of their day's hours (SAATLER).
+        Dim Usta = CreateObject("Excel.Application")
+        Dim Kitap = Usta.Workbooks.Open(Trim(TextBox1.Text))
+        Dim Sayfa = Kitap.Worksheets(1)
+        Dim gun As Integer = -1
+        Dim sutun, satir, saat, i As Integer
+        For Each g In gunler
+            g.Rows.Clear()
+        Next
+        sutun = 2
+        Do While Len(Trim(Sayfa.Cells(2, sutun).Value)) > 0
+            If Len(Trim(Sayfa.Cells(1, sutun).Value)) > 0 Then gun = gun + 1
+            gunler(gun).Rows.Add(sutun)
+            sutun = sutun + 1
+        Loop
+
+        satir = 3
+        Do While Len(Trim(Sayfa.Cells(satir, 1).Value)) > 0
+            i = DataGridView1.Rows.Add()
+            DataGridView1.Rows(i).Cells(1).Value = Trim(Sayfa.Cells(satir, 1).Value)
+            DataGridView1.Rows(i).Cells(17).Value = rehberlik.Items(0)
+            For gun = 0 To 6
+                saat = 0
+                For Each saat_sutunu As DataGridViewRow In gunler(gun).Rows
+                    Dim ders As String = Trim(Sayfa.Cells(satir, saat_sutunu.Cells(0).Value).Value)
+                    If Len(ders) > 0 Then saat = saat + 1
+                    If InStr(UCase(ders), "REHBERL") > 0 Then DataGridView1.Rows(i).Cells(17).Value = rehberlik.Items(gun + 1)
+                Next
+                DataGridView1.Rows(i).Cells(gun + 10).Value = saat
+            Next
+            satir = satir + 1
+        Loop
+        Usta.Workbooks.Close()
+        Usta.Quit()
+        ExcelBekle.Visible = False
+    End Sub
+
+    Private Sub DataGridView1_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
+        ' An emptied hour cell becomes "0" for Button2_Click's Integer conversion; a header row
+        ' index of -1 throws and is ignored.
+        Try
+            If Len(Trim(DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)) = 0 Then
+                DataGridView1.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = "0"
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub DataGridView1_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
+        ' The guidance day's combo box is no TextBox: the cast fails and it is edited without the
+        ' digit filter. The editing TextBox is reused, so the handler is removed before being added.
+        Try
+            Dim txtEdit As TextBox = CType(e.Control, TextBox)
+            RemoveHandler txtEdit.KeyPress, AddressOf txtEdit_Keypress
+            AddHandler txtEdit.KeyPress, AddressOf txtEdit_Keypress
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub txtEdit_Keypress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        ' Only digits and Backspace reach the hour cells.
+        e.Handled = Not (IsNumeric(e.KeyChar.ToString()) Or e.KeyChar = ChrW(Keys.Back))
+    End Sub
+
 End Class
