@@ -267,7 +267,7 @@ Partial Public Class Form12
         sutun = 2
         Do While Len(Trim(Sayfa.Cells(2, sutun).Value)) > 0
             If Len(Trim(Sayfa.Cells(1, sutun).Value)) > 0 Then gun = gun + 1
-            gunler(gun).Rows.Add(sutun)
+            gunler(gun).Rows.Add(New Object() {sutun})
             sutun = sutun + 1
         Loop
 
