@@ -6,30 +6,23 @@ Namespace verilerDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek_bilgiTableAdapter
         Inherits OrtakTableAdapter
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New("yedek_bilgi", My.Settings.verilerConnectionString, "yedek_no")
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Ture_Gore_Bul(ByVal dataTable As verilerDataSet.yedek_bilgiDataTable, ByVal yedek_turu As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek_bilgi WHERE (yedek_turu = ?)", yedek_turu)
+            Return Me.Doldur(dataTable, "SELECT * FROM yedek_bilgi WHERE yedek_turu = ?", yedek_turu)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek_bilgi WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Calistir("DELETE FROM yedek_bilgi WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Insert( _
                     ByVal yedek_no As String,  _
                     ByVal yedek_adi As String,  _
@@ -147,30 +140,23 @@ Namespace verilerDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek_dagilimTableAdapter
         Inherits OrtakTableAdapter
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New("yedek_dagilim", My.Settings.verilerConnectionString)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Yedek_Bul(ByVal dataTable As verilerDataSet.yedek_dagilimDataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek_dagilim WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Doldur(dataTable, "SELECT * FROM yedek_dagilim WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek_dagilim WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Calistir("DELETE FROM yedek_dagilim WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Insert( _
                     ByVal s_no As Integer,  _
                     ByVal yedek_no As String,  _
@@ -235,30 +221,23 @@ Namespace verilerDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek_rehberlik_kulupTableAdapter
         Inherits OrtakTableAdapter
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New("yedek_rehberlik_kulup", My.Settings.verilerConnectionString)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Ture_Gore_Bul(ByVal dataTable As verilerDataSet.yedek_rehberlik_kulupDataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek_rehberlik_kulup WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Doldur(dataTable, "SELECT * FROM yedek_rehberlik_kulup WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek_rehberlik_kulup WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Calistir("DELETE FROM yedek_rehberlik_kulup WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Insert(ByVal yedek_no As String, ByVal satir_no As Integer, ByVal sutun_no As Integer, ByVal turu As String) As Integer
             Return Me.Calistir("INSERT INTO yedek_rehberlik_kulup (yedek_no, satir_no, sutun_no, turu) VALUES (?, ?, ?, ?)", yedek_no, satir_no, sutun_no, turu)
         End Function
@@ -267,30 +246,23 @@ Namespace verilerDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class Yedek_Sabit_HucrelerTableAdapter
         Inherits OrtakTableAdapter
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New("Yedek_Sabit_Hucreler", My.Settings.verilerConnectionString)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Yedege_Gore_Bul(ByVal dataTable As verilerDataSet.Yedek_Sabit_HucrelerDataTable, ByVal Yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM Yedek_Sabit_Hucreler WHERE (Yedek_no = ?)", Yedek_no)
+            Return Me.Doldur(dataTable, "SELECT * FROM Yedek_Sabit_Hucreler WHERE Yedek_no = ?", Yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Yedege_Gore_Sil(ByVal Yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM Yedek_Sabit_Hucreler WHERE (Yedek_no = ?)", Yedek_no)
+            Return Me.Calistir("DELETE FROM Yedek_Sabit_Hucreler WHERE Yedek_no = ?", Yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Insert(ByVal Yedek_no As String, ByVal Satir_No As Integer, ByVal Sutun_No As Integer, ByVal Cinsi As Integer) As Integer
             Return Me.Calistir("INSERT INTO Yedek_Sabit_Hucreler (Yedek_no, Satir_No, Sutun_No, Cinsi) VALUES (?, ?, ?, ?)", Yedek_no, Satir_No, Sutun_No, Cinsi)
         End Function
@@ -299,48 +271,35 @@ Namespace verilerDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek2_bilgiTableAdapter
         Inherits OrtakTableAdapter
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New("yedek2_bilgi", My.Settings.verilerConnectionString, "yedek_no")
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Yedek_Adi_Varmi(ByVal yedek_adi As String) As Global.System.Nullable(Of Integer)
-            Return New Global.System.Nullable(Of Integer)(CType(Me.Deger("SELECT COUNT(*) FROM yedek2_bilgi WHERE (yedek_adi = ?)", yedek_adi),Integer))
+            Return CType(Me.Deger("SELECT COUNT(*) FROM yedek2_bilgi WHERE yedek_adi = ?", yedek_adi),Integer)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Otomatik_Bul(ByVal dataTable As verilerDataSet.yedek2_bilgiDataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_bilgi WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_bilgi WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Sartli_Doldur(ByVal dataTable As verilerDataSet.yedek2_bilgiDataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_bilgi WHERE (yedek_no <> ?)", yedek_no)
+            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_bilgi WHERE yedek_no <> ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek2_bilgi WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Calistir("DELETE FROM yedek2_bilgi WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Tumunu_Sil() As Integer
             Return Me.Calistir("DELETE FROM yedek2_bilgi")
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Insert(ByVal yedek_no As String, ByVal yedek_adi As String, ByVal picker_baslangic As Date, ByVal picker_bitis As Date, ByVal ogretmen_sayisi As Integer, ByVal ogretmenin_turu As String) As Integer
             Return Me.Calistir("INSERT INTO yedek2_bilgi (yedek_no, yedek_adi, picker_baslangic, picker_bitis, ogretmen_sayisi, ogretmenin_turu) VALUES (?, ?, ?, ?, ?, ?)", yedek_no, yedek_adi, picker_baslangic, picker_bitis, ogretmen_sayisi, ogretmenin_turu)
         End Function
@@ -349,30 +308,23 @@ Namespace verilerDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek2_ana_tabloTableAdapter
         Inherits OrtakTableAdapter
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New("yedek2_ana_tablo", My.Settings.verilerConnectionString)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Yedek_Bul(ByVal dataTable As verilerDataSet.yedek2_ana_tabloDataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_ana_tablo WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_ana_tablo WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek2_ana_tablo WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Calistir("DELETE FROM yedek2_ana_tablo WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Tumunu_Sil() As Integer
             Return Me.Calistir("DELETE FROM yedek2_ana_tablo")
         End Function
@@ -381,30 +333,23 @@ Namespace verilerDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek2_dgv6TableAdapter
         Inherits OrtakTableAdapter
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New("yedek2_dgv6", My.Settings.verilerConnectionString)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Yedek_Bul(ByVal dataTable As verilerDataSet.yedek2_dgv6DataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_dgv6 WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_dgv6 WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek2_dgv6 WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Calistir("DELETE FROM yedek2_dgv6 WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Tumunu_Sil() As Integer
             Return Me.Calistir("DELETE FROM yedek2_dgv6")
         End Function
@@ -413,30 +358,23 @@ Namespace verilerDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek2_dgv7TableAdapter
         Inherits OrtakTableAdapter
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New("yedek2_dgv7", My.Settings.verilerConnectionString)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Yedek_Bul(ByVal dataTable As verilerDataSet.yedek2_dgv7DataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_dgv7 WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_dgv7 WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek2_dgv7 WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Calistir("DELETE FROM yedek2_dgv7 WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Tumunu_Sil() As Integer
             Return Me.Calistir("DELETE FROM yedek2_dgv7")
         End Function
@@ -445,36 +383,27 @@ Namespace verilerDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek2_tatilTableAdapter
         Inherits OrtakTableAdapter
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New("yedek2_tatil", My.Settings.verilerConnectionString)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Yedek_Bul(ByVal dataTable As verilerDataSet.yedek2_tatilDataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_tatil WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_tatil WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek2_tatil WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Calistir("DELETE FROM yedek2_tatil WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Tumunu_Sil() As Integer
             Return Me.Calistir("DELETE FROM yedek2_tatil")
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Insert( _
                     ByVal yedek_no As String,  _
                     ByVal sut01 As String,  _
@@ -529,36 +458,27 @@ Namespace verilerDataSetTableAdapters
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
-    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek2_isleme_kapali_satirlarTableAdapter
         Inherits OrtakTableAdapter
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New("yedek2_isleme_kapali_satirlar", My.Settings.verilerConnectionString)
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Bul(ByVal dataTable As verilerDataSet.yedek2_isleme_kapali_satirlarDataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_isleme_kapali_satirlar WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_isleme_kapali_satirlar WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek2_isleme_kapali_satirlar WHERE (yedek_no = ?)", yedek_no)
+            Return Me.Calistir("DELETE FROM yedek2_isleme_kapali_satirlar WHERE yedek_no = ?", yedek_no)
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Tumunu_Sil() As Integer
             Return Me.Calistir("DELETE FROM yedek2_isleme_kapali_satirlar")
         End Function
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function Insert(ByVal yedek_no As String, ByVal satir_no As Integer) As Integer
             Return Me.Calistir("INSERT INTO yedek2_isleme_kapali_satirlar (yedek_no, satir_no) VALUES (?, ?)", yedek_no, satir_no)
         End Function
