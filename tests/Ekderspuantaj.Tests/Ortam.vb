@@ -2,6 +2,8 @@
 ' mesaj kutularini ve beklenen diyaloglari test yerine cevaplayan zamanlayici, tiklama.
 Imports System.Reflection
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Module Ortam
     Public ReadOnly Mesajlar As New List(Of String)
     Public ReadOnly Cevaplar As New Queue(Of MsgBoxResult)
