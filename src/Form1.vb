@@ -103,6 +103,8 @@ Public Class Form1
 
         ' The designer leaves the wait label visible, so it is hidden until a licence check runs.
         ExcelBekle.Visible = False
+        HardDiskNo = Form22.HDNBUL()
+        Sayfa_Adresi = My.Settings.Sayfa_Adresi
 
     End Sub
 

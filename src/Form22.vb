@@ -3,15 +3,13 @@ Imports System.Security.Cryptography
 Public Class Form22
     Dim Surum, HardDiskNo As String
     Dim Kaynak_Yolu As String = My.Computer.FileSystem.CurrentDirectory & "\"
-    Dim Hedef_Yolu As String = "http://yedek.example/yukle_ekders.php"
-    Dim Eski_Yedek_Bul_Adres As String = "http://yedek.example/yedek_al_ekders.php"
-    Dim Yedekler_Adres As String = "http://yedek.example/yedekler/ekders/"
+    Dim Hedef_Yolu As String = My.Settings.Hedef_Yolu
+    Dim Eski_Yedek_Bul_Adres As String = My.Settings.Eski_Yedek_Bul_Adres
+    Dim Yedekler_Adres As String = My.Settings.Yedekler_Adres
 
 #Region "KODLAMA ALANLARI"
 
-    Public Declare Sub SetLicenseKey Lib "GetDiskSerial.dll" (ByRef RegCode As String)
-    Public Declare Function GetSerialNumber Lib "GetDiskSerial.dll" Alias "GetSerialNumber" (ByVal DriveIndex As Byte) As String
-    Public Function HDNBUL()
+    Public Shared Function HDNBUL()
         Dim DRIVE(50) As String
         Dim I, J As Integer
         Dim RegCode As String

@@ -84,6 +84,42 @@ Namespace My
                 Return CType(Me("NobetConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://yedek.example/yukle_ekders.php")>  _
+        Public ReadOnly Property Hedef_Yolu() As String
+            Get
+                Return CType(Me("Hedef_Yolu"),String)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://yedek.example/yedek_al_ekders.php")>  _
+        Public ReadOnly Property Eski_Yedek_Bul_Adres() As String
+            Get
+                Return CType(Me("Eski_Yedek_Bul_Adres"),String)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://yedek.example/yedekler/ekders/")>  _
+        Public ReadOnly Property Yedekler_Adres() As String
+            Get
+                Return CType(Me("Yedekler_Adres"),String)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://lisans.example/lisans_kontrol.php")>  _
+        Public ReadOnly Property Sayfa_Adresi() As String
+            Get
+                Return CType(Me("Sayfa_Adresi"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
