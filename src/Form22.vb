@@ -180,7 +180,7 @@ Public Class Form22
         End If
         Dim indirilen As String
         Tamponlari_Temizle()
-        My.Computer.Network.DownloadFile(Yedekler_Adres & secilen_yedek, (Kaynak_Yolu & "blttampon\dvc.zip"), "", "", True, 1000, True)
+        My.Computer.Network.DownloadFile(Yedekler_Adres & secilen_yedek, (Kaynak_Yolu & "blttampon\dvc.zip"), "", "", False, 1000, True)
         System.IO.Compression.ZipFile.ExtractToDirectory(Kaynak_Yolu & "blttampon\dvc.zip", Kaynak_Yolu & "blttampon2")
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(Kaynak_Yolu & "blttampon2")
             indirilen = foundFile
