@@ -17,4 +17,20 @@ Public Class AnaMenuTestleri
         ana.Close()
     End Sub
 
+    <Fact>
+    Public Sub Lisans_kontrolu_reddeder_ve_arkasindaki_menu_acilmaz()
+        Dim sunucu = Ortam.SunucuBaslat()
+        Try
+            Dim bilgi As New ProcessStartInfo("mono", """" & Assembly.GetExecutingAssembly().Location & """ lisans") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            Dim p = Process.Start(bilgi)
+            Dim okunan = p.StandardOutput.ReadToEndAsync()
+            If Not p.WaitForExit(120000) Then p.Kill()
+            Dim cikti = okunan.Result
+            Assert.Contains("LISANS SURENIZ DOLMUSTUR", cikti)
+            Assert.DoesNotContain("ACILDI", cikti)
+        Finally
+            sunucu.Kill()
+        End Try
+    End Sub
+
 End Class

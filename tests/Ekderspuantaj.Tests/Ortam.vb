@@ -79,4 +79,13 @@ Public Module Ortam
             Threading.Thread.Sleep(10)
         Loop
     End Sub
+
+    ' Ayarlarin gosterdigi sunucuyu (stubs/Sunucu, 127.0.0.1:8765) yedekleri gecici bir klasorde tutarak baslatir.
+    Public Function SunucuBaslat() As Process
+        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Sunucu.exe")
+        Dim klasor = Path.Combine(Path.GetTempPath(), "ekders_bulut_" & Guid.NewGuid().ToString("N"))
+        Dim p = Process.Start(New ProcessStartInfo("mono", """" & exe & """ 8765 """ & klasor & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        p.StandardOutput.ReadLine()
+        Return p
+    End Function
 End Module
