@@ -3,15 +3,13 @@ Imports System.Security.Cryptography
 Public Class Form22
     Dim Surum, HardDiskNo As String
     Dim Kaynak_Yolu As String = My.Computer.FileSystem.CurrentDirectory & "\"
-    Dim Hedef_Yolu As String = "http://yedek.example/yukle_ekders.php"
-    Dim Eski_Yedek_Bul_Adres As String = "http://yedek.example/yedek_al_ekders.php"
-    Dim Yedekler_Adres As String = "http://yedek.example/yedekler/ekders/"
+    Dim Hedef_Yolu As String = My.Settings.Hedef_Yolu
+    Dim Eski_Yedek_Bul_Adres As String = My.Settings.Eski_Yedek_Bul_Adres
+    Dim Yedekler_Adres As String = My.Settings.Yedekler_Adres
 
 #Region "KODLAMA ALANLARI"
 
-    Public Declare Sub SetLicenseKey Lib "GetDiskSerial.dll" (ByRef RegCode As String)
-    Public Declare Function GetSerialNumber Lib "GetDiskSerial.dll" Alias "GetSerialNumber" (ByVal DriveIndex As Byte) As String
-    Public Function HDNBUL()
+    Public Shared Function HDNBUL()
         Dim DRIVE(50) As String
         Dim I, J As Integer
         Dim RegCode As String
@@ -182,18 +180,18 @@ Public Class Form22
         End If
         Dim indirilen As String
         Tamponlari_Temizle()
-        My.Computer.Network.DownloadFile(Yedekler_Adres & secilen_yedek, (Kaynak_Yolu & "blttampon\dvc.zip"), "", "", True, 1000, True)
+        My.Computer.Network.DownloadFile(Yedekler_Adres & secilen_yedek, (Kaynak_Yolu & "blttampon\dvc.zip"), "", "", False, 1000, True)
         System.IO.Compression.ZipFile.ExtractToDirectory(Kaynak_Yolu & "blttampon\dvc.zip", Kaynak_Yolu & "blttampon2")
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(Kaynak_Yolu & "blttampon2")
             indirilen = foundFile
         Next
-        My.Computer.FileSystem.CopyFile(indirilen, Kaynak_Yolu & "veriler.mdb", True)
+        My.Computer.FileSystem.CopyFile(indirilen, Kaynak_Yolu & "veriler.MDB", True)
         Tamponlari_Temizle()
         If checkField("ogretmenler", "rehberlik_kulup_isle") = False Then
             Dim dbeGuid As New Guid("{00000100-0000-0010-8000-00AA006D2EA4}")
             Dim dbeType As Type = Type.GetTypeFromCLSID(dbeGuid)
-            Dim daoEngine As DAO.DBEngine = DirectCast(Activator.CreateInstance(dbeType), DAO.DBEngine)
-            Dim myDatabase As DAO.Database = daoEngine.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\veriler.mdb", False, False, "MS Access")
+            Dim daoEngine As DAO.DBEngine = New DAO.DBEngine()
+            Dim myDatabase As DAO.Database = daoEngine.OpenDatabase(My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB", False, False, "MS Access")
             myDatabase.Execute("ALTER TABLE ogretmenler ADD COLUMN rehberlik_kulup_isle " & "TEXT(2);")
             myDatabase.Close()
             Me.OgretmenlerTableAdapter.rk_isle("E") 'Bütün öğretmenlerin rehberlik kulübü işleyebilmesine şimdilik ayar
@@ -208,7 +206,7 @@ Public Class Form22
         Dim myConnect As System.Data.OleDb.OleDbConnection
         myConnect = New System.Data.OleDb.OleDbConnection _
            ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" _
-            & "|DataDirectory|\veriler.mdb")
+            & "|DataDirectory|\veriler.MDB")
         myConnect.Open()
 
         Dim schemaColumns As Object()
