@@ -114,7 +114,7 @@ Public Class Form14
     Function Bos_Tabloyu_Hazirla()
         Dim Bas_Tar As Date = DateTimePicker1.Value.Date
         Dim Bit_Tar As Date = DateTimePicker2.Value.Date
-        Dim Satir, Gun, Hafta_Gunu, Toplam As Integer
+        Dim Satir, Gun, Hafta_Gunu As Integer
         Dim Deger As String
         Dim renk As Color = Renk_Gri
         Dim renk_sayaci As Integer = 0
@@ -176,27 +176,22 @@ Public Class Form14
         For Each Ogretmen As DataRow In VerilerDataSet.ogretmenler.Select("", "adi")
             Application.DoEvents()
             Satir = DataGridView5.Rows.Add(Trim(Ogretmen("ogretmen_kodu")), Trim(Ogretmen("unvan_kodu")), Trim(Ogretmen("unvan_adi")), Trim(Ogretmen("tc_no")), Trim(Ogretmen("saymanlik_no")),
-                                           StrConv(Ogretmen("adi"), VbStrConv.ProperCase), Trim(Ogretmen("bransi")))
-            DataGridView5.Rows(Satir).Cells(14).Value = Trim(Ogretmen("maas_karsiligi"))
-            DataGridView5.Rows(Satir).Cells(15).Value = ""
+                                           StrConv(Ogretmen("adi"), VbStrConv.ProperCase), Trim(Ogretmen("bransi")), "0", "0", "0", "0", "0", "0", "0", Trim(Ogretmen("maas_karsiligi")), "")
             DataGridView5.Rows(Satir).DefaultCellStyle.BackColor = renk
             ' The teacher's duty day, kept with the row in the backup.
             DataGridView6.Rows.Add(Trim(Ogretmen("rehberlik")))
 
-            ' The programme is read a week at a time from the first day, as Form4 reads it; its seven
-            ' weekday hours go to cells 7-13 and each day of that week takes its weekday's hours.
             For Gun = 0 To Gun_Sayisi - 1
-                If Gun Mod 7 = 0 Then
-                    Ders_programlari_detayTableAdapter.Tarihlerarasi_Ogretmen_Programi(VerilerDataSet.ders_programlari_detay, Bas_Tar.AddDays(Gun), Bas_Tar.AddDays(Gun + 6), Trim(Ogretmen("ogretmen_kodu")))
-                    For Hafta_Gunu = 0 To 6
-                        If VerilerDataSet.ders_programlari_detay.Rows.Count > 0 Then
-                            DataGridView5.Rows(Satir).Cells(Hafta_Gunu + 7).Value = Trim(VerilerDataSet.ders_programlari_detay.Rows(0)(Program_Gunleri(Hafta_Gunu)))
-                        Else
-                            DataGridView5.Rows(Satir).Cells(Hafta_Gunu + 7).Value = "0"
-                        End If
-                    Next
+                ' The programme in force on the day gives the hours of its weekday (Monday 0), which
+                ' cells 7-13 also show.
+                Hafta_Gunu = Weekday(Bas_Tar.AddDays(Gun), vbMonday) - 1
+                Ders_programlari_detayTableAdapter.Tarihlerarasi_Ogretmen_Programi(VerilerDataSet.ders_programlari_detay, Bas_Tar.AddDays(Gun), Bas_Tar.AddDays(Gun), Trim(Ogretmen("ogretmen_kodu")))
+                If VerilerDataSet.ders_programlari_detay.Rows.Count > 0 Then
+                    Deger = Trim(VerilerDataSet.ders_programlari_detay.Rows(0)(Program_Gunleri(Hafta_Gunu)))
+                    DataGridView5.Rows(Satir).Cells(Hafta_Gunu + 7).Value = Deger
+                Else
+                    Deger = "0"
                 End If
-                Deger = DataGridView5.Rows(Satir).Cells(Weekday(Bas_Tar.AddDays(Gun), vbMonday) + 6).Value
                 ' "R" is copied, while both "S" and "A" become "0", as on Form4's programme row.
                 If DataGridView1.Rows(1).Cells(Gun).Value = "R" Then
                     Deger = "R"
