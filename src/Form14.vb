@@ -18,7 +18,9 @@ Public Class Form14
         ExcelBekle.Visible = False
         If VerilerDataSet.ogretmenler.Rows.Count = 0 Then
             MsgBox("          Programa Kayitli Ders Ucretli Hicbir Ogretmen Bulunamadi. Lutfen Once Ana Sayfaya Donup, Burada Kasiften Ogretmenlerinizi Programa Aliniz veya Kendiniz Ogretmenlerinizi Kaydediniz.", MsgBoxStyle.OkOnly, "Ogretmen Yok")
-            Dispose()
+            ' Closed as the exit button closes it, once the dialog runs: under Mono a form disposed
+            ' in its Load makes ShowDialog throw.
+            BeginInvoke(New EventHandler(AddressOf Button4_Click), Me, EventArgs.Empty)
             Exit Sub
         End If
         ' The teacher columns stay in front of the day columns whatever ColumnCount later becomes:
