@@ -230,7 +230,7 @@ Partial Class Form14
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(1304, 23)
         Me.Label1.TabIndex = 13
-        Me.Label1.Text = "ADIM 3 : PUANTAJ TABLOSU (Bir Gune Cift Tiklayarak Yada Yazarak Degerini Degistirebilirsiniz)"
+        Me.Label1.Text = "ADIM 3 : PUANTAJ TABLOSU (Bir Gunun Degerini Yazarak Degistirebilirsiniz)"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Panel4
