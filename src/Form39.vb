@@ -1,7 +1,16 @@
 Imports System.IO
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form39
     Inherits System.Windows.Forms.Form
+
+    Private components As System.ComponentModel.IContainer
+    ' Set to "geriyukle" by Form4 before the dialog opens; the restore runs on Load either way.
+    Public islem As String
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
     Friend WithEvents ExcelBekle As System.Windows.Forms.Label
     Friend WithEvents VerilerDataSet As Ekderspuantaj.verilerDataSet
@@ -21,17 +30,17 @@ Partial Public Class Form39
     Friend WithEvents DataGridViewTextBoxColumn65 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn121 As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Dim Renk_Sabit As Color
-    Dim Renk_Devamsiz_Ozursuz As Color
-    Dim Renk_Devamsiz_Yillik As Color
-    Dim Renk_Devamsiz_Mazeret As Color
-    Dim Renk_Devamsiz_Saglik As Color
-    Dim Renk_Devamsiz_Ayliksiz As Color
-    Dim Renk_Gri As Color
-    Dim Renk_HS As Color
+    Dim Renk_Sabit As Color = Color.FromArgb(255, 201, 14)
+    Dim Renk_Devamsiz_Ozursuz As Color = Color.FromArgb(237, 28, 36)
+    Dim Renk_Devamsiz_Yillik As Color = Color.FromArgb(0, 162, 232)
+    Dim Renk_Devamsiz_Mazeret As Color = Color.FromArgb(181, 230, 29)
+    Dim Renk_Devamsiz_Saglik As Color = Color.FromArgb(163, 73, 164)
+    Dim Renk_Devamsiz_Ayliksiz As Color = Color.FromArgb(185, 122, 87)
+    Dim Renk_Gri As Color = Color.FromArgb(224, 224, 224)
+    Dim Renk_HS As Color = Color.FromArgb(239, 82, 82)
 
-    Dim Btn_Beyaz As MemoryStream
-    Dim Grnmz As MemoryStream
+    Dim Btn_Beyaz As New MemoryStream
+    Dim Grnmz As New MemoryStream
 
     Dim Buton_Beyaz As Byte()
     Dim Gorunmez As Byte()
@@ -59,7 +68,7 @@ Partial Public Class Form39
             Form4.Otomatik_Hesaplama = True
             ExcelBekle.Visible = False
             Form4.ExcelBekle.Visible = False
-            Me.Dispose()
+            Me.Close()
             Return 1
         End Try
 
@@ -75,7 +84,7 @@ Partial Public Class Form39
             Form4.Otomatik_Hesaplama = True
             ExcelBekle.Visible = False
             Form4.ExcelBekle.Visible = False
-            Me.Dispose()
+            Me.Close()
             Return 1
         End If
 
@@ -102,8 +111,8 @@ Partial Public Class Form39
 
         ' Cells 2 and 3 of the found record hold the period start and end. If several records
         ' match, the current row is the one used.
-        Form4.DateTimePicker1.Text = Me.Yedek2_bilgiDataGridView.CurrentRow.Cells(2).Value
-        Form4.DateTimePicker2.Text = Me.Yedek2_bilgiDataGridView.CurrentRow.Cells(3).Value
+        Form4.DateTimePicker1.Value = Me.Yedek2_bilgiDataGridView.CurrentRow.Cells(2).Value
+        Form4.DateTimePicker2.Value = Me.Yedek2_bilgiDataGridView.CurrentRow.Cells(3).Value
 
         Yedek2_tatilTableAdapter.Yedek_Bul(VerilerDataSet.yedek2_tatil, veri)
 
@@ -383,14 +392,16 @@ Partial Public Class Form39
         Form4.DataGridView4.Width = (Form4.Gun_Sayisi * 22) + 391
 
         ' Every path returns 1, so the value does not tell success from the no-save case.
-        Me.Dispose()
+        Me.Close()
         Form4.ExcelBekle.Visible = False
         Return 1
 
     End Function
 
     ''' <summary>
-    ''' The restore runs as the form loads and ends by disposing the form on every path.
+    ''' The restore runs as the form loads and ends by closing the form on every path; Form4
+    ''' disposes it once the dialog has returned (a form disposed during its own Load makes
+    ''' ShowDialog throw under Mono).
     ''' </summary>
     Private Sub Form39_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         geriyukle()

@@ -34,7 +34,7 @@ Partial Public Class Form4
             DataGridView2.Columns(Sutun).Width = 22
 
             Dim Aktuel_Gun = Bas_Tar.AddDays(Sutun)
-            Dim Aktuel_Gun_No = Day(Aktuel_Gun)
+            Dim Aktuel_Gun_No = DateAndTime.Day(Aktuel_Gun)
             Dim Aktuel_Ay_No = Month(Aktuel_Gun)
             ' With vbSunday as the first day, 1 is Sunday and 7 is Saturday, so Gun_Adlari must
             ' accept indexes 1 to 7.
@@ -64,6 +64,7 @@ Partial Public Class Form4
             ' The label is refreshed so it paints before the modal dialog blocks the form.
             ExcelBekle.Visible = True : ExcelBekle.Refresh()
             Form39.ShowDialog()
+            Form39.Dispose()
         End If
 
         Return 1

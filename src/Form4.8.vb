@@ -335,9 +335,11 @@ Partial Public Class Form4
         DataGridView6.Rows.Clear()
         DataGridView7.Rows.Clear()
         ExcelBekle.Text = "Isleminiz Gerceklestiriliyor." & vbCr & "Lutfen Bekleyin..."
+        ' With no teacher the form closes here (Close: a form disposed during its own Load makes
+        ' ShowDialog throw under Mono).
         If OgretmenlerDataGridView.Rows.Count = 0 Then
             MsgBox("          Programa Kayitli ve Ders Ucretli Olmayan Hicbir Ogretmen Bulunamadi. Lutfen Once Ana Sayfaya Donup, Burada Kasiften Ogretmenlerinizi Programa Aliniz veya Kendiniz Ogretmenlerinizi Kaydediniz.", MsgBoxStyle.OkOnly, "Ogretmen Yok")
-            Dispose()
+            Close()
         Else
             OgretmenlerDataGridView.Sort(OgretmenlerDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
             DataGridView1.Width = 0
@@ -348,7 +350,7 @@ Partial Public Class Form4
             Ogretmen_Sayisi = OgretmenlerDataGridView.Rows.Count
             If Ogretmen_Sayisi = 0 Then
                 MsgBox("          Programa Kayitli ve Ders Ucretli Olmayan Hicbir Ogretmen Bulunamadi. Lutfen Once Ana sayfadan (Ogretmenler) Sayfasina Giderek Kasif Veritabaninizdaki Ogretmenleri Programa Kaydedin.", MsgBoxStyle.OkOnly, "Ogretmen Bulunamadi")
-                Dispose()
+                Close()
             End If
 
             ExcelBekle.Visible = False
@@ -377,13 +379,15 @@ Partial Public Class Form4
     End Sub
 
     Private Sub Form4_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' Mono raises Shown even after Load has closed the form for want of teachers.
+        If OgretmenlerDataGridView.Rows.Count = 0 Then Exit Sub
         Dim simdi As Date = Now
         Dim Aylik_Toplam_Gun As Integer = DateTime.DaysInMonth(simdi.Year, simdi.Month)
         ' Hesapla is off while both dates are set, then the range is the current month: for a
         ' 30-day month, the 1st to the 30th.
         Hesapla = False
-        DateTimePicker2.Text = New Date(simdi.Year, simdi.Month, Aylik_Toplam_Gun)
-        DateTimePicker1.Text = New Date(simdi.Year, simdi.Month, 1)
+        DateTimePicker2.Value = New Date(simdi.Year, simdi.Month, Aylik_Toplam_Gun)
+        DateTimePicker1.Value = New Date(simdi.Year, simdi.Month, 1)
         Hesapla = True
         Tatil_Barini_Olustur("E")
 

@@ -37,7 +37,9 @@ Handles DataGridView1.EditingControlShowing
         Dim sd, sy As Integer
         sd = e.RowIndex
         sy = e.ColumnIndex
-        DataGridView1.Rows(sd).Cells(sy).Value = Trim(UCase(DataGridView1.Rows(sd).Cells(sy).Value))
+        ' Mono raises this event on every write, even of an equal value: writing only a changed
+        ' value ends the recursion, as on .NET.
+        If Not Object.Equals(DataGridView1.Rows(sd).Cells(sy).Value, Trim(UCase(DataGridView1.Rows(sd).Cells(sy).Value))) Then DataGridView1.Rows(sd).Cells(sy).Value = Trim(UCase(DataGridView1.Rows(sd).Cells(sy).Value))
 
         Dim deg As String
         deg = DataGridView1.Rows(sd).Cells(sy).Value
@@ -497,8 +499,10 @@ Handles DataGridView1.EditingControlShowing
 atla:
 
         ' son is True only after a failed save. In every other case, including a skipped save, the
-        ' form is disposed.
+        ' form is disposed (closed first: under Mono a modal form only disposed leaves the forms
+        ' under it disabled).
         If son = False Then
+            Me.Close()
             Me.Dispose()
         End If
     End Sub

@@ -300,7 +300,9 @@ Public Class Form8
         'Islemler Bitti. Bekletme Mesajini Kapat.
         ExcelBekle.Visible = False
         MsgBox("Yedeginiz Basariyla Kaydedildi.!", MsgBoxStyle.OkOnly, "Islem Basarili")
-        ' Disposing the form closes it once the backup is saved.
+        ' Disposing the form closes it once the backup is saved (closed first: under Mono a modal
+        ' form only disposed leaves the forms under it disabled).
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -84,8 +84,8 @@ Partial Public Class Form9
         ' This key selects the rows of every backup table read below.
         Dim Yedek_No As String = Yedek2_bilgiDataGridView.CurrentRow.Cells(0).Value
 
-        Form4.DateTimePicker1.Text = Yedek2_bilgiDataGridView.CurrentRow.Cells(2).Value
-        Form4.DateTimePicker2.Text = Yedek2_bilgiDataGridView.CurrentRow.Cells(3).Value
+        Form4.DateTimePicker1.Value = Yedek2_bilgiDataGridView.CurrentRow.Cells(2).Value
+        Form4.DateTimePicker2.Value = Yedek2_bilgiDataGridView.CurrentRow.Cells(3).Value
 
 
         Yedek2_tatilTableAdapter.Yedek_Bul(VerilerDataSet.yedek2_tatil, Yedek_No)
@@ -376,8 +376,11 @@ Partial Public Class Form9
         Form4.DataGridView4.Width = Form4.Gun_Sayisi * 22 + 391
         MsgBox("Yedeginiz Basariyla Geri Getirildi.!", MsgBoxStyle.OkOnly, "Geri Yukleme Basarili")
 
-        ' Form31 is closed along with this form once the restore is done.
-        Form31.Dispose()
+        ' Form31 is closed along with this form once the restore is done. Under Mono a modal form
+        ' must be closed before it is disposed (or the forms under it stay disabled), this one
+        ' first; disposing Form31 from in here would leave its dialog loop running.
+        Close()
+        Form31.Close()
         Dispose()
 
     End Sub

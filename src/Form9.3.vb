@@ -18,7 +18,7 @@ Partial Public Class Form9
     ''' <summary>
     ''' Deletes the backup selected in the grid from every backup table, after the user confirms.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         If Yedek2_bilgiDataGridView.Rows.Count = 0 Then Exit Sub
         If MsgBox("Daha Once Almis Oldugunuz " & Yedek_adiTextBox.Text & " Adli Yedegi Silmek Uzeresiniz. Devam Edip Silme Islemini Tamamlamak Istiyor Musunuz?", MsgBoxStyle.YesNo, "Silme Onayi") = MsgBoxResult.No Then
             Exit Sub

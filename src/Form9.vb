@@ -19,6 +19,9 @@ Partial Public Class Form9
     Dim Btn_Beyaz As New MemoryStream
     Dim Grnmz As New MemoryStream
 
+    Dim Buton_Beyaz As Byte()
+    Dim Gorunmez As Byte()
+
     Public Sub New()
         InitializeComponent()
     End Sub
