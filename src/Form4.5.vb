@@ -64,6 +64,7 @@ Partial Public Class Form4
             ' The label is refreshed so it paints before the modal dialog blocks the form.
             ExcelBekle.Visible = True : ExcelBekle.Refresh()
             Form39.ShowDialog()
+            Form39.Dispose()
         End If
 
         Return 1
