@@ -21,7 +21,7 @@ Public Class AnaMenuTestleri
     Public Sub Lisans_kontrolu_reddeder_ve_arkasindaki_menu_acilmaz()
         Dim sunucu = Ortam.SunucuBaslat()
         Try
-            Dim bilgi As New ProcessStartInfo("mono", """" & Assembly.GetExecutingAssembly().Location & """ lisans") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            Dim bilgi As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Ekderspuantaj.Tests.exe") & """ lisans") With {.UseShellExecute = False, .RedirectStandardOutput = True}
             Dim p = Process.Start(bilgi)
             Dim okunan = p.StandardOutput.ReadToEndAsync()
             If Not p.WaitForExit(120000) Then p.Kill()
