@@ -751,6 +751,7 @@ Partial Public Class Form18
         MsgBox("          Eski Veritabaninizdaki Veriler, Basariyla Alindi.!", , "Islem Basarili")
         ' Disposing closes the form, so the import runs once per window. No code after this line
         ' may touch the form's controls.
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -68,6 +68,7 @@ Public Class Form20
         End If
         ' Runs after the chosen dialog closes, so this form is disposed whichever option was
         ' picked.
+        Close()
         Dispose()
 
     End Sub

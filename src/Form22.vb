@@ -117,6 +117,7 @@ Public Class Form22
         If Sonuc = "HATA" Then
             ExcelBekle.Visible = False
             MsgBox("          Daha Once Alinmis Bulut Yedekleriniz Incelenirken Bir Hata Olustu. Bulut Sunucusundan Kaynakli Gecici Bir Sorun Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz.", MsgBoxStyle.OkOnly, Title:="HATA OLUSTU")
+            Me.Close()
             Me.Dispose()
         End If
         If Sonuc = "DOSYAYOK" Then
@@ -197,6 +198,7 @@ Public Class Form22
             Me.OgretmenlerTableAdapter.rk_isle("E") 'Bütün öğretmenlerin rehberlik kulübü işleyebilmesine şimdilik ayar
         End If
         MsgBox("          " & secilen_yedek_adi & " Adli Yedeginiz Buluttan Basariyla Yuklendi.!")
+        Me.Close()
         Me.Dispose()
     End Sub
     Private Function checkField(ByVal sTblName As String, _

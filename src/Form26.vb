@@ -4,6 +4,7 @@ Public Class Form26
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -11,6 +12,7 @@ Public Class Form26
         ' An empty list closes the dialog.
         If Form4.DataGridView5.Rows.Count = 0 Then
             MsgBox("          Henuz Puantaj Listenizde Hicbir Ogretmen Yok.", , "Ogretmen Yok")
+            Me.Close()
             Me.Dispose()
             Exit Sub
         End If
@@ -40,6 +42,7 @@ Public Class Form26
             End If
         Next
         If kayitbulundu Then
+            Me.Close()
             Me.Dispose()
         Else
             MsgBox("          Yazdiginiz " & Trim(TextBox1.Text) & " Adi veya Soyadi Ogretmenler Arasinda Bulunamadi. (Ogretmeninizin Adinda/Soyadinda Turkce Karakterler Varsa Bunlara Dikkat Edip Tekrar Arayin. Orn: Çelik yerine Celik gibi)", , "Kayit Bulunamadi")

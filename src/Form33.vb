@@ -60,6 +60,7 @@ Public Class Form33
                 Me.DevamsizlikTableAdapter.Insert(kayit_no, Trim(Form32.Ogretmen_koduLabel1.Text), DateTimePicker1.Text, DateTimePicker2.Text, Trim(ComboBox1.Text), Trim(TextBox1.Text), ozur_durumu)
                 Form32.Devamsizlik_Doldur()
                 ExcelBekle.Visible = False
+                Me.Close()
                 Me.Dispose()
 
             End If

@@ -86,6 +86,7 @@ Public Class Form35
 
 
 
+        Me.Close()
         Me.Dispose()
     End Sub
 
