@@ -185,4 +185,46 @@ Public Class KadroPuantajTestleri
         Assert.Equal(once, sonra)
     End Sub
 
+    <Fact>
+    Public Sub Reddeder_tablosuz_yedek_tatil_gunu_duzenleme_ayni_adli_yedek_ve_yedeksiz_geri_yukleme()
+        Dim vt = VeriKur()
+        Ortam.Cevaplar.Enqueue(MsgBoxResult.Yes)   ' son calisma yuklensin: hic yok
+        Dim duzenleyiciAcildi As Boolean
+        Form4teCalistir(Sub(f)
+                            Dim Fm = Ekderspuantaj.My.MyProject.Forms
+                            Ortam.Diyaloglar("Form31") = Sub(d)
+                                                             Fm.Form31.Button1.PerformClick()
+                                                             d.Close()
+                                                         End Sub
+                            Ortam.Tikla(f.PictureBox4)
+                            TabloKur(f)
+                            Ortam.Diyaloglar("Form23") = Sub(d)
+                                                             duzenleyiciAcildi = True
+                                                             CType(d, Form23).Button2.PerformClick()
+                                                         End Sub
+                            f.DataGridView5.CurrentCell = f.DataGridView5.Rows(0).Cells(Sutun(1))
+                            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView5, {New DataGridViewCellEventArgs(Sutun(1), 0)})
+                            Ortam.Diyaloglar.Remove("Form23")
+                            For i = 1 To 2
+                                Ortam.Diyaloglar("Form31") = Sub(d)
+                                                                 Fm.Form31.Button1.PerformClick()
+                                                                 d.Close()
+                                                             End Sub
+                                Ortam.Diyaloglar("Form8") = Sub(d)
+                                                                CType(d, Form8).TextBox1.Text = "Mayis"
+                                                                CType(d, Form8).Button1.PerformClick()
+                                                                If i = 2 Then d.Close()
+                                                            End Sub
+                                Ortam.Tikla(f.PictureBox4)
+                            Next
+                            f.Close()
+                        End Sub)
+        Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("Daha Once Yaptiginiz Bir Calisma Bulunamadi"))
+        Assert.Contains("Henuz Tablo Olusturulmamis.", Ortam.Mesajlar)
+        Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("Resmi Tatil Gunudur"))
+        Assert.False(duzenleyiciAcildi)
+        Assert.Contains(Ortam.Mesajlar, Function(m) m.StartsWith("Mayis Adiyla Daha Once Alinmis"))
+        Assert.Equal(1L, CLng(Ortam.SqlDeger(vt, "SELECT COUNT(*) FROM yedek2_bilgi")))
+    End Sub
+
 End Class
