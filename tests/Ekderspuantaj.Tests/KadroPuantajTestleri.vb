@@ -41,6 +41,12 @@ Public Class KadroPuantajTestleri
         f.Button1.PerformClick()
     End Sub
 
+    ' CIKIS ile kaydetmeden kapatir (Form4 kapanir ve atilir; sonraki acilis yeni bir Form4 ile baslar).
+    Private Shared Sub Kapat(f As Form4)
+        Ortam.Cevaplar.Enqueue(MsgBoxResult.No)
+        f.Button4.PerformClick()
+    End Sub
+
     Private Shared Function Sutun(gun As Integer) As Integer
         Return gun + 4
     End Function
@@ -72,7 +78,7 @@ Public Class KadroPuantajTestleri
                             Next
                             izin = f.DataGridView5.Rows(0).Cells(Sutun(15))
                             tatil = f.DataGridView5.Rows(0).Cells(Sutun(1)).Value
-                            f.Close()
+                            Kapat(f)
                         End Sub)
         Assert.Equal({"Ders Programi", "Maas Karsiligi", "101-Gündüz", "Planlama", "Rehberlik ve Kulüp",
                       "Ders Programi", "Maas Karsiligi", "101-Gündüz", "Planlama", "Rehberlik ve Kulüp"}, etiketler.Select(Function(x) CStr(x)))
@@ -108,7 +114,7 @@ Public Class KadroPuantajTestleri
                             For i = 0 To 3
                                 sonraki.Add(Toplam(f, i))
                             Next
-                            f.Close()
+                            Kapat(f)
                         End Sub)
         Assert.Equal(2, acilan)   ' saglik izni secili acildi
         Assert.Equal("4", CStr(hucre.Value))
@@ -130,6 +136,7 @@ Public Class KadroPuantajTestleri
                             Ortam.Diyaloglar("Form31") = Sub(d)
                                                              Fm.Form31.Button1.PerformClick()
                                                              d.Close()
+                                                             d.Dispose()
                                                          End Sub
                             Ortam.Diyaloglar("Form8") = Sub(d)
                                                             CType(d, Form8).TextBox1.Text = "Mayis_Puantaj"
@@ -147,14 +154,16 @@ Public Class KadroPuantajTestleri
                             Ortam.Diyaloglar("Form31") = Sub(d)
                                                              Fm.Form31.Button13.PerformClick()
                                                              d.Close()
+                                                             d.Dispose()
                                                          End Sub
                             Ortam.Diyaloglar("Form9") = Sub(d)
                                                             Ortam.Cevaplar.Enqueue(MsgBoxResult.Yes)
                                                             CType(d, Form9).Button2.PerformClick()
                                                             d.Close()
+                                                            d.Dispose()
                                                         End Sub
                             Ortam.Tikla(f.PictureBox4)
-                            f.Close()
+                            Kapat(f)
                         End Sub)
         Assert.Contains(Ortam.Mesajlar, Function(m) m.StartsWith("Yedeginiz Basariyla Kaydedildi"))
         Assert.Equal(0, arada)
@@ -180,7 +189,7 @@ Public Class KadroPuantajTestleri
         Ortam.Cevaplar.Enqueue(MsgBoxResult.Yes)   ' son calisma yuklensin
         Form4teCalistir(Sub(f)
                             sonra = Goruntu(f)
-                            f.Close()
+                            Kapat(f)
                         End Sub)
         Assert.Equal(once, sonra)
     End Sub
@@ -195,6 +204,7 @@ Public Class KadroPuantajTestleri
                             Ortam.Diyaloglar("Form31") = Sub(d)
                                                              Fm.Form31.Button1.PerformClick()
                                                              d.Close()
+                                                             d.Dispose()
                                                          End Sub
                             Ortam.Tikla(f.PictureBox4)
                             TabloKur(f)
@@ -209,15 +219,16 @@ Public Class KadroPuantajTestleri
                                 Ortam.Diyaloglar("Form31") = Sub(d)
                                                                  Fm.Form31.Button1.PerformClick()
                                                                  d.Close()
+                                                                 d.Dispose()
                                                              End Sub
                                 Ortam.Diyaloglar("Form8") = Sub(d)
                                                                 CType(d, Form8).TextBox1.Text = "Mayis"
                                                                 CType(d, Form8).Button1.PerformClick()
-                                                                If i = 2 Then d.Close()
+                                                                If i = 2 Then d.Close() : d.Dispose()
                                                             End Sub
                                 Ortam.Tikla(f.PictureBox4)
                             Next
-                            f.Close()
+                            Kapat(f)
                         End Sub)
         Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("Daha Once Yaptiginiz Bir Calisma Bulunamadi"))
         Assert.Contains("Henuz Tablo Olusturulmamis.", Ortam.Mesajlar)
