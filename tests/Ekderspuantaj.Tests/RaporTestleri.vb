@@ -1,0 +1,97 @@
+Imports NPOI.SS.UserModel
+
+' Form4'un puantajindan yazilan raporlar: tahakkuk cetveli (Form5), KBS aktarimi (Form10), devamsizlik defteri (Form34).
+Public Class RaporTestleri
+
+    ' Iki kadrolu ogretmen (ikincinin TC'si verilebilir ya da bos), ders programi, birinciye 7 Mart'ta saglik izni;
+    ' Form4 Form20'nin Button3'u gibi kurulup 6-15 Mart 2024 (Carsamba-Cuma) icin tablosunu olusturur.
+    Private Function PuantajKur(Optional ikinciTc As String = "22222222222") As Form4
+        Dim k = Ortam.YeniKlasor()
+        Dim vt = Path.Combine(k, "veriler.MDB")
+        Ortam.SqlCalistir(vt, "UPDATE kurum SET kurum_adi='Deneme Lisesi', il_ilce='Merkez', duzenleyen_ad='Ali Veli', duzenleyen_unvan='Mudur Yrd', onaylayan_ad='Ayse Kaya', onaylayan_unvan='Mudur';" &
+            "INSERT INTO ogretmenler VALUES ('T1','AHMET YILMAZ','Matematik','OG','Ogretmen','11111111111','S1',15,0,'H','H','H','H','H');" &
+            "INSERT INTO ogretmenler VALUES ('T2','MEHMET DEMIR','Fizik','OG','Ogretmen','" & ikinciTc & "','S2',15,0,'H','H','H','H','H');" &
+            "INSERT INTO ders_programlari VALUES ('P1','2024-01-01','2024-12-31');" &
+            "INSERT INTO ders_programlari_detay VALUES ('P1','T1',6,5,4,6,5,0,0,'');" &
+            "INSERT INTO ders_programlari_detay VALUES ('P1','T2',4,4,4,4,4,0,0,'');" &
+            "INSERT INTO devamsizlik_detay VALUES ('D1','T1','2024-03-07','SAGLIK IZNI','E');")
+        Dim F = Ekderspuantaj.My.MyProject.Forms
+        Dim f4 = F.Form4
+        f4.Hesaplama_Yontemi = "a"
+        f4.Ogretmenin_Turu = "H"
+        Ortam.Cevaplar.Enqueue(MsgBoxResult.No)       ' son calismanin tablosu yuklenmesin
+        f4.Show()
+        Ortam.Bekle()
+        f4.Hesapla = False
+        f4.DateTimePicker1.Value = New Date(2024, 3, 6)
+        f4.Hesapla = True
+        f4.DateTimePicker2.Value = New Date(2024, 3, 15)
+        Ortam.Cevaplar.Enqueue(MsgBoxResult.Yes)      ' tablo olusturulsun mu
+        f4.Button1.PerformClick()
+        Ortam.Bekle()
+        Assert.Equal(2, f4.DataGridView7.Rows.Count)
+        Return f4
+    End Function
+
+    Private Function Oku(dosya As String) As IWorkbook
+        Using s = File.OpenRead(dosya)
+            Return WorkbookFactory.Create(s)
+        End Using
+    End Function
+
+    Private Function Deger(sayfa As ISheet, satir As Integer, sutun As Integer) As String
+        Dim h = sayfa.GetRow(satir - 1)?.GetCell(sutun - 1)
+        If h Is Nothing Then Return ""
+        If h.CellType = CellType.Numeric Then Return CStr(h.NumericCellValue)
+        If h.CellType = CellType.Formula Then Return h.CellFormula
+        Return h.StringCellValue
+    End Function
+
+    ' Form4'un PictureBox2'si Form5'i acar; Form5 sablonun kopyasina (taslak.xlsm) yazar.
+    Private Function TahakkukYaz(f4 As Form4) As String
+        Ortam.Diyaloglar("Form5") = Sub(f)
+                                        CType(f, Form5).Button1.PerformClick()
+                                        f.Close()
+                                    End Sub
+        Ortam.Tikla(f4.PictureBox2)
+        Return Path.Combine(Environment.CurrentDirectory, "taslak.xlsm")
+    End Function
+
+    <Fact>
+    Public Sub Form5_Form4_tablosunu_tahakkuk_cetveline_ve_Bilgi_sayfasina_yazar()
+        Dim f4 = PuantajKur()
+        Try
+            Dim kitap = Oku(TahakkukYaz(f4))
+            Dim acilis = kitap.GetSheet("AÇILIŞ")
+            Dim bilgi = kitap.GetSheet("Bilgi")
+            ' TC ve brans kalir (varsayilan secim): S.N., TC, Adi, Brans, kalem, sonra 10 gun (6-15 Mart).
+            Assert.Equal("6", Deger(bilgi, 1, 3))
+            Assert.Equal("15", Deger(bilgi, 1, 4))
+            Assert.Equal("2", Deger(bilgi, 1, 5))
+            Dim satir = 9
+            For ogr = 0 To 1
+                Dim bas As Integer = f4.DataGridView7.Rows(ogr).Cells(0).Value
+                Dim son As Integer = f4.DataGridView7.Rows(ogr).Cells(1).Value
+                Assert.Equal(CStr(satir), Deger(bilgi, ogr + 1, 1))
+                Assert.Equal(CStr(satir + son - bas - 1), Deger(bilgi, ogr + 1, 2))
+                Assert.Equal(f4.DataGridView6.Rows(bas).Cells(3).Value, Deger(acilis, satir, 2))
+                For k = bas + 1 To son
+                    Dim kalem As String = f4.DataGridView5.Rows(k).Cells(2).Value
+                    Assert.Equal(If(kalem = "Maas Karsiligi", "Maaş Karşılığı", kalem), Deger(acilis, satir, 5))
+                    For gun = 0 To 9
+                        Assert.Equal(CStr(f4.DataGridView5.Rows(k).Cells(3 + f4.CikarilanGunSayisi + gun).Value), Deger(acilis, satir, 6 + gun))
+                    Next
+                    satir += 1
+                Next
+            Next
+            ' Birinci ogretmen: 6 Mart'ta maas karsiligi dolu, 7 Mart (saglik izni) bos; satir toplami formul.
+            Assert.NotEqual("", Deger(acilis, 9, 6))
+            Assert.Equal("", Deger(acilis, 9, 7))
+            Assert.Equal("SUM(F9:O9)", Deger(acilis, 9, 16))
+            Assert.Equal("Ahmet Yilmaz", Deger(acilis, 9, 3))
+        Finally
+            f4.Close()
+        End Try
+    End Sub
+
+End Class
