@@ -94,4 +94,69 @@ Public Class RaporTestleri
         End Try
     End Sub
 
+    ' Lisans sayfasinin yaptigi gibi KBS_Durumu "E"; Form10 secilen cetvelden hedef klasore KBS dosyasini yazar.
+    Private Function KbsYaz(cetvel As String, hedef As String) As Form10
+        Dim F = Ekderspuantaj.My.MyProject.Forms
+        F.Form1.KBS_Durumu = "E"
+        Dim f10 = F.Form10
+        f10.Show()
+        Ortam.Bekle(100)
+        f10.TextBox1.Text = cetvel
+        f10.TextBox2.Text = hedef
+        f10.Button2.PerformClick()
+        Ortam.Bekle(100)
+        Return f10
+    End Function
+
+    <Fact>
+    Public Sub Form10_cetvelden_ogretmenlerin_TC_kod_ve_gun_degerleriyle_KBS_dosyasi_yazar()
+        Dim f4 = PuantajKur()
+        Try
+            Dim cetvel = TahakkukYaz(f4)
+            Dim hedef = Directory.CreateDirectory(Path.Combine(Environment.CurrentDirectory, "kbs")).FullName
+            Dim f10 = KbsYaz(cetvel, hedef)
+            Assert.Contains("'\KBS.xls' Adiyla Basarili", Ortam.Mesajlar.Last())
+            Dim kbs = Oku(Path.Combine(hedef, "KBS.xls")).GetSheetAt(0)
+            Assert.Equal("TCKN", Deger(kbs, 1, 1))
+            Assert.Equal("Veri Tip", Deger(kbs, 1, 2))
+            Assert.Equal("Gun10", Deger(kbs, 1, 12))
+            ' Ogretmen basina bir 101 satiri: gunleri 101 + Planlama + Rehberlik ve Kulup, sifir bos.
+            For ogr = 0 To 1
+                Dim bas As Integer = f4.DataGridView7.Rows(ogr).Cells(0).Value
+                Dim son As Integer = f4.DataGridView7.Rows(ogr).Cells(1).Value
+                Assert.Equal(f4.DataGridView6.Rows(bas).Cells(3).Value, Deger(kbs, ogr + 2, 1))
+                Assert.Equal("101", Deger(kbs, ogr + 2, 2))
+                For gun = 0 To 9
+                    Dim top = 0
+                    For k = bas + 1 To son
+                        Dim kalem As String = f4.DataGridView5.Rows(k).Cells(2).Value
+                        If kalem.StartsWith("101") Or kalem = "Planlama" Or kalem = "Rehberlik ve Kulüp" Then top += Val(f4.DataGridView5.Rows(k).Cells(3 + f4.CikarilanGunSayisi + gun).Value)
+                    Next
+                    Assert.Equal(If(top = 0, "", CStr(top)), Deger(kbs, ogr + 2, 3 + gun))
+                Next
+            Next
+            Assert.Equal("", Deger(kbs, 4, 2))
+            ' Var olan KBS.xls'in ustune yazilmaz.
+            f10.Button2.PerformClick()
+            Ortam.Bekle(100)
+            Assert.True(File.Exists(Path.Combine(hedef, "KBS1.xls")))
+            f10.Close()
+        Finally
+            f4.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Form10_TC_numarasi_eksik_ogretmen_icin_uyarir()
+        Dim f4 = PuantajKur("")
+        Try
+            Dim f10 = KbsYaz(TahakkukYaz(f4), Environment.CurrentDirectory)
+            Assert.Contains("T.C. Kimlik Numarasi Programa Girilmemis", Ortam.Mesajlar.Last())
+            Assert.Equal("", Deger(Oku(Path.Combine(Environment.CurrentDirectory, "KBS.xls")).GetSheetAt(0), 3, 1))
+            f10.Close()
+        Finally
+            f4.Close()
+        End Try
+    End Sub
+
 End Class
