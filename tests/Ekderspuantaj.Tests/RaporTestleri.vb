@@ -159,4 +159,34 @@ Public Class RaporTestleri
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Form34_Form4_tablosundan_devamsizlik_defterini_yazar()
+        Dim f4 = PuantajKur()
+        Try
+            Ortam.Diyaloglar("Form34") = Sub(f)
+                                             CType(f, Form34).Button1.PerformClick()
+                                             f.Close()
+                                         End Sub
+            Ortam.Tikla(f4.PictureBox5)
+            Dim defter = Oku(Path.Combine(Environment.CurrentDirectory, "Taslak2.xlsx")).GetSheetAt(0)
+            ' Hafta Pazartesi E'den baslar: 6 Mart Carsamba G'de, L haftalik toplam, 11 Mart M'de; E ve F gizli.
+            Assert.Equal("6", Deger(defter, 5, 7))
+            Assert.Equal("11", Deger(defter, 5, 13))
+            Assert.True(defter.IsColumnHidden(4) And defter.IsColumnHidden(5) And Not defter.IsColumnHidden(6))
+            ' Ogretmen basina bes satir: maas karsiligi, ek ders, hafta sonu, izinli, ozursuz.
+            Dim bas As Integer = f4.DataGridView7.Rows(0).Cells(0).Value
+            Assert.Equal("Ahmet Yilmaz", Deger(defter, 7, 1))
+            Assert.Equal("11111111111", Deger(defter, 7, 2))
+            Assert.Equal(CStr(f4.DataGridView5.Rows(bas + 1).Cells(f4.CikarilanGunSayisi + 3).Value), Deger(defter, 7, 7))
+            Assert.Equal(CStr(f4.DataGridView5.Rows(bas + 2).Cells(f4.CikarilanGunSayisi + 8).Value), Deger(defter, 8, 13))
+            ' 7 Mart saglik izni: gunde harfi, izinli satirinda 1; ikinci ogretmende izin yok.
+            Assert.Equal("S", Deger(defter, 7, 8))
+            Assert.Equal("1", Deger(defter, 10, 8))
+            Assert.Equal("Mehmet Demir", Deger(defter, 12, 1))
+            Assert.Equal("", Deger(defter, 15, 8))
+        Finally
+            f4.Close()
+        End Try
+    End Sub
+
 End Class
