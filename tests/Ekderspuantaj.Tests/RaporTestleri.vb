@@ -5,7 +5,7 @@ Public Class RaporTestleri
 
     ' Iki kadrolu ogretmen (ikincinin TC'si verilebilir ya da bos), ders programi, birinciye 7 Mart'ta saglik izni;
     ' Form4 Form20'nin Button3'u gibi kurulup 6-15 Mart 2024 (Carsamba-Cuma) icin tablosunu olusturur.
-    Private Function PuantajKur(Optional ikinciTc As String = "22222222222") As Form4
+    Private Function PuantajKur(Optional ikinciTc As String = "22222222222", Optional tatil As String = "") As Form4
         Dim k = Ortam.YeniKlasor()
         Dim vt = Path.Combine(k, "veriler.MDB")
         Ortam.SqlCalistir(vt, "UPDATE kurum SET kurum_adi='Deneme Lisesi', il_ilce='Merkez', duzenleyen_ad='Ali Veli', duzenleyen_unvan='Mudur Yrd', onaylayan_ad='Ayse Kaya', onaylayan_unvan='Mudur';" &
@@ -26,6 +26,7 @@ Public Class RaporTestleri
         f4.DateTimePicker1.Value = New Date(2024, 3, 6)
         f4.Hesapla = True
         f4.DateTimePicker2.Value = New Date(2024, 3, 15)
+        If tatil <> "" Then f4.DataGridView1.Rows(1).Cells(f4.CikarilanGunSayisi + 2).Value = tatil   ' 8 Mart
         Ortam.Cevaplar.Enqueue(MsgBoxResult.Yes)      ' tablo olusturulsun mu
         f4.Button1.PerformClick()
         Ortam.Bekle()
@@ -108,9 +109,10 @@ Public Class RaporTestleri
         Return f10
     End Function
 
+    ' 8 Mart "S" tatili: Form4 ogretmenlere 110 satiri ekler, Form5 onu da tasir, Form10 her kodlu satiri yazar.
     <Fact>
     Public Sub Form10_cetvelden_ogretmenlerin_TC_kod_ve_gun_degerleriyle_KBS_dosyasi_yazar()
-        Dim f4 = PuantajKur()
+        Dim f4 = PuantajKur(tatil:="S")
         Try
             Dim cetvel = TahakkukYaz(f4)
             Dim hedef = Directory.CreateDirectory(Path.Combine(Environment.CurrentDirectory, "kbs")).FullName
@@ -120,22 +122,27 @@ Public Class RaporTestleri
             Assert.Equal("TCKN", Deger(kbs, 1, 1))
             Assert.Equal("Veri Tip", Deger(kbs, 1, 2))
             Assert.Equal("Gun10", Deger(kbs, 1, 12))
-            ' Ogretmen basina bir 101 satiri: gunleri 101 + Planlama + Rehberlik ve Kulup, sifir bos.
+            ' Kodlu her satir bir KBS satiri; 101'e Planlama ve Rehberlik ve Kulup eklenir, sifir bos kalir.
+            Dim satir = 2
             For ogr = 0 To 1
                 Dim bas As Integer = f4.DataGridView7.Rows(ogr).Cells(0).Value
                 Dim son As Integer = f4.DataGridView7.Rows(ogr).Cells(1).Value
-                Assert.Equal(f4.DataGridView6.Rows(bas).Cells(3).Value, Deger(kbs, ogr + 2, 1))
-                Assert.Equal("101", Deger(kbs, ogr + 2, 2))
-                For gun = 0 To 9
-                    Dim top = 0
-                    For k = bas + 1 To son
-                        Dim kalem As String = f4.DataGridView5.Rows(k).Cells(2).Value
-                        If kalem.StartsWith("101") Or kalem = "Planlama" Or kalem = "Rehberlik ve Kulüp" Then top += Val(f4.DataGridView5.Rows(k).Cells(3 + f4.CikarilanGunSayisi + gun).Value)
+                For Each kod In {"101", "110"}
+                    Assert.Equal(f4.DataGridView6.Rows(bas).Cells(3).Value, Deger(kbs, satir, 1))
+                    Assert.Equal(kod, Deger(kbs, satir, 2))
+                    For gun = 0 To 9
+                        Dim top = 0
+                        For k = bas + 1 To son
+                            Dim kalem As String = f4.DataGridView5.Rows(k).Cells(2).Value
+                            If kalem.StartsWith(kod) Or (kod = "101" And (kalem = "Planlama" Or kalem = "Rehberlik ve Kulüp")) Then top += Val(f4.DataGridView5.Rows(k).Cells(3 + f4.CikarilanGunSayisi + gun).Value)
+                        Next
+                        Assert.Equal(If(top = 0, "", CStr(top)), Deger(kbs, satir, 3 + gun))
                     Next
-                    Assert.Equal(If(top = 0, "", CStr(top)), Deger(kbs, ogr + 2, 3 + gun))
+                    satir += 1
                 Next
             Next
-            Assert.Equal("", Deger(kbs, 4, 2))
+            Assert.Equal("3", Deger(kbs, 3, 5))
+            Assert.Equal("", Deger(kbs, 6, 2))
             ' Var olan KBS.xls'in ustune yazilmaz.
             f10.Button2.PerformClick()
             Ortam.Bekle(100)
@@ -187,6 +194,20 @@ Public Class RaporTestleri
         Finally
             f4.Close()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Form10_lisanssiz_kullaniciya_KBS_dosyasi_yazmaz()
+        Ortam.YeniKlasor()
+        Dim F = Ekderspuantaj.My.MyProject.Forms
+        F.Form1.KBS_Durumu = "H"
+        F.Form10.Show()
+        F.Form10.TextBox1.Text = "taslak.xlsm"
+        F.Form10.TextBox2.Text = Environment.CurrentDirectory
+        F.Form10.Button2.PerformClick()
+        Assert.Contains("Sadece Lisansli Kullanicilarimiza Aciktir", Ortam.Mesajlar.Last())
+        Assert.False(File.Exists("KBS.xls"))
+        F.Form10.Close()
     End Sub
 
 End Class
