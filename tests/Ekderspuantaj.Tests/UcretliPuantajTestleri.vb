@@ -185,7 +185,42 @@ Public Class UcretliPuantajTestleri
             Assert.Equal("Burcu Kaya|FIZIK|Maaş Karşılığı|2|2|R|2|2|0|0|3|0|4|0|1|0|0|16", satir(11))
             Assert.Equal("11111111111", yazi(9, 2))
             Assert.Equal("44", yazi(12, 20))
+            ' KBS aktarimi icin ikinci sayfa: ilk ve son gun sutunu (F=6, S=19).
+            Dim ayar = wb.GetSheetAt(1).GetRow(0)
+            Assert.Equal({6.0, 19.0}, {ayar.GetCell(2).NumericCellValue, ayar.GetCell(3).NumericCellValue})
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Form20_G_secimi_gorevlendirme_ogretmeni_yoksa_uyarip_kapanir()
+        Dim k = Ortam.YeniKlasor() : Veri_Hazirla(k)
+        Dim Fm = Ekderspuantaj.My.MyProject.Forms
+        Fm.Form20.Kadromu_Ucretmi = "U"
+        Fm.Form20.Show()
+        Fm.Form20.RadioButton2.Checked = True
+        Fm.Form20.Button3.PerformClick()
+        Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("Ders Ucretli Hicbir Ogretmen Bulunamadi"))
+        Assert.False(Fm.Form14.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Form14_34_gunden_uzun_donemi_reddeder_ve_elle_girilen_tatil_kodlarini_uygular()
+        Dim k = Ortam.YeniKlasor() : Veri_Hazirla(k)
+        Dim p = Form14_Ac()
+        p.DateTimePicker1.Value = New Date(2024, 4, 1)
+        p.DateTimePicker2.Value = Bit
+        p.Button1.PerformClick()
+        Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("Cok Fazla"))
+        Assert.Equal(0, p.DataGridView5.Rows.Count)
+
+        p.DateTimePicker1.Value = Bas
+        p.DataGridView1.Rows(1).Cells(0).Value = "s"   ' saglik izni: gun 0 olur
+        p.DataGridView1.Rows(1).Cells(1).Value = "r"   ' resmi tatil
+        Assert.Equal("S", p.DataGridView1.Rows(1).Cells(0).Value)
+        Ortam.Cevaplar.Enqueue(MsgBoxResult.Yes)
+        p.Button1.PerformClick()
+        Assert.Equal("Ahmet Yilmaz|0|R|R|5|1|0|0|4|3|2|5|1|0|0|21", Tablo(p)(0))
+        p.Close()
     End Sub
 
 End Class
