@@ -86,6 +86,12 @@ Public Module Ortam
         Dim klasor = Path.Combine(Path.GetTempPath(), "ekders_bulut_" & Guid.NewGuid().ToString("N"))
         Dim p = Process.Start(New ProcessStartInfo("mono", """" & exe & """ 8765 """ & klasor & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         p.StandardOutput.ReadLine()
+        ' Mono ayarlari giris derlemesinin .config dosyasindan okur; testhost'ta giris derlemesi yok, ayarlar varsayilanda
+        ' kalirdi: programin ayarlarina test projesinin .config'indeki (src/App.config) degerler verilir.
+        Dim bolum = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/Ekderspuantaj.My.MySettings"), Configuration.ClientSettingsSection)
+        For Each ayar As Configuration.SettingElement In bolum.Settings
+            Ekderspuantaj.My.Settings(ayar.Name) = ayar.Value.ValueXml.InnerText
+        Next
         Return p
     End Function
 End Module
