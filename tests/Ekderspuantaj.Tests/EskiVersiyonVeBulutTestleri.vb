@@ -188,7 +188,7 @@ Public Class EskiVersiyonVeBulutTestleri
     Public Sub Buluttaki_yedeklerden_biri_geri_getirilir_digeri_silinir()
         Dim klasor = Ortam.YeniKlasor()
         Dim sunucu = Ortam.SunucuBaslat()
-        Dim ilk, sonra As List(Of String()), kalan As List(Of String()) = Nothing
+        Dim ilk As List(Of String()) = Nothing, sonra As List(Of String()) = Nothing, kalan As List(Of String()) = Nothing
         Formlar.Form1.Show()
         Try
             ' Birinci yedek: bugunku veritabani.
