@@ -60,7 +60,8 @@ Public Class Form33
                 Me.DevamsizlikTableAdapter.Insert(kayit_no, Trim(Form32.Ogretmen_koduLabel1.Text), DateTimePicker1.Text, DateTimePicker2.Text, Trim(ComboBox1.Text), Trim(TextBox1.Text), ozur_durumu)
                 Form32.Devamsizlik_Doldur()
                 ExcelBekle.Visible = False
-                Me.Dispose()
+                ' Closed before it is disposed: under Mono a dialog disposed while shown leaves Form32 disabled.
+                Me.Close() : Me.Dispose()
 
             End If
 
