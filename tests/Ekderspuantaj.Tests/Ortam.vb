@@ -10,6 +10,7 @@ Public Module Ortam
     Public ReadOnly Diyaloglar As New Dictionary(Of String, Action(Of Form))
     Private WithEvents Saat As Timer
     Public Yazdir As Boolean
+    Private ReadOnly DiyalogHatalari As New List(Of Exception)
 
     ' Programin klasorunu kurar; program |DataDirectory| ile CurrentDirectory'nin ayni klasor oldugunu varsayar.
     Public Function YeniKlasor() As String
@@ -24,7 +25,7 @@ Public Module Ortam
         SqlCalistir(Path.Combine(k, "veriler.MDB"), File.ReadAllText(Path.Combine(kaynak, "veriler.sql")))
         AppDomain.CurrentDomain.SetData("DataDirectory", k)
         Environment.CurrentDirectory = k
-        Mesajlar.Clear() : Cevaplar.Clear() : Diyaloglar.Clear()
+        Mesajlar.Clear() : Cevaplar.Clear() : Diyaloglar.Clear() : DiyalogHatalari.Clear()
         If Saat IsNot Nothing Then Saat.Dispose()
         Saat = New Timer With {.Interval = 50}
         Saat.Start()
@@ -88,4 +89,22 @@ Public Module Ortam
         p.StandardOutput.ReadLine()
         Return p
     End Function
+
+    ' Diyaloglar(ad) gibi; islemin hatasini saklar ve formu her durumda kapatir (hata penceresi testi asili birakmaz).
+    Public Sub Diyalogda(ad As String, islem As Action(Of Form))
+        Diyaloglar(ad) = Sub(f)
+                             Try
+                                 islem(f)
+                             Catch ex As Exception
+                                 DiyalogHatalari.Add(ex)
+                             End Try
+                             If Not f.IsDisposed Then f.Close()
+                         End Sub
+    End Sub
+
+    ' Diyalogda verilen form acildi mi, islemi hatasiz bitti mi.
+    Public Sub DiyalogAcildi(ad As String)
+        If DiyalogHatalari.Count > 0 Then Throw New Exception(ad & " diyalogunda hata", DiyalogHatalari(0))
+        Assert.False(Diyaloglar.ContainsKey(ad), ad & " acilmadi")
+    End Sub
 End Module
