@@ -33,4 +33,38 @@ Public Class AnaMenuTestleri
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Lisans_bilgisi_kilavuz_ve_baglantilar_menuden_acilir()
+        Ortam.YeniKlasor()
+        Dim ana = Ekderspuantaj.My.MyProject.Forms.Form1
+        ana.Show()
+        Ortam.Bekle()
+        Dim kod As String = Nothing, surum As String = Nothing
+        Ortam.Diyalogda("Form38", Sub(f)
+                                      kod = CType(f, Form38).TextBox1.Text
+                                      surum = CType(f, Form38).Label3.Text
+                                  End Sub)
+        Ortam.Tikla(ana.Label25)
+        Ortam.DiyalogAcildi("Form38")
+        Assert.Equal(Form22.HDNBUL(), kod)
+        Assert.Equal("Versiyon : 5.9", surum)
+
+        Dim adresler As New List(Of String)
+        Ortam.Diyalogda("Form37", Sub(f)
+                                      For Each l In f.Controls.OfType(Of LinkLabel)()
+                                          adresler.Add(CStr(l.Tag))
+                                      Next
+                                  End Sub)
+        Ortam.Tikla(ana.Label24)
+        Ortam.DiyalogAcildi("Form37")
+        Assert.Equal(10, adresler.Distinct().Count())
+        Assert.All(adresler, Sub(a) Assert.EndsWith(".mp4", a))
+
+        ' Videolar ve urun sitesi: acacak bir program yoksa hata yutulur, menu acik kalir.
+        Ortam.Tikla(ana.Label1)
+        Ortam.Tikla(ana.Label16)
+        Assert.True(ana.Visible)
+        ana.Close()
+    End Sub
+
 End Class
