@@ -20,7 +20,7 @@ Partial Public Class Form9
     Friend WithEvents DataGridViewTextBoxColumn117 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn118 As System.Windows.Forms.DataGridViewTextBoxColumn
     ''' <summary>
-    ''' Loads only the backups whose type is "otomatik_yedek", then copies two of Form4's images
+    ''' Loads the saved backups other than the automatic one ("otomatik_yedek"), then copies two of Form4's images
     ''' into byte arrays. Those arrays later fill the button column of DataGridView5. If saving an
     ''' image fails, only a message is shown and Buton_Beyaz and Gorunmez keep their previous
     ''' values.
