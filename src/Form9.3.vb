@@ -38,7 +38,7 @@ Partial Public Class Form9
         Yedek_Sabit_HucrelerTableAdapter.Yedege_Gore_Sil(Trim(A))
         Yedek_rehberlik_kulupTableAdapter.Sil(Trim(A))
         Yedek2_isleme_kapali_satirlarTableAdapter.Sil(Trim(A))
-        ' Reloads only automatic backups, so the deleted row drops from the grid.
+        ' Reloads the backups other than the automatic one, so the deleted row drops from the grid.
         Yedek2_bilgiTableAdapter.Sartli_Doldur(VerilerDataSet.yedek2_bilgi, "otomatik_yedek")
         ExcelBekle.Visible = False
         MsgBox("Yedeginiz Sistemden Basariyla Silindi.!", MsgBoxStyle.OkOnly, "Silme Islemi Basarili")
