@@ -306,28 +306,42 @@ Namespace verilerDataSetTableAdapters
     End Class
     
     '''<summary>
+    '''What the backup adapters of Form4's grid share: the rows of one backup by yedek_no.
+    '''</summary>
+    Public Class YedekTableAdapter
+        Inherits OrtakTableAdapter
+        
+        Protected tablo As String
+        
+        Public Sub New(ByVal tablo As String)
+            MyBase.New(tablo, My.Settings.verilerConnectionString)
+            Me.tablo = tablo
+        End Sub
+        
+        Public Overridable Function Yedek_Bul(ByVal dataTable As Global.System.Data.DataTable, ByVal yedek_no As String) As Integer
+            Return Me.Doldur(dataTable, "SELECT * FROM "& Me.tablo &" WHERE yedek_no = ?", yedek_no)
+        End Function
+        
+        Public Overridable Function Sil(ByVal yedek_no As String) As Integer
+            Return Me.Calistir("DELETE FROM "& Me.tablo &" WHERE yedek_no = ?", yedek_no)
+        End Function
+        
+        Public Overridable Function Tumunu_Sil() As Integer
+            Return Me.Calistir("DELETE FROM "& Me.tablo)
+        End Function
+    End Class
+    
+    '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek2_ana_tabloTableAdapter
-        Inherits OrtakTableAdapter
+        Inherits YedekTableAdapter
         
         Public Sub New()
-            MyBase.New("yedek2_ana_tablo", My.Settings.verilerConnectionString)
+            MyBase.New("yedek2_ana_tablo")
         End Sub
-        
-        Public Overridable Function Yedek_Bul(ByVal dataTable As verilerDataSet.yedek2_ana_tabloDataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_ana_tablo WHERE yedek_no = ?", yedek_no)
-        End Function
-        
-        Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek2_ana_tablo WHERE yedek_no = ?", yedek_no)
-        End Function
-        
-        Public Overridable Function Tumunu_Sil() As Integer
-            Return Me.Calistir("DELETE FROM yedek2_ana_tablo")
-        End Function
     End Class
     
     '''<summary>
@@ -336,23 +350,11 @@ Namespace verilerDataSetTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek2_dgv6TableAdapter
-        Inherits OrtakTableAdapter
+        Inherits YedekTableAdapter
         
         Public Sub New()
-            MyBase.New("yedek2_dgv6", My.Settings.verilerConnectionString)
+            MyBase.New("yedek2_dgv6")
         End Sub
-        
-        Public Overridable Function Yedek_Bul(ByVal dataTable As verilerDataSet.yedek2_dgv6DataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_dgv6 WHERE yedek_no = ?", yedek_no)
-        End Function
-        
-        Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek2_dgv6 WHERE yedek_no = ?", yedek_no)
-        End Function
-        
-        Public Overridable Function Tumunu_Sil() As Integer
-            Return Me.Calistir("DELETE FROM yedek2_dgv6")
-        End Function
     End Class
     
     '''<summary>
@@ -361,23 +363,11 @@ Namespace verilerDataSetTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek2_dgv7TableAdapter
-        Inherits OrtakTableAdapter
+        Inherits YedekTableAdapter
         
         Public Sub New()
-            MyBase.New("yedek2_dgv7", My.Settings.verilerConnectionString)
+            MyBase.New("yedek2_dgv7")
         End Sub
-        
-        Public Overridable Function Yedek_Bul(ByVal dataTable As verilerDataSet.yedek2_dgv7DataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_dgv7 WHERE yedek_no = ?", yedek_no)
-        End Function
-        
-        Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek2_dgv7 WHERE yedek_no = ?", yedek_no)
-        End Function
-        
-        Public Overridable Function Tumunu_Sil() As Integer
-            Return Me.Calistir("DELETE FROM yedek2_dgv7")
-        End Function
     End Class
     
     '''<summary>
@@ -386,23 +376,11 @@ Namespace verilerDataSetTableAdapters
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _
     Partial Public Class yedek2_tatilTableAdapter
-        Inherits OrtakTableAdapter
+        Inherits YedekTableAdapter
         
         Public Sub New()
-            MyBase.New("yedek2_tatil", My.Settings.verilerConnectionString)
+            MyBase.New("yedek2_tatil")
         End Sub
-        
-        Public Overridable Function Yedek_Bul(ByVal dataTable As verilerDataSet.yedek2_tatilDataTable, ByVal yedek_no As String) As Integer
-            Return Me.Doldur(dataTable, "SELECT * FROM yedek2_tatil WHERE yedek_no = ?", yedek_no)
-        End Function
-        
-        Public Overridable Function Sil(ByVal yedek_no As String) As Integer
-            Return Me.Calistir("DELETE FROM yedek2_tatil WHERE yedek_no = ?", yedek_no)
-        End Function
-        
-        Public Overridable Function Tumunu_Sil() As Integer
-            Return Me.Calistir("DELETE FROM yedek2_tatil")
-        End Function
         
         Public Overridable Function Insert( _
                     ByVal yedek_no As String,  _
