@@ -58,6 +58,7 @@ Public Class Form25
         DataGridView7.Rows.Add(False, "Nobet Gorevi", "119")
 
         Temizle()
+        ComboBox5.SelectedIndex = 0
 
     End Sub
     '=======================================================================================================================

@@ -399,11 +399,11 @@ Partial Public Class Form39
     End Function
 
     ''' <summary>
-    ''' The restore runs as the form loads and ends by closing the form on every path; Form4
-    ''' disposes it once the dialog has returned (a form disposed during its own Load makes
-    ''' ShowDialog throw under Mono).
+    ''' The restore runs once the form is shown and ends by closing the form on every path; Form4
+    ''' disposes it once the dialog has returned (under Mono a Close made during Load, while the
+    ''' modal Form4 is still the active form, is dropped and ShowDialog never returns).
     ''' </summary>
-    Private Sub Form39_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form39_Load(sender As Object, e As EventArgs) Handles MyBase.Shown
         geriyukle()
     End Sub
 

@@ -414,7 +414,10 @@ Partial Public Class Form4
         End If
 
         rapor_nu = DataGridView5.Rows(satir).Cells(2).Value
-        If rapor_nu = "Ders Programi" And DataGridView5.CurrentCell.IsInEditMode = False Then
+        ' Under Mono the second click of a double-click has already begun an edit of the cell: only a cell whose
+        ' text the user has changed keeps its edit and does not open Form23.
+        If rapor_nu = "Ders Programi" And DataGridView5.CurrentCell.EditedFormattedValue = DataGridView5.CurrentCell.FormattedValue Then
+            DataGridView5.CancelEdit()
             Form23.satir = satir
             Form23.sutun = sutun
             Form23.Gelen_Satir_Rengi = DataGridView5.Rows(satir).Cells(2).Style.BackColor

@@ -110,6 +110,7 @@ Public Class KadroPuantajTestleri
                                                          End Sub
                             hucre = f.DataGridView5.Rows(0).Cells(Sutun(15))
                             f.DataGridView5.CurrentCell = hucre
+                            f.DataGridView5.BeginEdit(False)   ' Mono'da cift tiklamanin ikinci tiklamasi duzenlemeyi baslatir
                             GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView5, {New DataGridViewCellEventArgs(hucre.ColumnIndex, 0)})
                             For i = 0 To 3
                                 sonraki.Add(Toplam(f, i))
@@ -214,6 +215,13 @@ Public Class KadroPuantajTestleri
                                                          End Sub
                             f.DataGridView5.CurrentCell = f.DataGridView5.Rows(0).Cells(Sutun(1))
                             GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView5, {New DataGridViewCellEventArgs(Sutun(1), 0)})
+                            ' Yazilmakta olan hucre de duzenleyiciyi acmaz.
+                            f.DataGridView5.CurrentCell = f.DataGridView5.Rows(0).Cells(Sutun(2))
+                            f.DataGridView5.BeginEdit(False)
+                            f.DataGridView5.EditingControl.Text = "7"
+                            f.DataGridView5.NotifyCurrentCellDirty(True)
+                            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView5, {New DataGridViewCellEventArgs(Sutun(2), 0)})
+                            f.DataGridView5.CancelEdit()
                             Ortam.Diyaloglar.Remove("Form23")
                             For i = 1 To 2
                                 Ortam.Diyaloglar("Form31") = Sub(d)

@@ -117,6 +117,8 @@ Public Class OgretmenTestleri
         s.TextBox4.Text = "98765432109"
         s.TextBox5.Text = "77"
         s.TextBox6.Text = "18"
+        s.Button1.PerformClick()   ' unvan secilmeden: kutu "-- SECINIZ --" ile acilir
+        Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("Hicbir Unvan Secmemissiniz"))
         s.ComboBox5.SelectedIndex = s.ComboBox5.Items.IndexOf("SN - Sinif Ogretmeni")
         s.CheckBox1.Checked = True
         s.RadioButton10.Checked = True ' Carsamba nobeti: 119 isaretlenir
