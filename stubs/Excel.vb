@@ -349,9 +349,16 @@ Public Class ExcelAralik
         Sayfa.Kitap.Uygulama.Pano = Me
     End Sub
 
-    ' Excel merges keep the top left value; one cell needs no merging.
+    ' Excel merges keep the first value (rows top to bottom, columns left to right) in the top left
+    ' cell, in that cell's style, and drop the others; one cell needs no merging.
     Public Sub Merge()
         If R1 = R2 And C1 = C2 Then Return
+        Dim ust = Sayfa.Hucre(R1, C1), bicim = ust.CellStyle
+        Dim ilk = Hucreler().FirstOrDefault(Function(h) h.CellType <> CellType.Blank)
+        If ilk IsNot Nothing AndAlso ilk IsNot ust Then Sayfa.Tasi(ilk, R1, C1, 0, 0) : ust.CellStyle = bicim
+        For Each h In Hucreler().Skip(1)
+            h.SetBlank()
+        Next
         Dim yeni As New CellRangeAddress(R1, R2, C1, C2)
         For i = Sayfa.Sayfa.NumMergedRegions - 1 To 0 Step -1
             If Sayfa.Sayfa.GetMergedRegion(i).Intersects(yeni) Then Sayfa.Sayfa.RemoveMergedRegion(i)

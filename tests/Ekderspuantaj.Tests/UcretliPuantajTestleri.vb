@@ -185,6 +185,8 @@ Public Class UcretliPuantajTestleri
             Assert.Equal("Burcu Kaya|FIZIK|Maaş Karşılığı|2|2|R|2|2|0|0|3|0|4|0|1|0|0|16", satir(11))
             Assert.Equal("11111111111", yazi(9, 2))
             Assert.Equal("44", yazi(12, 20))
+            ' Birlestirilen basliklar: GUNLER, ilk gunun tarihi, aylik toplam.
+            Assert.Equal({"GÜNLER", Bas.ToLongDateString(), "Aylık Okutulan Ders Saatleri Toplamı"}, {yazi(5, 5), yazi(5, 6), yazi(4, 20)})
             ' KBS aktarimi icin ikinci sayfa: ilk ve son gun sutunu (F=6, S=19).
             Dim ayar = wb.GetSheetAt(1).GetRow(0)
             Assert.Equal({6.0, 19.0}, {ayar.GetCell(2).NumericCellValue, ayar.GetCell(3).NumericCellValue})
