@@ -184,7 +184,9 @@ Partial Public Class Form16
         ExcelBekle.Visible = False
         MsgBox("Yedeginiz Basariyla Geri Getirildi.!", MsgBoxStyle.OkOnly, "Geri Yukleme Basarili")
 
-        Me.Close()
+        ' Closed through DialogResult: under Mono, Close is ignored while another modal form is the
+        ' active one (Form14, once typed in), and the dialog disposed then leaves Form14 disabled.
+        Me.DialogResult = DialogResult.OK
         Me.Dispose()
 
     End Sub
