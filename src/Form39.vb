@@ -1,4 +1,4 @@
-Imports System.IO
+﻿Imports System.IO
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form39
@@ -68,7 +68,7 @@ Partial Public Class Form39
             Form4.Otomatik_Hesaplama = True
             ExcelBekle.Visible = False
             Form4.ExcelBekle.Visible = False
-            Me.Close()
+            Me.DialogResult = DialogResult.OK
             Return 1
         End Try
 
@@ -84,7 +84,7 @@ Partial Public Class Form39
             Form4.Otomatik_Hesaplama = True
             ExcelBekle.Visible = False
             Form4.ExcelBekle.Visible = False
-            Me.Close()
+            Me.DialogResult = DialogResult.OK
             Return 1
         End If
 
@@ -392,16 +392,16 @@ Partial Public Class Form39
         Form4.DataGridView4.Width = (Form4.Gun_Sayisi * 22) + 391
 
         ' Every path returns 1, so the value does not tell success from the no-save case.
-        Me.Close()
+        Me.DialogResult = DialogResult.OK
         Form4.ExcelBekle.Visible = False
         Return 1
 
     End Function
 
     ''' <summary>
-    ''' The restore runs once the form is shown and ends by closing the form on every path; Form4
-    ''' disposes it once the dialog has returned (under Mono a Close made during Load, while the
-    ''' modal Form4 is still the active form, is dropped and ShowDialog never returns).
+    ''' The restore runs once the form is shown and ends the dialog through DialogResult on every
+    ''' path; Form4 disposes it once the dialog has returned (under Mono a Close made while the
+    ''' modal Form4 is still the active form is dropped and ShowDialog never returns).
     ''' </summary>
     Private Sub Form39_Load(sender As Object, e As EventArgs) Handles MyBase.Shown
         geriyukle()
