@@ -12,8 +12,6 @@ Namespace Global.System.Windows.Forms
         Public Property ScriptErrorsSuppressed As Boolean
         Public Property Document As HtmlDocument
         Public Event DocumentCompleted As WebBrowserDocumentCompletedEventHandler
-        ' DocumentCompleted comes after Navigate has returned, from the message loop, as the real control raises it.
-        Private WithEvents Zamanlayici As New Timer With {.Interval = 1}
 
         Public Sub Navigate(urlString As String)
             Yukle(New Uri(urlString), Nothing)
@@ -28,12 +26,9 @@ Namespace Global.System.Windows.Forms
                     Document = New HtmlDocument(Me, adres, istemci.UploadString(adres, gonderilen))
                 End If
             End Using
-            Zamanlayici.Start()
-        End Sub
-
-        Private Sub Zamanlayici_Tick(sender As Object, e As EventArgs) Handles Zamanlayici.Tick
-            Zamanlayici.Stop()
-            RaiseEvent DocumentCompleted(Me, New WebBrowserDocumentCompletedEventArgs(Document.Url))
+            ' DocumentCompleted comes after Navigate has returned, from the message loop, as the real control raises it.
+            Dim yuklenen = New WebBrowserDocumentCompletedEventArgs(Document.Url)
+            BeginInvoke(New Action(Sub() RaiseEvent DocumentCompleted(Me, yuklenen)))
         End Sub
     End Class
 
