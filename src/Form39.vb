@@ -1,4 +1,4 @@
-﻿Imports System.IO
+Imports System.IO
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form39
