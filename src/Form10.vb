@@ -68,10 +68,10 @@ Public Class Form10
                 ' For period sayi, columns A and B of Bilgi row sayi give the first and last
                 ' AÇILIŞ rows to scan.
                 For i = Table.Cells(sayi, 1).Value To Table.Cells(sayi, 2).Value
-                    ' Labels are classified by their first three characters, so every label in the
-                    ' range needs at least three.
-                    ogretmenismi = Usta.Cells(i, siram).Value.Substring(0, 3)
+                    ' Labels are classified by their first three characters; shorter or blank
+                    ' labels are taken as they are.
                     ders = Usta.Cells(i, siram).Value
+                    ogretmenismi = Strings.Left(ders, 3)
                     ' A "Maa" row starts a teacher block; its column 2 value is written into
                     ' column 0 of every following numeric row. An empty value only sets bulonay,
                     ' which changes the final message.
