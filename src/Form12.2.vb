@@ -53,8 +53,8 @@ Partial Public Class Form12
         Dim BIRKONTROL As Boolean = True
 
 
-        ' Cakisma_Kontrol runs once with the start date and once with the end date, and the result
-        ' is read from Dyk_programlariDataGridView. Any row shown after either call marks a clash
+        ' Cakisma_Kontrol runs with the start date, the end date and each day between them, and the
+        ' result is read from Dyk_programlariDataGridView. Any row shown after any call marks a clash
         ' with a saved program.
         Dyk_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.dyk_programlari, baslangic, baslangic, baslangic, baslangic)
 
@@ -63,6 +63,13 @@ Partial Public Class Form12
         Dyk_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.dyk_programlari, bitis, bitis, bitis, bitis)
 
         If Dyk_programlariDataGridView.Rows.Count > 0 Then BIRKONTROL = False
+
+        Dim gun As Date = baslangic.AddDays(1)
+        Do While gun < bitis AndAlso BIRKONTROL
+            Dyk_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.dyk_programlari, gun, gun, gun, gun)
+            If Dyk_programlariDataGridView.Rows.Count > 0 Then BIRKONTROL = False
+            gun = gun.AddDays(1)
+        Loop
 
         If BIRKONTROL = False Then
             MsgBox("          Secmis Oldugunuz D.Y.K. Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir D.Y.K. Programi Var. Ayni Gunlere Ait Farkli D.Y.K. Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", , "Tarih Cakismasi")
@@ -172,7 +179,8 @@ Partial Public Class Form12
             Dim acesw As DAO.DBEngine = New DAO.DBEngine                               '  Referansa Microsoft Office 14.0. Access Database Engine Object Library eklendi.
             Dim adb As DAO.Database
             adb = acesw.OpenDatabase(k10)
-            Dim tblrst2 As DAO.Recordset
+            Dim tblrst2 As DAO.Recordset = Nothing
+            Try
             ' The array has eleven slots, but only indexes 0 to 8 are bound: program code, teacher
             ' code, then the seven weekday columns from pazartesi to pazar.
             Dim flds(10) As DAO.Field
@@ -258,7 +266,10 @@ Partial Public Class Form12
                 ' row per teacher.
                 tblrst2.Update(1)
             Next
-            adb.Close()
+            Finally
+                If tblrst2 IsNot Nothing Then tblrst2.Close()
+                adb.Close()
+            End Try
             ExcelBekle.Visible = False
 
             ' The dates are joined into the message with the default Date to String conversion, so

@@ -1,6 +1,6 @@
 ' Stands in for DAO (the COM data access objects: DBEngine, Database, Recordset, Field) over the same SQLite
 ' files, through the OleDb stand-in. Only the members the program calls are here: open a database, add rows
-' to a table (AddNew, Fields(name).Value, Update), run a statement, close.
+' to a table (AddNew, Fields(name).Value, Update), run a statement, a transaction over the open databases, close.
 Imports System.Data.OleDb
 
 Namespace Global.DAO
@@ -10,9 +10,29 @@ Namespace Global.DAO
     End Enum
 
     Public Class DBEngine
+        Private ReadOnly acik As New List(Of Database)
+        Private islemler As New List(Of OleDbTransaction)
+
         Public Function OpenDatabase(Name As String, Optional Options As Object = Nothing, Optional [ReadOnly] As Object = Nothing, Optional Connect As Object = Nothing) As Database
-            Return New Database(Name)
+            Dim d As New Database(Name)
+            acik.Add(d)
+            Return d
         End Function
+
+        ' As in DAO, the transaction spans every database this engine has open.
+        Public Sub BeginTrans()
+            islemler = acik.Where(Function(d) d.Baglanti.State = ConnectionState.Open).Select(Function(d) d.Baglanti.BeginTransaction()).ToList()
+        End Sub
+
+        Public Sub CommitTrans()
+            islemler.ForEach(Sub(t) t.Commit())
+            islemler.Clear()
+        End Sub
+
+        Public Sub Rollback()
+            islemler.ForEach(Sub(t) t.Rollback())
+            islemler.Clear()
+        End Sub
     End Class
 
     Public Class Database
@@ -82,6 +102,11 @@ Namespace Global.DAO
                 If adlar.Count = 0 Then k.CommandText = "INSERT INTO [" & tablo & "] DEFAULT VALUES"
                 k.ExecuteNonQuery()
             End Using
+            Tampon = Nothing
+        End Sub
+
+        ' A row started and not yet written is dropped, as in DAO.
+        Public Sub Close()
             Tampon = Nothing
         End Sub
     End Class
