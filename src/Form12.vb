@@ -132,13 +132,9 @@ Partial Public Class Form12
             Exit Sub
         End If
 
-        ' The program key is the current time's parts joined as text with no separators or
-        ' padding. The same key ties the header row to every detail row.
-        kohort_kodu = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
-
-        ' The header row is written first. If a detail row fails later, the header and any earlier
-        ' detail rows stay saved.
-        Ders_programlariTableAdapter.Insert(kohort_kodu, baslangic_tarihi, bitis_tarihi)
+        ' The program key is the current time's parts joined as text, each padded to a fixed
+        ' width with no separators. The same key ties the header row to every detail row.
+        kohort_kodu = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
 
         veritabani_yolu = My.Computer.FileSystem.CurrentDirectory() & "\veriler.MDB"
 
@@ -146,6 +142,8 @@ Partial Public Class Form12
         ' The detail table is written through DAO on veriler.MDB in the current directory, not
         ' through a table adapter.
         CurrentDatabase = CurrentApplication.OpenDatabase(veritabani_yolu)
+        Try
+        CurrentApplication.BeginTrans()
 
         DestinationTable = CurrentDatabase.OpenRecordset("ders_programlari_detay")
 
@@ -166,8 +164,8 @@ Partial Public Class Form12
         ' names don't follow the day: i carries Friday and k Saturday, and i and j are reused from
         ' the loops above.
         For satir = 0 To DataGridView1.Rows.Count - 1 Step 1
-            ' A cell whose value can't convert to Integer throws here and ends the save with
-            ' earlier rows already stored.
+            ' A cell whose value can't convert to Integer throws here and ends the save; the
+            ' rows added so far are rolled back.
             baslangic = DataGridView1.Rows(satir).Cells(10).Value
             bitis = DataGridView1.Rows(satir).Cells(11).Value
             j = DataGridView1.Rows(satir).Cells(12).Value
@@ -200,13 +198,21 @@ Partial Public Class Form12
             kriter(8).Value = pazar_saati
             kriter(9).Value = yeni_sene
 
-            ' Update commits the pending record, so each timetable row is saved as soon as it is
-            ' filled.
+            ' Update adds the pending record to the open transaction, which is committed once
+            ' every row is written.
             DestinationTable.Update()
         Next
 
+        CurrentApplication.CommitTrans()
+        Catch ex As Exception
+            CurrentApplication.Rollback()
+            Throw
+        Finally
         ' Closing the database also releases the open recordset.
         CurrentDatabase.Close()
+        End Try
+        ' The header row is written once every detail row is committed.
+        Ders_programlariTableAdapter.Insert(kohort_kodu, baslangic_tarihi, bitis_tarihi)
         ExcelBekle.Visible = False
 
         MsgBox("          Ders Programiniz, " & baslangic_tarihi & " - " & bitis_tarihi & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")
