@@ -269,7 +269,8 @@ Partial Public Class Form13
         ' The array has slots 0 to 10; only 0 to 9 are bound, in the same order as the grid
         ' columns they receive.
         Dim F1(10) As DAO.Field
-        Dim R1 As DAO.Recordset
+        Dim R1 As DAO.Recordset = Nothing
+        Try
         R1 = db1.OpenRecordset("ders_programlari_detay")
         F1(0) = R1.Fields("program_kodu")
         F1(1) = R1.Fields("ogretmen_kodu")
@@ -319,13 +320,16 @@ Partial Public Class Form13
             R1.Update()
 
         Next
+        Finally
+            If R1 IsNot Nothing Then R1.Close()
+            db1.Close()
+        End Try
 
         ' Clearing the selection means a program must be loaded again before another save or
         ' delete.
         DataGridView1.Rows.Clear() : Secilen_Ders_Programi_Kodu = ""
         ProgramlariDoldur()
 
-        db1.Close()
         ExcelBekle.Visible = False : MsgBox(New String(" ", 10) & "Ders Programiniz Basariyla Guncellendi", , "Guncelleme Basarili")
         Exit Sub
     End Sub
