@@ -71,6 +71,7 @@ Partial Public Class Form13
         Dim YolAdi As String = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         Dim workspc As DAO.DBEngine = New DAO.DBEngine
         Dim dbs As DAO.Database : dbs = workspc.OpenDatabase(YolAdi)
+        Try
         Dim rec As DAO.Recordset = dbs.OpenRecordset("dyk_programlari_detay")
         ' These Field objects belong to the recordset. Setting their Value after AddNew fills the
         ' pending new record.
@@ -103,12 +104,15 @@ Partial Public Class Form13
             ' this row.
             rec.Update(1, False)
         Next
+        Finally
+            ' Closing the database also closes its open recordset.
+            dbs.Close()
+        End Try
 
         DataGridView3.Rows.Clear()
         ' Clearing the code makes the other buttons refuse until a program is chosen again.
         Secilen_DYK_Programi_Kodu = ""
         ProgramlariDoldurDYK()
-        dbs.Close()
 
         ExcelBekle.Visible = False
         MsgBox("          D.Y.K. Programiniz Basariyla Guncellendi", MsgBoxStyle.OkOnly, "Guncelleme Basarili")
@@ -321,6 +325,7 @@ Partial Public Class Form13
         Dim YolAdi As String = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         Dim workspc As DAO.DBEngine = New DAO.DBEngine
         Dim dbs As DAO.Database : dbs = workspc.OpenDatabase(YolAdi)
+        Try
         Dim rec As DAO.Recordset = dbs.OpenRecordset("acik_lise_programi_detay")
         alanlar(0) = rec.Fields("program_kodu")
         alanlar(1) = rec.Fields("ogretmen_kodu")
@@ -359,12 +364,15 @@ Partial Public Class Form13
             ' This commits the pending new record before the next AddNew.
             rec.Update(1, False)
         Next
+        Finally
+            ' Closing the database also closes its open recordset.
+            dbs.Close()
+        End Try
 
         DataGridView5.Rows.Clear()
         ' Clearing the code makes the other buttons refuse until a program is chosen again.
         Secilen_Acik_Lise_Programi_Kodu = ""
         ProgramlariDoldurAcikLise()
-        dbs.Close()
 
         ExcelBekle.Visible = False
         MsgBox("          Acik Lise Programiniz Basariyla Guncellendi", MsgBoxStyle.OkOnly, "Guncelleme Basarili")
