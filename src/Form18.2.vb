@@ -75,6 +75,9 @@ Partial Public Class Form18
         Dim dbID As New System.Guid("00000100-0000-0010-8000-00AA006D2EA4")
         dbE = New DAO.DBEngine
         DB = dbE.OpenDatabase(yol)
+        Try
+        DB.Execute("DELETE FROM devamsizlik_detay")
+        DB.Execute("DELETE FROM devamsizlik")
 
         ' One field array serves every table below, so it must be at least as long as the widest
         ' table. yedek2_ana_tablo binds slots 0 to 50, which is 51 fields, and ReDim fld(60) gives
@@ -744,7 +747,9 @@ Partial Public Class Form18
             Next
         End If
         ' Closing the database also closes the recordsets opened from it and releases the file.
-        DB.Close()
+        Finally
+            DB.Close()
+        End Try
         ' The panel is hidden only after the last table is written and the file is closed. An
         ' error before this point leaves it showing.
         ExcelBekle.Visible = False
