@@ -46,7 +46,7 @@ Partial Public Class Form18
         Dim uzanti As String
         ' Takes the last 11 characters, the length of "veriler.mdb". Only the all-lower or
         ' all-upper spelling passes, so "Veriler.mdb" is rejected.
-        uzanti = VeriyoluTextBox.Text.Substring(VeriyoluTextBox.Text.Length - 11)
+        uzanti = Strings.Right(VeriyoluTextBox.Text, 11)
         If Not (uzanti = "veriler.MDB") And Not (uzanti = "veriler.mdb") Then
             MsgBox("          Sectiginiz Veritabani, Ek Ders Puantaj Programina Ait Bir Veritabani Degil. Lutfen Ek Ders Puantaj Programinizin Eski Versiyonuna Ait (veriler.mdb) Dosyasini Seciniz.", _
                    MsgBoxStyle.OkOnly, "HATALI VERITABANI SECIMI")
@@ -67,7 +67,7 @@ Partial Public Class Form18
         yeni_yer = My.Computer.FileSystem.CurrentDirectory & "\Tampon\EskiVT.MDB"
 
         Try
-            My.Computer.FileSystem.DeleteDirectory(yeni_yer, Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(yeni_yer)
         Catch dsb As Exception
         End Try
 
@@ -114,11 +114,11 @@ Partial Public Class Form18
             For sayac = 0 To OgretmenlerDataGridView.Rows.Count - 1
                 ' Cells 1, 2, 5, 9 and 12 go into DataGridView1's first five columns in that
                 ' order, so the source grid needs at least 13 columns.
-                DataGridView1.Rows.Add(Trim(OgretmenlerDataGridView.Rows(sayac).Cells(1).Value), _
-                                       Trim(OgretmenlerDataGridView.Rows(sayac).Cells(2).Value), _
-                                       Trim(OgretmenlerDataGridView.Rows(sayac).Cells(5).Value), _
-                                       Trim(OgretmenlerDataGridView.Rows(sayac).Cells(9).Value), _
-                                       Trim(OgretmenlerDataGridView.Rows(sayac).Cells(12).Value))
+                DataGridView1.Rows.Add(Trim(Convert.ToString(OgretmenlerDataGridView.Rows(sayac).Cells(1).Value)), _
+                                       Trim(Convert.ToString(OgretmenlerDataGridView.Rows(sayac).Cells(2).Value)), _
+                                       Trim(Convert.ToString(OgretmenlerDataGridView.Rows(sayac).Cells(5).Value)), _
+                                       Trim(Convert.ToString(OgretmenlerDataGridView.Rows(sayac).Cells(9).Value)), _
+                                       Trim(Convert.ToString(OgretmenlerDataGridView.Rows(sayac).Cells(12).Value)))
             Next
         Else
             MsgBox("          Eski Veritabaninizda Kayitli Hicbir Ogretmen Bulunamadi", MsgBoxStyle.OkOnly, "Veri Yok")
