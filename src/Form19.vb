@@ -30,10 +30,13 @@ Public Class Form19
         Catch ex As Exception
         End Try
         Try
-            ' The chosen file overwrites any earlier copy. A failed copy is ignored and only
-            ' surfaces if the Fill below throws.
+            ' The chosen file overwrites any earlier copy. A failed copy stops the run before
+            ' the Fill below.
             My.Computer.FileSystem.CopyFile(EskiVerilerYolu, YeniVerilerYolu, True)
         Catch ex As Exception
+            MsgBox("          Sectiginiz Veritabani Kopyalanamadi, Lutfen Tekrar Deneyin.", MsgBoxStyle.OkOnly, "Kopyalama Hatasi")
+            ExcelBekle.Visible = False
+            Exit Sub
         End Try
         Try
             Ogretmen_bilgiTableAdapter.Fill(NobetDataSet.ogretmen_bilgi)
@@ -47,14 +50,14 @@ Public Class Form19
                 ' Cell 0 is bound to "ogretmen" and cell 1 to "nobet_dagilimi", following the
                 ' designer's column order.
                 YeniKod = Trim(Ogretmen_bilgiDataGridView.Rows(Sayi).Cells(0).Value)
-                EskiKod = Trim(Ogretmen_bilgiDataGridView.Rows(Sayi).Cells(1).Value)
+                EskiKod = Trim(Convert.ToString(Ogretmen_bilgiDataGridView.Rows(Sayi).Cells(1).Value))
                 ' The first day found in Monday-to-Friday order wins. A value with none of them
                 ' becomes "yok".
                 If EskiKod.Contains("Pazartesi") Then : TodayIsSistem = "Pazartesi"
                 ElseIf EskiKod.Contains("Sali") Then : TodayIsSistem = "Sali"
                 ElseIf EskiKod.Contains("Carsamba") Then : TodayIsSistem = "Carsamba"
                 ElseIf EskiKod.Contains("Persembe") Then : TodayIsSistem = "Persembe"
-                ElseIf EskiKod.Contains("Cuma") Then : TodayIsSistem = "Cuma"
+                ElseIf EskiKod.Replace("Cumartesi", "").Contains("Cuma") Then : TodayIsSistem = "Cuma"
                 Else : TodayIsSistem = "yok" : End If
                 DataGridView1.Rows.Add(YeniKod, TodayIsSistem)
             Next
