@@ -128,6 +128,7 @@ Public Class Form2
     Private Sub DataGridView7_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView7.CellClick
         ' The checkbox column is read-only, so a click on any cell of the row toggles the
         ' selection and its colours.
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView7.CurrentRow.Cells(0).Value = False Then
             DataGridView7.CurrentRow.Cells(0).Value = True
             DataGridView7.CurrentRow.Cells(0).Style.BackColor = SecAnaRenk
