@@ -90,7 +90,7 @@ Public Class Form25
     Private Sub DataGridView7_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView7.CellClick
         ' Clicking anywhere in a row toggles its Sec tick. The grid is ReadOnly, so the tick only
         ' changes here.
-        If DataGridView7.Rows.Count = 0 Then Exit Sub
+        If DataGridView7.Rows.Count = 0 OrElse e.RowIndex < 0 Then Exit Sub
         If DataGridView7.CurrentRow.Cells(0).Value = False Then
             DataGridView7.CurrentRow.Cells(0).Value = True
             DataGridView7.CurrentRow.Cells(0).Style.BackColor = SecAnaRenk
@@ -422,15 +422,15 @@ Public Class Form25
 
         Dim y(6) As String
         y(0) = Now.Year
-        y(1) = Now.Month
-        y(2) = Now.Day
-        y(3) = Now.Hour
-        y(4) = Now.Minute
-        y(5) = Now.Second
-        y(6) = Now.Millisecond
+        y(1) = Now.Month.ToString("00")
+        y(2) = Now.Day.ToString("00")
+        y(3) = Now.Hour.ToString("00")
+        y(4) = Now.Minute.ToString("00")
+        y(5) = Now.Second.ToString("00")
+        y(6) = Now.Millisecond.ToString("000")
 
         ' Each part is a String, so + joins them as text instead of adding them. For example, hour
-        ' 9, minute 5, second 30 and millisecond 7 append "95307". The result K is the new
+        ' 9, minute 5, second 30 and millisecond 7 append "090530007". The result K is the new
         ' teacher's code and also the key for their extra-lesson rows below.
         K = y(0) + y(1) + y(2) + y(3) + y(4) + y(5) + y(6)
 
