@@ -417,6 +417,7 @@ Public Class Form3
 
         '********* Grid Boş İse **********************************************************************
         If DataGridView7.Rows.Count = 0 Then Exit Sub
+        If e.RowIndex < 0 Then Exit Sub
 
 
         'Checkbox 'un boş olduğu satıra bir tıklama yapılmışsa, bu kez hücreyi boyayalım
@@ -568,9 +569,8 @@ Public Class Form3
 
         End If
 
-        ' Val reads only the leading digits, so "0" and "00" are rejected while "12a" would give
-        ' 12.
-        If Val(TextBox6.Text) = 0 Then
+        ' The text must be numeric as a whole, and "0" and "00" are rejected.
+        If Not IsNumeric(Trim(TextBox6.Text)) OrElse Val(TextBox6.Text) = 0 Then
 
             MsgBox("          Ogretmeninizin Maas Karsiligi Girecegi Ders Sayisi Bilgisi Sifirdan Farkli Bir Deger Olmalidir.", Microsoft.VisualBasic.MsgBoxStyle.OkOnly, "Maas Karsiligi Bilgisi Hatali")
 
