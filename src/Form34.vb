@@ -45,7 +45,7 @@ Public Class Form34
         Book5 = Book0.Worksheets(1)
         excelUygulamasi.Cells(1, 1).Value = UCase(KurumDataGridView.Rows(0).Cells(1).Value) & " KAYMAKAMLIĞI"
         excelUygulamasi.Cells(2, 1).Value = UCase(KurumDataGridView.Rows(0).Cells(0).Value)
-        excelUygulamasi.Cells(2, 1).Value = CStr(baslangic) & " - " & CStr(bitis) & " TARİHLERİ ARASI ÖĞRETMEN DEVAMSIZLIK DEFTERİ"
+        excelUygulamasi.Cells(2, 1).Value = UCase(KurumDataGridView.Rows(0).Cells(0).Value) & " " & CStr(baslangic) & " - " & CStr(bitis) & " TARİHLERİ ARASI ÖĞRETMEN DEVAMSIZLIK DEFTERİ"
         ' The label of the first day column picks its Excel column: Pt is 5, and each label after
         ' it is one more, up to Pz at 11. Any other label leaves Gostergec at 0.
         Dim GunNo As String = Form4.DataGridView3.Rows(0).Cells(Form4.CikarilanGunSayisi).Value
@@ -339,7 +339,7 @@ Public Class Form34
                 Next
             End If
             If eklenen > 11 And eklenen <= 19 Then '- D
-                For i = 60 To 13 Step -1
+                For i = 60 To 21 Step -1
                     excelUygulamasi.Columns(i).columnwidth = 0
                 Next
             End If
