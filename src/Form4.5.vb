@@ -13,10 +13,10 @@ Partial Public Class Form4
         If Bas_Tar > Bit_Tar Then MsgBox("          Baslangic Tarihini, Bitis Tarihinden Daha Ileri Bir Tarih Olarak Secmissiniz.", MsgBoxStyle.OkOnly, "Tarih Secimini Duzeltin") : Return 1
         Hafta_Butunlugu()
         ' The count includes both ends, so the 1st to the 14th gives 14.
+        ' This returns before the day count or the grids change, so the previous calendar stays in
+        ' use.
+        If Bit_Tar.Subtract(Bas_Tar).Days + 1 > 45 Then MsgBox("          Secilen Tarih Araligi 45 Gunden Uzun Olamaz.", MsgBoxStyle.OkOnly, "Tarih Secimini Duzeltin") : Return 1
         Gun_Sayisi = Bit_Tar.Subtract(Bas_Tar).Days + 1
-        ' This returns before the grids are cleared, so the previous calendar stays on screen and
-        ' no message is shown.
-        If Gun_Sayisi > 45 Then Return 1
 
         DataGridView1.Rows.Clear()
         DataGridView1.Columns.Clear()
