@@ -226,6 +226,7 @@ Handles DataGridView1.EditingControlShowing
         ' handled by the Catch below.
         Dim db As DAO.Database = dbe.OpenDatabase(bstr)
         Dim feld(0 To 55) As DAO.Field
+        Me.Enabled = False
 
         Try
             Array.Clear(dataArray, 0, dataArray.Length)
@@ -493,6 +494,8 @@ Handles DataGridView1.EditingControlShowing
             ExcelBekle.Visible = False
             MsgBox("          Calismaniz Kaydedilirken Bir Hata Olustu. Lutfen Tekrar (Cikis) Butonuna Basip Kaydetmeyi Deneyin veya Adim 3 Bolumunde Yer Alan Butonlari Kullanarak Calismanizi Kaydedin.", , "UYARI")
             son = True
+        Finally
+            Me.Enabled = True
         End Try
         db.Close()
 
