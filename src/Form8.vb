@@ -57,12 +57,13 @@ Public Class Form8
         ' written through this engine, and the other tables through the typed adapters.
         engine = New DAO.DBEngine
         db = engine.OpenDatabase(Kurum_Yolu)
+        Try
         ReDim Alan(55)
         Array.Clear(Verial, 0, Verial.Length)
         'Yedek ismini sisteme kaydetmek icin, her yedek icin tarih ve saati atayalim.
-        Yeni_Yedek_Ad = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
-        ' Yeni_Yedek_Ad joins the time parts with no padding. For example, 2023-09-05 14:07:03.250
-        ' gives "2023951473250". It is the key that ties every row of this backup together.
+        Yeni_Yedek_Ad = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
+        ' Yeni_Yedek_Ad reads the clock once and pads each time part. For example, 2023-09-05 14:07:03.250
+        ' gives "20230905140703250". It is the key that ties every row of this backup together.
         Bas_D = Form4.DateTimePicker1.Text
         ' Assigning the picker text to a Date parses it with the current culture and throws if it
         ' cannot be parsed. Rows already inserted stay, because nothing is rolled back.
@@ -295,8 +296,10 @@ Public Class Form8
                 Yedek2_isleme_kapali_satirlarTableAdapter.Insert(Yeni_Yedek_Ad, i)
             End If
         Next i
-        ' The database is closed only when every step has succeeded.
+        Finally
+        ' The database is closed whether or not every step has succeeded.
         db.Close()
+        End Try
         'Islemler Bitti. Bekletme Mesajini Kapat.
         ExcelBekle.Visible = False
         MsgBox("Yedeginiz Basariyla Kaydedildi.!", MsgBoxStyle.OkOnly, "Islem Basarili")
