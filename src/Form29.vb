@@ -262,12 +262,16 @@ Public Class Form29
 
         Dim Sam_devam As Boolean = True
         ' The query fills ders_programlari with the rows it returns for the given date. The hidden
-        ' grid is bound to that table, so its row count is the clash result. Only the start and
-        ' end dates are tested, and a row for either one blocks the save.
+        ' grid is bound to that table, so its row count is the clash result. The start and
+        ' end dates and each day between are tested, and a row for any one blocks the save.
         Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bass, bass, bass, bass)
         If Ders_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
         Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bitis, bitis, bitis, bitis)
         If Ders_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+        For Ara_Gun As Integer = 1 To bitis.Subtract(bass).Days - 1
+            Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun))
+            If Ders_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+        Next
         If Sam_devam = False Then
             MsgBox("          Secmis Oldugunuz Ders Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Ders Programi Var. Ayni Gunlere Ait Farkli Ders Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
             ExcelBekle.Visible = False
@@ -417,6 +421,10 @@ Public Class Form29
         If Dyk_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
         Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bitis, bitis, bitis, bitis)
         If Dyk_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+        For Ara_Gun As Integer = 1 To bitis.Subtract(bass).Days - 1
+            Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun))
+            If Dyk_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+        Next
         If Sam_devam = False Then
             MsgBox("          Secmis Oldugunuz D.Y.K. Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir D.Y.K. Programi Var. Ayni Gunlere Ait Farkli D.Y.K. Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
             ExcelBekle.Visible = False

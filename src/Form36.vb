@@ -118,7 +118,7 @@ Public Class Form36
         Dim cakisma_kaydi As Boolean = True
         ' Each call refills acik_lise_programi and the hidden grid bound to it, so its row count
         ' shows whether the query returned anything for that one date passed in all four
-        ' parameters. Any row for either the start day or the end day blocks the save.
+        ' parameters. Any row for the start day, the end day or a day between blocks the save.
         Acik_lise_programiTableAdapter.Cakisma_Kontrol(VerilerDataSet.acik_lise_programi, Baslangic_Tarihi, Baslangic_Tarihi, Baslangic_Tarihi, Baslangic_Tarihi)
         If Acik_lise_programiDataGridView.Rows.Count > 0 Then
             cakisma_kaydi = False
@@ -128,6 +128,10 @@ Public Class Form36
         If Acik_lise_programiDataGridView.Rows.Count > 0 Then
             cakisma_kaydi = False
         End If
+        For Ara_Gun As Integer = 1 To Bitis_Tarihi.Subtract(Baslangic_Tarihi).Days - 1
+            Acik_lise_programiTableAdapter.Cakisma_Kontrol(VerilerDataSet.acik_lise_programi, Baslangic_Tarihi.AddDays(Ara_Gun), Baslangic_Tarihi.AddDays(Ara_Gun), Baslangic_Tarihi.AddDays(Ara_Gun), Baslangic_Tarihi.AddDays(Ara_Gun))
+            If Acik_lise_programiDataGridView.Rows.Count > 0 Then cakisma_kaydi = False
+        Next
 
         If cakisma_kaydi = False Then
             MsgBox("          Secmis Oldugunuz Acik Lise Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Acik Lise Programi Var. Ayni Gunlere Ait Farkli Acik Lise Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
