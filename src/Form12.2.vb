@@ -162,10 +162,9 @@ Partial Public Class Form12
             Exit Sub
         Else
 
-            ' The date and time parts are joined without zero padding, so the code's length
-            ' varies: hour 9 and minute 5 give "95". This value links the header row to every
-            ' detail row below.
-            Dim now2 As String = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
+            ' The date and time parts are joined zero padded, so hour 9 and minute 5 give
+            ' "0905". This value links the header row to every detail row below.
+            Dim now2 As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
             Program_Kodu = now2
 
             ' The header row with the date range is inserted before the detail rows, and it stays

@@ -305,7 +305,7 @@ Public Class Form14
         ExcelBekle.Refresh()
 
         ' The time stamp is the key that ties the rows of this backup together.
-        Dim Yedek_No As String = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
+        Dim Yedek_No As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
         Dim Ad(33), No(33), Tt(33), V(50) As String
         For i = 0 To DataGridView1.Columns.Count - 1
             Ad(i) = DataGridView2.Rows(0).Cells(i).Value

@@ -279,10 +279,10 @@ Public Class Form29
         End If
 
 
-        ' Digits only, with no separators or padding: each part is appended as is, so month 3 then
-        ' day 7 add "37", and 45 ms adds "45". The same code goes on the header row and on every
+        ' Digits only, with no separators: each part is zero padded, so month 3 then day 7 add
+        ' "0307", and 45 ms adds "045". The same code goes on the header row and on every
         ' detail row.
-        Dim prgkodu As String = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond 'only numbers
+        Dim prgkodu As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture) 'only numbers
         ' The header row is written through the table adapter before the detail table is opened
         ' through DAO on the same file.
         Ders_programlariTableAdapter.Insert(prgkodu, bass, bitis)
@@ -432,7 +432,7 @@ Public Class Form29
         End If
 
 
-        Dim prgkodu As String = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond 'only numbers
+        Dim prgkodu As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture) 'only numbers
         Dyk_programlariTableAdapter.Insert(prgkodu, bass, bitis)
 
         tablerossource = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"

@@ -20,8 +20,8 @@ Public Class Form33
             ' the label would not show until the save finished.
             ExcelBekle.Refresh()
             ' One key shared by the summary row and every day row of this absence, built from the
-            ' clock down to milliseconds with no zero padding.
-            kayit_no = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
+            ' clock down to milliseconds, each part zero padded.
+            kayit_no = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
             DataGridView1.Rows.Clear()
             tarih1 = DateTimePicker1.Value.Date
             ' Start one day early because the loop adds a day before each row; a one-day range

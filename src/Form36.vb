@@ -139,17 +139,17 @@ Public Class Form36
             Exit Sub
         End If
 
-        ' The program code is the current time's parts joined unpadded. For example, month 3, day
-        ' 5 and hour 9 give "359" in the middle. The same code links the program row to every
+        ' The program code is the current time's parts joined zero padded. For example, month 3,
+        ' day 5 and hour 9 give "030509" in the middle. The same code links the program row to every
         ' detail row written below.
         Dim sonyil(6) As String
         sonyil(0) = Now.Year
-        sonyil(1) = Now.Month
-        sonyil(2) = Now.Day
-        sonyil(3) = Now.Hour
-        sonyil(4) = Now.Minute
-        sonyil(5) = Now.Second
-        sonyil(6) = Now.Millisecond
+        sonyil(1) = Now.Month.ToString("00")
+        sonyil(2) = Now.Day.ToString("00")
+        sonyil(3) = Now.Hour.ToString("00")
+        sonyil(4) = Now.Minute.ToString("00")
+        sonyil(5) = Now.Second.ToString("00")
+        sonyil(6) = Now.Millisecond.ToString("000")
 
         Dim sonyil2 As String
         sonyil2 = String.Concat(sonyil)

@@ -139,9 +139,9 @@ Public Class Form40
 
         tabloadi = "egzersiz_programi_detay"
 
-        ' Date parts are joined without zero padding, so the code's length varies. This one value
+        ' Date parts are joined zero padded, so the code's length is fixed. This one value
         ' keys the program row and every detail row.
-        yeni = Now.Year.ToString & Now.Month.ToString & Now.Day.ToString & Now.Hour.ToString & Now.Minute.ToString & Now.Second.ToString & Now.Millisecond.ToString
+        yeni = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
 
 
         ' _________PROGRAM_KODU KAYIT EDILIYOR__________
