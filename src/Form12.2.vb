@@ -94,7 +94,7 @@ Partial Public Class Form12
         Try
             ' Any error here is ignored, so the copy below always runs. The copy overwrites its
             ' target anyway.
-            My.Computer.FileSystem.DeleteDirectory(k11 & "Tampon\peryod.mdb", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(k11 & "Tampon\peryod.mdb")
         Catch Ex As Exception
         End Try
 

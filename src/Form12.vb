@@ -72,7 +72,7 @@ Partial Public Class Form12
             sil = mevcut_dizin & "Tampon\peryod.mdb"
             ' Any error here is swallowed, and the copy below overwrites its target because its
             ' overwrite flag is True.
-            My.Computer.FileSystem.DeleteDirectory(sil, FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(sil)
         Catch ex As Exception
 
         End Try

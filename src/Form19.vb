@@ -25,8 +25,8 @@ Public Class Form19
         EskiVerilerYolu = Trim(VeriyoluTextBox.Text)
         YeniVerilerYolu = My.Computer.FileSystem.CurrentDirectory & "\Tampon\Nobet.MDB"
         Try
-            ' Errors are ignored here, so a missing directory at this path does not stop the run.
-            My.Computer.FileSystem.DeleteDirectory(YeniVerilerYolu, Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
+            ' Errors are ignored here, so a missing file at this path does not stop the run.
+            My.Computer.FileSystem.DeleteFile(YeniVerilerYolu)
         Catch ex As Exception
         End Try
         Try

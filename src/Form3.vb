@@ -113,7 +113,7 @@ Public Class Form3
 
         '******************************************************************************************************************
         Try
-            My.Computer.FileSystem.DeleteDirectory(DosyaYolu & "Tampon\peryod.mdb", Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(DosyaYolu & "Tampon\peryod.mdb")
         Catch ex As Exception
         End Try
 
