@@ -291,6 +291,7 @@ Public Class Form29
         tablerossource = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         dbengine = New DAO.DBEngine
         db = dbengine.OpenDatabase(tablerossource)
+        Try
         ' Eleven slots, 0 to 10. The lesson save uses 0 to 9 for the ten columns below.
         ReDim fieldInfo(10)
         Dim rs As DAO.Recordset = db.OpenRecordset("ders_programlari_detay")
@@ -372,7 +373,9 @@ Public Class Form29
             ' Saves each record as it is added, so the loop writes one detail row per grid row.
             rs.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
         Next
+        Finally
         db.Close()
+        End Try
         ExcelBekle.Visible = False
         MsgBox("          Ders Programiniz, " & bass & " - " & bitis & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")
 
@@ -438,6 +441,7 @@ Public Class Form29
         tablerossource = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         dbengine = New DAO.DBEngine
         db = dbengine.OpenDatabase(tablerossource)
+        Try
         ReDim fieldInfo(10)
         Dim rs As DAO.Recordset = db.OpenRecordset("dyk_programlari_detay")
         fieldInfo(0) = rs.Fields("program_kodu")
@@ -503,7 +507,9 @@ Public Class Form29
 
             rs.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
         Next
+        Finally
         db.Close()
+        End Try
         ExcelBekle.Visible = False
         MsgBox("          D.Y.K. Programiniz, " & bass & " - " & bitis & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")
     End Sub

@@ -167,6 +167,7 @@ Public Class Form36
         db_yol = String.Concat(My.Computer.FileSystem.CurrentDirectory, "\veriler.MDB")
         Dim dao_motor As New DAO.DBEngine
         dao2 = dao_motor.OpenDatabase(db_yol)
+        Try
 
         ' The fields are fetched once and reused for every AddNew in the loop.
         Dim alan(10) As DAO.Field
@@ -266,7 +267,9 @@ Public Class Form36
 
         Next
 
+        Finally
         dao2.Close()
+        End Try
 
         ExcelBekle.Visible = False
         MsgBox("          Acik Lise Programiniz, " & Baslangic_Tarihi & " - " & Bitis_Tarihi & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")

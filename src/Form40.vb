@@ -152,6 +152,7 @@ Public Class Form40
         ' the same veriler.MDB.
         kaynak = New DAO.DBEngine
         baglanti = kaynak.OpenDatabase(resim_yolu)
+        Try
         ' Eleven slots are declared, but only 0 to 8 are used, one per field below.
         Dim alan(10) As DAO.Field
         rs = baglanti.OpenRecordset(tabloadi)
@@ -239,7 +240,9 @@ Public Class Form40
         Next i
 
 
+        Finally
         baglanti.Close()
+        End Try
         ExcelBekle.Visible = False
         MsgBox("          Egzersiz Programiniz, " & bas_tarih & " - " & bit_tarih & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", vbOKOnly, "Islem Basarili")
     End Sub

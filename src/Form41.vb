@@ -273,6 +273,7 @@ Public Class Form41
         db = My.Computer.FileSystem.CurrentDirectory & "\" & "veriler.MDB"
         objDBE = New DAO.DBEngine
         objDB = objDBE.OpenDatabase(db)
+        Try
         rstKayit = objDB.OpenRecordset("egzersiz_programi_detay")
         ' Alanlar 0 to 8 follow grid column 0 and columns 2 to 8. The teacher name in column 1 is
         ' not stored.
@@ -344,7 +345,9 @@ Public Class Form41
         '**************************************************************************************************
 
 
+        Finally
         objDB.Close()
+        End Try
 
         ExcelBekle.Visible = False
         MsgBox("          Egzersiz Programiniz Basariyla Guncellendi", , "Guncelleme Basarili")
