@@ -167,10 +167,6 @@ Partial Public Class Form12
             Dim now2 As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
             Program_Kodu = now2
 
-            ' The header row with the date range is inserted before the detail rows, and it stays
-            ' even if a detail row later fails.
-            Dyk_programlariTableAdapter.Insert(Program_Kodu, baslangic, bitis)
-
             k10 = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
 
             ' Detail rows are written through DAO straight into veriler.MDB in the current
@@ -269,6 +265,9 @@ Partial Public Class Form12
                 If tblrst2 IsNot Nothing Then tblrst2.Close()
                 adb.Close()
             End Try
+            ' The header row with the date range is inserted once every detail row is written, so
+            ' a failed detail row leaves no header to block a new try.
+            Dyk_programlariTableAdapter.Insert(Program_Kodu, baslangic, bitis)
             ExcelBekle.Visible = False
 
             ' The dates are joined into the message with the default Date to String conversion, so

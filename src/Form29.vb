@@ -283,9 +283,6 @@ Public Class Form29
         ' "0307", and 45 ms adds "045". The same code goes on the header row and on every
         ' detail row.
         Dim prgkodu As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture) 'only numbers
-        ' The header row is written through the table adapter before the detail table is opened
-        ' through DAO on the same file.
-        Ders_programlariTableAdapter.Insert(prgkodu, bass, bitis)
 
         ' The file path follows the process's current directory, not the executable's folder.
         tablerossource = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
@@ -376,6 +373,8 @@ Public Class Form29
         Finally
         db.Close()
         End Try
+        ' The header row is written through the table adapter once every detail row is written.
+        Ders_programlariTableAdapter.Insert(prgkodu, bass, bitis)
         ExcelBekle.Visible = False
         MsgBox("          Ders Programiniz, " & bass & " - " & bitis & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")
 
@@ -436,7 +435,6 @@ Public Class Form29
 
 
         Dim prgkodu As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture) 'only numbers
-        Dyk_programlariTableAdapter.Insert(prgkodu, bass, bitis)
 
         tablerossource = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         dbengine = New DAO.DBEngine
@@ -510,6 +508,7 @@ Public Class Form29
         Finally
         db.Close()
         End Try
+        Dyk_programlariTableAdapter.Insert(prgkodu, bass, bitis)
         ExcelBekle.Visible = False
         MsgBox("          D.Y.K. Programiniz, " & bass & " - " & bitis & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")
     End Sub

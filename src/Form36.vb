@@ -154,10 +154,6 @@ Public Class Form36
         Dim sonyil2 As String
         sonyil2 = String.Concat(sonyil)
 
-        'acik_lise_programi tablosuna veri kaydet
-
-        Acik_lise_programiTableAdapter.Insert(sonyil2, Baslangic_Tarihi, Bitis_Tarihi)
-
         'acik_lise_programi_detay tablosuna veri kaydet
 
         Dim dao2 As DAO.Database
@@ -270,6 +266,10 @@ Public Class Form36
         Finally
         dao2.Close()
         End Try
+
+        'acik_lise_programi tablosuna veri kaydet
+
+        Acik_lise_programiTableAdapter.Insert(sonyil2, Baslangic_Tarihi, Bitis_Tarihi)
 
         ExcelBekle.Visible = False
         MsgBox("          Acik Lise Programiniz, " & Baslangic_Tarihi & " - " & Bitis_Tarihi & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")

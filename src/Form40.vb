@@ -144,12 +144,7 @@ Public Class Form40
         yeni = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
 
 
-        ' _________PROGRAM_KODU KAYIT EDILIYOR__________
-
-        Egzersiz_programiTableAdapter.Insert(yeni, bas_tarih, bit_tarih)
-
-        ' The program row is already saved at this point, and the detail rows go through DAO into
-        ' the same veriler.MDB.
+        ' The detail rows go through DAO into the same veriler.MDB; the program row follows them.
         kaynak = New DAO.DBEngine
         baglanti = kaynak.OpenDatabase(resim_yolu)
         Try
@@ -243,6 +238,10 @@ Public Class Form40
         Finally
         baglanti.Close()
         End Try
+
+        ' _________PROGRAM_KODU KAYIT EDILIYOR__________
+
+        Egzersiz_programiTableAdapter.Insert(yeni, bas_tarih, bit_tarih)
         ExcelBekle.Visible = False
         MsgBox("          Egzersiz Programiniz, " & bas_tarih & " - " & bit_tarih & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", vbOKOnly, "Islem Basarili")
     End Sub
