@@ -322,7 +322,7 @@ Public Class Form25
             MsgBox("          Ogretmeninizin Maas Karsiligi Girecegi Ders Sayisi Bilgisi Bos Birakilamaz.", , "Maas Karsiligi Bilgisi Eksik")
             Exit Sub
         End If
-        If Val(TextBox6.Text) = 0 Then
+        If Not IsNumeric(Trim(TextBox6.Text)) OrElse Val(TextBox6.Text) = 0 Then
             MsgBox("          Ogretmeninizin Maas Karsiligi Girecegi Ders Sayisi Bilgisi Sifirdan Farkli Bir Deger Olmalidir.", , "Maas Karsiligi Bilgisi Hatali")
             Exit Sub
         End If
@@ -447,7 +447,7 @@ Public Class Form25
             MsgBox("          Ogretmeninizin Maas Karsiligi Girecegi Ders Sayisi Bilgisi Bos Birakilamaz.", , "Maas Karsiligi Bilgisi Eksik")
             Exit Sub
         End If
-        If Val(TextBox6.Text) = 0 Then
+        If Not IsNumeric(Trim(TextBox6.Text)) OrElse Val(TextBox6.Text) = 0 Then
             MsgBox("          Ogretmeninizin Maas Karsiligi Girecegi Ders Sayisi Bilgisi Sifirdan Farkli Bir Deger Olmalidir.", , "Maas Karsiligi Bilgisi Hatali")
             Exit Sub
         End If
