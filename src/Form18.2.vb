@@ -156,21 +156,21 @@ Partial Public Class Form18
             fld(13) = rs.Fields("rehberlik_kulup_isle")
             For j = 0 To OgretmenlerDataGridView.Rows.Count - 1
                 rs.AddNew()
-                fld(0).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(0).Value)
-                fld(1).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(1).Value)
-                fld(2).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(2).Value)
-                fld(3).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(3).Value)
-                fld(4).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(4).Value)
-                fld(5).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(5).Value)
-                fld(6).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(6).Value)
+                fld(0).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(0).Value))
+                fld(1).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(1).Value))
+                fld(2).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(2).Value))
+                fld(3).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(3).Value))
+                fld(4).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(4).Value))
+                fld(5).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(5).Value))
+                fld(6).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(6).Value))
                 fld(7).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(7).Value)
                 fld(8).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(8).Value)
-                fld(9).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(9).Value)
-                fld(10).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(10).Value)
+                fld(9).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(9).Value))
+                fld(10).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(10).Value))
                 ' kulup is always written as "yok". Grid cell 11 is never read, so whatever the
                 ' old version held in that column is not carried over.
                 fld(11).Value = "yok"
-                fld(12).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(12).Value)
+                fld(12).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(12).Value))
                 ' rehberlik_kulup_isle is set to "E" for every copied teacher, and no grid cell is
                 ' read for it.
                 fld(13).Value = "E"
