@@ -15,7 +15,8 @@ Public Class EskiVersiyonVeBulutTestleri
             String.Join(", ", From k In {"mudur", "mudury", "mudurby", "rehberlikci"}, g In {"pt", "sl", "cr", "pr", "cm"} Select k & "_sabit_" & g & " INTEGER") & ");" &
             "INSERT INTO kurum VALUES ('Eski Lise', 'Ankara / Cankaya', 'Ayse Yilmaz', 'Mudur Yardimcisi', 'Veli Demir', 'Okul Muduru', 'C:\KASIF', 30, 22, 'b', 1, 2, 3, 4, 5, 1, 1, 1, 1, 1, 0, 0, 0, 0, 0, 2, 2, 2, 2, 2);" &
             "INSERT INTO ogretmenler VALUES ('101', ' Ali Veli ', 'Matematik', '1', 'Ogretmen', '11111111111', 'S1', 15, 2, 'Pazartesi', 'H', 'var', 'E');" &
-            "INSERT INTO ogretmenler VALUES ('102', 'Zehra Kara', 'Fizik', '2', 'Ogretmen', '22222222222', 'S2', 15, 0, '', 'U', 'yok', 'H');" &
+            "INSERT INTO ogretmenler VALUES ('102', 'Zehra Kara', 'Fizik', '2', 'Ogretmen', '22222222222', 'S2', 15, 0, NULL, 'U', 'yok', 'H');" &
+            "INSERT INTO devamsizlik VALUES ('D1', '101', '2020-10-05', '2020-10-06', 'R', 'Rapor', 'E');" &
             "INSERT INTO ders_programlari VALUES ('P1', '2020-09-14', '2021-06-18');" &
             "INSERT INTO ders_programlari_detay VALUES ('P1', '101', 2, 3, 0, 0, 1, 0, 0, 'Sali');" &
             "INSERT INTO yedek2_bilgi VALUES ('Y1', 'Eylul', '2020-09-01', '2020-09-30', 2, 'K');" &
@@ -88,7 +89,8 @@ Public Class EskiVersiyonVeBulutTestleri
     Public Sub Eski_versiyonun_bilgileri_yeni_veritabanina_aktarilir()
         Dim klasor = Ortam.YeniKlasor()
         Dim eski = EskiVeritabani(klasor)
-        Ortam.SqlCalistir("veriler.MDB", "INSERT INTO ogretmenler (ogretmen_kodu, adi) VALUES ('900', 'Yeni Surumdeki Ogretmen')")
+        Ortam.SqlCalistir("veriler.MDB", "INSERT INTO ogretmenler (ogretmen_kodu, adi) VALUES ('900', 'Yeni Surumdeki Ogretmen');" &
+            "INSERT INTO devamsizlik (kayit_no, ogretmen_no) VALUES ('D1', '900')")
         Dim liste As New List(Of String)
         Formlar.Form1.Show()
         Try
@@ -122,6 +124,8 @@ Public Class EskiVersiyonVeBulutTestleri
         Assert.Equal("Eylul|2|K", Deger("SELECT yedek_adi || '|' || ogretmen_sayisi || '|' || ogretmenin_turu FROM yedek2_bilgi WHERE yedek_no = 'Y1'"))
         Assert.Equal(#9/30/2020#, CDate(Ortam.SqlDeger("veriler.MDB", "SELECT picker_bitis FROM yedek2_bilgi")))
         Assert.Equal("101|Ali Veli|0", Deger("SELECT sut01 || '|' || sut02 || '|' || satir_no FROM yedek2_ana_tablo WHERE yedek_no = 'Y1'"))
+        ' Yeni surumdeki devamsizliklar da silinir: ayni kayit_no iki kez olmaz.
+        Assert.Equal("D1|101", Deger("SELECT group_concat(kayit_no || '|' || ogretmen_no) FROM devamsizlik"))
     End Sub
 
     <Fact>

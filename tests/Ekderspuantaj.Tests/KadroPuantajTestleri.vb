@@ -208,6 +208,12 @@ Public Class KadroPuantajTestleri
                                                              d.Dispose()
                                                          End Sub
                             Ortam.Tikla(f.PictureBox4)
+                            ' 45 gunden uzun aralik uyarilir; tablo onceki takvimle kurulur.
+                            f.DateTimePicker1.Value = New Date(2024, 3, 1)
+                            f.DateTimePicker2.Value = New Date(2024, 5, 31)
+                            Assert.Contains(Ortam.Mesajlar, Function(m) m.Contains("45 Gunden Uzun"))
+                            Ortam.Cevaplar.Enqueue(MsgBoxResult.Yes)
+                            f.Button1.PerformClick()
                             TabloKur(f)
                             Ortam.Diyaloglar("Form23") = Sub(d)
                                                              duzenleyiciAcildi = True

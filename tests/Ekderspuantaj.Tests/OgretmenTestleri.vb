@@ -84,7 +84,7 @@ Public Class OgretmenTestleri
         Directory.CreateDirectory(Path.GetDirectoryName(asistan))
         Ortam.SqlCalistir(asistan, "CREATE TABLE ogretmen_bilgi (ogretmen TEXT, nobet_dagilimi TEXT);" &
                           "INSERT INTO ogretmen_bilgi VALUES ('Ali Veli', 'Sali - Bahce');" &
-                          "INSERT INTO ogretmen_bilgi VALUES ('Ayse Kaya', '');")
+                          "INSERT INTO ogretmen_bilgi VALUES ('Ayse Kaya', 'Cumartesi - Kapi');")
         Dim s = Ekderspuantaj.My.MyProject.Forms.Form3
         s.Show()
         Dim liste As String = Nothing

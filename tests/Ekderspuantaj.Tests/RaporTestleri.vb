@@ -176,6 +176,7 @@ Public Class RaporTestleri
                                          End Sub
             Ortam.Tikla(f4.PictureBox5)
             Dim defter = Oku(Path.Combine(Environment.CurrentDirectory, "Taslak2.xlsx")).GetSheetAt(0)
+            Assert.StartsWith(UCase("Deneme Lisesi") & " ", Deger(defter, 2, 1))
             ' Hafta Pazartesi E'den baslar: 6 Mart Carsamba G'de, L haftalik toplam, 11 Mart M'de; E ve F gizli.
             Assert.Equal("6", Deger(defter, 5, 7))
             Assert.Equal("11", Deger(defter, 5, 13))
