@@ -259,7 +259,7 @@ Partial Public Class Form12
 
                 ' Update commits the buffered record, and each loop pass adds exactly one detail
                 ' row per teacher.
-                tblrst2.Update(1)
+                tblrst2.Update(DAO.UpdateTypeEnum.dbUpdateRegular)
             Next
             Finally
                 If tblrst2 IsNot Nothing Then tblrst2.Close()

@@ -106,7 +106,7 @@ Partial Public Class Form13
 
             ' Update commits the record started by AddNew. Without it, the next AddNew would drop
             ' this row.
-            rec.Update(1, False)
+            rec.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
         Next
         Finally
             ' Closing the database also closes its open recordset.
@@ -370,7 +370,7 @@ Partial Public Class Form13
             alanlar(8).Value = Pazar
 
             ' This commits the pending new record before the next AddNew.
-            rec.Update(1, False)
+            rec.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
         Next
         Finally
             ' Closing the database also closes its open recordset.

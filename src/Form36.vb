@@ -259,7 +259,7 @@ Public Class Form36
             alan(7).Value = cumartesi
             alan(8).Value = pazar
 
-            rs.Update(1, False)
+            rs.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         Next
 

@@ -330,7 +330,7 @@ Public Class Form41
             Alanlar(7).Value = Cumartesi
             Alanlar(8).Value = Pazar
 
-            rstKayit.Update(1, False)
+            rstKayit.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
 
         Next i

@@ -128,7 +128,7 @@ Public Class Form8
             Alan(14).Value = Verial(13)
             ' The grid row index is kept so rows can be put back in the same order.
             Alan(15).Value = i
-            Ds.Update(1)
+            Ds.Update(DAO.UpdateTypeEnum.dbUpdateRegular)
         Next i
         'yedek2-dgv7
         Ds = db.OpenRecordset("yedek2_dgv7")
@@ -142,7 +142,7 @@ Public Class Form8
             Alan(1).Value = Form4.DataGridView7.Rows(i).Cells(0).Value
             Alan(2).Value = Form4.DataGridView7.Rows(i).Cells(1).Value
             Alan(3).Value = i
-            Ds.Update(1)
+            Ds.Update(DAO.UpdateTypeEnum.dbUpdateRegular)
         Next i
         ' Clearing here stops values left from DataGridView6 rows from leaking into main-table
         ' columns that the current row does not fill.
@@ -290,7 +290,7 @@ Public Class Form8
             Alan(48).Value = Verial(47)
             Alan(49).Value = Verial(48)
             Alan(50).Value = i
-            Ds.Update(1)
+            Ds.Update(DAO.UpdateTypeEnum.dbUpdateRegular)
             'Devamsiz-raporlu-ayliksiz vs. boyanan, isleme kapatilan satirlarin yerlerini de yedekleyelim.
             If Form4.DataGridView5.Rows(i).ReadOnly = True Then
                 Yedek2_isleme_kapali_satirlarTableAdapter.Insert(Yeni_Yedek_Ad, i)
