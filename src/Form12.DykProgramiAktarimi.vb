@@ -164,8 +164,7 @@ Partial Public Class Form12
 
             ' The date and time parts are joined zero padded, so hour 9 and minute 5 give
             ' "0905". This value links the header row to every detail row below.
-            Dim now2 As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
-            Program_Kodu = now2
+            Program_Kodu = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
 
             k10 = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
 
