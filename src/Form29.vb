@@ -258,21 +258,21 @@ Public Class Form29
         Dim dbengine As DAO.DBEngine
         Dim i, j As Integer
         Dim prk As String
-        Dim tablerossource As String
+        Dim veritabani_yolu As String
 
-        Dim Sam_devam As Boolean = True
+        Dim uygun As Boolean = True
         ' The query fills ders_programlari with the rows it returns for the given date. The hidden
         ' grid is bound to that table, so its row count is the clash result. The start and
         ' end dates and each day between are tested, and a row for any one blocks the save.
         Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bass, bass, bass, bass)
-        If Ders_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+        If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
         Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bitis, bitis, bitis, bitis)
-        If Ders_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+        If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
         For Ara_Gun As Integer = 1 To bitis.Subtract(bass).Days - 1
             Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun))
-            If Ders_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+            If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
         Next
-        If Sam_devam = False Then
+        If uygun = False Then
             MsgBox("          Secmis Oldugunuz Ders Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Ders Programi Var. Ayni Gunlere Ait Farkli Ders Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
             ExcelBekle.Visible = False
             Exit Sub
@@ -285,9 +285,9 @@ Public Class Form29
         Dim prgkodu As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture) 'only numbers
 
         ' The file path follows the process's current directory, not the executable's folder.
-        tablerossource = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
+        veritabani_yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         dbengine = New DAO.DBEngine
-        db = dbengine.OpenDatabase(tablerossource)
+        db = dbengine.OpenDatabase(veritabani_yolu)
         Try
         ' Eleven slots, 0 to 10. The lesson save uses 0 to 9 for the ten columns below.
         ReDim fieldInfo(10)
@@ -415,19 +415,19 @@ Public Class Form29
         Dim dbengine As DAO.DBEngine
         Dim i, j As Integer
         Dim prk As String
-        Dim tablerossource As String
+        Dim veritabani_yolu As String
 
-        Dim Sam_devam As Boolean = True
+        Dim uygun As Boolean = True
         ' Same clash test as for lessons, against dyk_programlari and its hidden grid.
         Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bass, bass, bass, bass)
-        If Dyk_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+        If Dyk_programlariDataGridView.Rows.Count > 0 Then uygun = False
         Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bitis, bitis, bitis, bitis)
-        If Dyk_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+        If Dyk_programlariDataGridView.Rows.Count > 0 Then uygun = False
         For Ara_Gun As Integer = 1 To bitis.Subtract(bass).Days - 1
             Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun))
-            If Dyk_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+            If Dyk_programlariDataGridView.Rows.Count > 0 Then uygun = False
         Next
-        If Sam_devam = False Then
+        If uygun = False Then
             MsgBox("          Secmis Oldugunuz D.Y.K. Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir D.Y.K. Programi Var. Ayni Gunlere Ait Farkli D.Y.K. Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
             ExcelBekle.Visible = False
             Exit Sub
@@ -436,9 +436,9 @@ Public Class Form29
 
         Dim prgkodu As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture) 'only numbers
 
-        tablerossource = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
+        veritabani_yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         dbengine = New DAO.DBEngine
-        db = dbengine.OpenDatabase(tablerossource)
+        db = dbengine.OpenDatabase(veritabani_yolu)
         Try
         ReDim fieldInfo(10)
         Dim rs As DAO.Recordset = db.OpenRecordset("dyk_programlari_detay")

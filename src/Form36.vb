@@ -142,17 +142,17 @@ Public Class Form36
         ' The program code is the current time's parts joined zero padded. For example, month 3,
         ' day 5 and hour 9 give "030509" in the middle. The same code links the program row to every
         ' detail row written below.
-        Dim sonyil(6) As String
-        sonyil(0) = Now.Year
-        sonyil(1) = Now.Month.ToString("00")
-        sonyil(2) = Now.Day.ToString("00")
-        sonyil(3) = Now.Hour.ToString("00")
-        sonyil(4) = Now.Minute.ToString("00")
-        sonyil(5) = Now.Second.ToString("00")
-        sonyil(6) = Now.Millisecond.ToString("000")
+        Dim zaman_parcalari(6) As String
+        zaman_parcalari(0) = Now.Year
+        zaman_parcalari(1) = Now.Month.ToString("00")
+        zaman_parcalari(2) = Now.Day.ToString("00")
+        zaman_parcalari(3) = Now.Hour.ToString("00")
+        zaman_parcalari(4) = Now.Minute.ToString("00")
+        zaman_parcalari(5) = Now.Second.ToString("00")
+        zaman_parcalari(6) = Now.Millisecond.ToString("000")
 
-        Dim sonyil2 As String
-        sonyil2 = String.Concat(sonyil)
+        Dim program_kodu As String
+        program_kodu = String.Concat(zaman_parcalari)
 
         'acik_lise_programi_detay tablosuna veri kaydet
 
@@ -249,7 +249,7 @@ Public Class Form36
             ' A detail row is written for every listed teacher, including ones whose seven days
             ' are all zero.
             rs.AddNew()
-            alan(0).Value = sonyil2
+            alan(0).Value = program_kodu
             alan(1).Value = ogretmen_kodu
             alan(2).Value = pazartesi
             alan(3).Value = sali
@@ -269,7 +269,7 @@ Public Class Form36
 
         'acik_lise_programi tablosuna veri kaydet
 
-        Acik_lise_programiTableAdapter.Insert(sonyil2, Baslangic_Tarihi, Bitis_Tarihi)
+        Acik_lise_programiTableAdapter.Insert(program_kodu, Baslangic_Tarihi, Bitis_Tarihi)
 
         ExcelBekle.Visible = False
         MsgBox("          Acik Lise Programiniz, " & Baslangic_Tarihi & " - " & Bitis_Tarihi & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")

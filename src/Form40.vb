@@ -97,7 +97,7 @@ Public Class Form40
         End If
 
         Dim fac, cums, pers, cars As Integer
-        Dim resim_yolu As String
+        Dim veritabani_yolu As String
         Dim yeni, tabloadi As String
         Dim baglanti As DAO.Database
         Dim kaynak As DAO.DBEngine
@@ -108,7 +108,7 @@ Public Class Form40
 
         ' ________TABLOYA BAGLANTI_________
 
-        resim_yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
+        veritabani_yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
 
 
         ' __________ EGZERSIZ PROGRAMI TABLOSUNA KAYIT __________
@@ -146,7 +146,7 @@ Public Class Form40
 
         ' The detail rows go through DAO into the same veriler.MDB; the program row follows them.
         kaynak = New DAO.DBEngine
-        baglanti = kaynak.OpenDatabase(resim_yolu)
+        baglanti = kaynak.OpenDatabase(veritabani_yolu)
         Try
         ' Eleven slots are declared, but only 0 to 8 are used, one per field below.
         Dim alan(10) As DAO.Field

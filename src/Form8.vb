@@ -27,7 +27,7 @@ Public Class Form8
         Dim Bas_Tar As Date
         Dim Bit_Tar As Date
         Dim Yeni_Yedek_Ad As String
-        Dim Kurum_Yolu As String
+        Dim Veritabani_Yolu As String
         Dim Verial() As String
         Dim i As Integer
         Dim Alan() As DAO.Field
@@ -51,12 +51,12 @@ Public Class Form8
         ReDim Verial(50)
         ' The database is looked up in the current working directory, not the program folder. If
         ' the working directory changes, OpenDatabase cannot find the file.
-        Kurum_Yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
+        Veritabani_Yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         Guid_Yapisi = New Guid("00000100-0000-0010-8000-00AA006D2EA4")
         ' Creates the DAO engine. The dgv6, dgv7 and main tables are
         ' written through this engine, and the other tables through the typed adapters.
         engine = New DAO.DBEngine
-        db = engine.OpenDatabase(Kurum_Yolu)
+        db = engine.OpenDatabase(Veritabani_Yolu)
         Try
         ReDim Alan(55)
         Array.Clear(Verial, 0, Verial.Length)
