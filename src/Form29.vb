@@ -258,35 +258,37 @@ Public Class Form29
         Dim dbengine As DAO.DBEngine
         Dim i, j As Integer
         Dim prk As String
-        Dim tablerossource As String
+        Dim veritabani_yolu As String
 
-        Dim Sam_devam As Boolean = True
+        Dim uygun As Boolean = True
         ' The query fills ders_programlari with the rows it returns for the given date. The hidden
-        ' grid is bound to that table, so its row count is the clash result. Only the start and
-        ' end dates are tested, and a row for either one blocks the save.
+        ' grid is bound to that table, so its row count is the clash result. The start and
+        ' end dates and each day between are tested, and a row for any one blocks the save.
         Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bass, bass, bass, bass)
-        If Ders_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+        If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
         Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bitis, bitis, bitis, bitis)
-        If Ders_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
-        If Sam_devam = False Then
+        If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
+        For Ara_Gun As Integer = 1 To bitis.Subtract(bass).Days - 1
+            Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun))
+            If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
+        Next
+        If uygun = False Then
             MsgBox("          Secmis Oldugunuz Ders Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Ders Programi Var. Ayni Gunlere Ait Farkli Ders Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
             ExcelBekle.Visible = False
             Exit Sub
         End If
 
 
-        ' Digits only, with no separators or padding: each part is appended as is, so month 3 then
-        ' day 7 add "37", and 45 ms adds "45". The same code goes on the header row and on every
+        ' Digits only, with no separators: each part is zero padded, so month 3 then day 7 add
+        ' "0307", and 45 ms adds "045". The same code goes on the header row and on every
         ' detail row.
-        Dim prgkodu As String = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond 'only numbers
-        ' The header row is written through the table adapter before the detail table is opened
-        ' through DAO on the same file.
-        Ders_programlariTableAdapter.Insert(prgkodu, bass, bitis)
+        Dim prgkodu As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture) 'only numbers
 
         ' The file path follows the process's current directory, not the executable's folder.
-        tablerossource = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
+        veritabani_yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         dbengine = New DAO.DBEngine
-        db = dbengine.OpenDatabase(tablerossource)
+        db = dbengine.OpenDatabase(veritabani_yolu)
+        Try
         ' Eleven slots, 0 to 10. The lesson save uses 0 to 9 for the ten columns below.
         ReDim fieldInfo(10)
         Dim rs As DAO.Recordset = db.OpenRecordset("ders_programlari_detay")
@@ -368,7 +370,11 @@ Public Class Form29
             ' Saves each record as it is added, so the loop writes one detail row per grid row.
             rs.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
         Next
+        Finally
         db.Close()
+        End Try
+        ' The header row is written through the table adapter once every detail row is written.
+        Ders_programlariTableAdapter.Insert(prgkodu, bass, bitis)
         ExcelBekle.Visible = False
         MsgBox("          Ders Programiniz, " & bass & " - " & bitis & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")
 
@@ -409,27 +415,31 @@ Public Class Form29
         Dim dbengine As DAO.DBEngine
         Dim i, j As Integer
         Dim prk As String
-        Dim tablerossource As String
+        Dim veritabani_yolu As String
 
-        Dim Sam_devam As Boolean = True
+        Dim uygun As Boolean = True
         ' Same clash test as for lessons, against dyk_programlari and its hidden grid.
         Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bass, bass, bass, bass)
-        If Dyk_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
+        If Dyk_programlariDataGridView.Rows.Count > 0 Then uygun = False
         Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bitis, bitis, bitis, bitis)
-        If Dyk_programlariDataGridView.Rows.Count > 0 Then Sam_devam = False
-        If Sam_devam = False Then
+        If Dyk_programlariDataGridView.Rows.Count > 0 Then uygun = False
+        For Ara_Gun As Integer = 1 To bitis.Subtract(bass).Days - 1
+            Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun))
+            If Dyk_programlariDataGridView.Rows.Count > 0 Then uygun = False
+        Next
+        If uygun = False Then
             MsgBox("          Secmis Oldugunuz D.Y.K. Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir D.Y.K. Programi Var. Ayni Gunlere Ait Farkli D.Y.K. Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
             ExcelBekle.Visible = False
             Exit Sub
         End If
 
 
-        Dim prgkodu As String = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond 'only numbers
-        Dyk_programlariTableAdapter.Insert(prgkodu, bass, bitis)
+        Dim prgkodu As String = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture) 'only numbers
 
-        tablerossource = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
+        veritabani_yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         dbengine = New DAO.DBEngine
-        db = dbengine.OpenDatabase(tablerossource)
+        db = dbengine.OpenDatabase(veritabani_yolu)
+        Try
         ReDim fieldInfo(10)
         Dim rs As DAO.Recordset = db.OpenRecordset("dyk_programlari_detay")
         fieldInfo(0) = rs.Fields("program_kodu")
@@ -495,7 +505,10 @@ Public Class Form29
 
             rs.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
         Next
+        Finally
         db.Close()
+        End Try
+        Dyk_programlariTableAdapter.Insert(prgkodu, bass, bitis)
         ExcelBekle.Visible = False
         MsgBox("          D.Y.K. Programiniz, " & bass & " - " & bitis & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")
     End Sub

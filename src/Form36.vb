@@ -118,7 +118,7 @@ Public Class Form36
         Dim cakisma_kaydi As Boolean = True
         ' Each call refills acik_lise_programi and the hidden grid bound to it, so its row count
         ' shows whether the query returned anything for that one date passed in all four
-        ' parameters. Any row for either the start day or the end day blocks the save.
+        ' parameters. Any row for the start day, the end day or a day between blocks the save.
         Acik_lise_programiTableAdapter.Cakisma_Kontrol(VerilerDataSet.acik_lise_programi, Baslangic_Tarihi, Baslangic_Tarihi, Baslangic_Tarihi, Baslangic_Tarihi)
         If Acik_lise_programiDataGridView.Rows.Count > 0 Then
             cakisma_kaydi = False
@@ -128,6 +128,10 @@ Public Class Form36
         If Acik_lise_programiDataGridView.Rows.Count > 0 Then
             cakisma_kaydi = False
         End If
+        For Ara_Gun As Integer = 1 To Bitis_Tarihi.Subtract(Baslangic_Tarihi).Days - 1
+            Acik_lise_programiTableAdapter.Cakisma_Kontrol(VerilerDataSet.acik_lise_programi, Baslangic_Tarihi.AddDays(Ara_Gun), Baslangic_Tarihi.AddDays(Ara_Gun), Baslangic_Tarihi.AddDays(Ara_Gun), Baslangic_Tarihi.AddDays(Ara_Gun))
+            If Acik_lise_programiDataGridView.Rows.Count > 0 Then cakisma_kaydi = False
+        Next
 
         If cakisma_kaydi = False Then
             MsgBox("          Secmis Oldugunuz Acik Lise Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Acik Lise Programi Var. Ayni Gunlere Ait Farkli Acik Lise Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
@@ -135,24 +139,20 @@ Public Class Form36
             Exit Sub
         End If
 
-        ' The program code is the current time's parts joined unpadded. For example, month 3, day
-        ' 5 and hour 9 give "359" in the middle. The same code links the program row to every
+        ' The program code is the current time's parts joined zero padded. For example, month 3,
+        ' day 5 and hour 9 give "030509" in the middle. The same code links the program row to every
         ' detail row written below.
-        Dim sonyil(6) As String
-        sonyil(0) = Now.Year
-        sonyil(1) = Now.Month
-        sonyil(2) = Now.Day
-        sonyil(3) = Now.Hour
-        sonyil(4) = Now.Minute
-        sonyil(5) = Now.Second
-        sonyil(6) = Now.Millisecond
+        Dim zaman_parcalari(6) As String
+        zaman_parcalari(0) = Now.Year
+        zaman_parcalari(1) = Now.Month.ToString("00")
+        zaman_parcalari(2) = Now.Day.ToString("00")
+        zaman_parcalari(3) = Now.Hour.ToString("00")
+        zaman_parcalari(4) = Now.Minute.ToString("00")
+        zaman_parcalari(5) = Now.Second.ToString("00")
+        zaman_parcalari(6) = Now.Millisecond.ToString("000")
 
-        Dim sonyil2 As String
-        sonyil2 = String.Concat(sonyil)
-
-        'acik_lise_programi tablosuna veri kaydet
-
-        Acik_lise_programiTableAdapter.Insert(sonyil2, Baslangic_Tarihi, Bitis_Tarihi)
+        Dim program_kodu As String
+        program_kodu = String.Concat(zaman_parcalari)
 
         'acik_lise_programi_detay tablosuna veri kaydet
 
@@ -163,6 +163,7 @@ Public Class Form36
         db_yol = String.Concat(My.Computer.FileSystem.CurrentDirectory, "\veriler.MDB")
         Dim dao_motor As New DAO.DBEngine
         dao2 = dao_motor.OpenDatabase(db_yol)
+        Try
 
         ' The fields are fetched once and reused for every AddNew in the loop.
         Dim alan(10) As DAO.Field
@@ -248,7 +249,7 @@ Public Class Form36
             ' A detail row is written for every listed teacher, including ones whose seven days
             ' are all zero.
             rs.AddNew()
-            alan(0).Value = sonyil2
+            alan(0).Value = program_kodu
             alan(1).Value = ogretmen_kodu
             alan(2).Value = pazartesi
             alan(3).Value = sali
@@ -258,11 +259,17 @@ Public Class Form36
             alan(7).Value = cumartesi
             alan(8).Value = pazar
 
-            rs.Update(1, False)
+            rs.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
         Next
 
+        Finally
         dao2.Close()
+        End Try
+
+        'acik_lise_programi tablosuna veri kaydet
+
+        Acik_lise_programiTableAdapter.Insert(program_kodu, Baslangic_Tarihi, Bitis_Tarihi)
 
         ExcelBekle.Visible = False
         MsgBox("          Acik Lise Programiniz, " & Baslangic_Tarihi & " - " & Bitis_Tarihi & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", MsgBoxStyle.OkOnly, "Islem Basarili")

@@ -97,7 +97,7 @@ Public Class Form40
         End If
 
         Dim fac, cums, pers, cars As Integer
-        Dim resim_yolu As String
+        Dim veritabani_yolu As String
         Dim yeni, tabloadi As String
         Dim baglanti As DAO.Database
         Dim kaynak As DAO.DBEngine
@@ -108,7 +108,7 @@ Public Class Form40
 
         ' ________TABLOYA BAGLANTI_________
 
-        resim_yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
+        veritabani_yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
 
 
         ' __________ EGZERSIZ PROGRAMI TABLOSUNA KAYIT __________
@@ -126,6 +126,10 @@ Public Class Form40
         If Egzersiz_programiDataGridView.Rows.Count > 0 Then
             Cakisma_Kontrol_PK = False
         End If
+        For Ara_Gun As Integer = 1 To bit_tarih.Subtract(bas_tarih).Days - 1
+            Egzersiz_programiTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.egzersiz_programi, bas_tarih.AddDays(Ara_Gun), bas_tarih.AddDays(Ara_Gun), bas_tarih.AddDays(Ara_Gun), bas_tarih.AddDays(Ara_Gun))
+            If Egzersiz_programiDataGridView.Rows.Count > 0 Then Cakisma_Kontrol_PK = False
+        Next
 
         If Cakisma_Kontrol_PK = False Then
             MsgBox("          Secmis Oldugunuz Egzersiz Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Egzersiz Programi Var. Ayni Gunlere Ait Farkli Egzersiz Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", vbOKOnly, "Tarih Cakismasi")
@@ -135,19 +139,15 @@ Public Class Form40
 
         tabloadi = "egzersiz_programi_detay"
 
-        ' Date parts are joined without zero padding, so the code's length varies. This one value
+        ' Date parts are joined zero padded, so the code's length is fixed. This one value
         ' keys the program row and every detail row.
-        yeni = Now.Year.ToString & Now.Month.ToString & Now.Day.ToString & Now.Hour.ToString & Now.Minute.ToString & Now.Second.ToString & Now.Millisecond.ToString
+        yeni = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
 
 
-        ' _________PROGRAM_KODU KAYIT EDILIYOR__________
-
-        Egzersiz_programiTableAdapter.Insert(yeni, bas_tarih, bit_tarih)
-
-        ' The program row is already saved at this point, and the detail rows go through DAO into
-        ' the same veriler.MDB.
+        ' The detail rows go through DAO into the same veriler.MDB; the program row follows them.
         kaynak = New DAO.DBEngine
-        baglanti = kaynak.OpenDatabase(resim_yolu)
+        baglanti = kaynak.OpenDatabase(veritabani_yolu)
+        Try
         ' Eleven slots are declared, but only 0 to 8 are used, one per field below.
         Dim alan(10) As DAO.Field
         rs = baglanti.OpenRecordset(tabloadi)
@@ -235,7 +235,13 @@ Public Class Form40
         Next i
 
 
+        Finally
         baglanti.Close()
+        End Try
+
+        ' _________PROGRAM_KODU KAYIT EDILIYOR__________
+
+        Egzersiz_programiTableAdapter.Insert(yeni, bas_tarih, bit_tarih)
         ExcelBekle.Visible = False
         MsgBox("          Egzersiz Programiniz, " & bas_tarih & " - " & bit_tarih & " Tarihleri Arasinda Gecerli Olmak Uzere Sisteme Basariyla Kaydedilmistir.", vbOKOnly, "Islem Basarili")
     End Sub

@@ -242,6 +242,12 @@ Public Class Form41
             Kayit_Var = 1
         End If
 
+        For i = 0 To DataGridView6.Rows.Count - 1 Step 1
+            If Trim(DataGridView6.Rows(i).Cells(0).Value) <> Trim(Secilen_Egzersiz_Programi_Kodu) And CDate(DataGridView6.Rows(i).Cells(1).Value) >= Tarih1 And CDate(DataGridView6.Rows(i).Cells(1).Value) <= Tarih2 Then
+                Kayit_Var = 1
+            End If
+        Next i
+
         If Kayit_Var = 1 Then
             MsgBox("          Secmis Oldugunuz Egzersiz Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Egzersiz Programi Var. Ayni Gunlere Ait Farkli Egzersiz Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", , "Tarih Cakismasi")
             ExcelBekle.Visible = False
@@ -267,6 +273,7 @@ Public Class Form41
         db = My.Computer.FileSystem.CurrentDirectory & "\" & "veriler.MDB"
         objDBE = New DAO.DBEngine
         objDB = objDBE.OpenDatabase(db)
+        Try
         rstKayit = objDB.OpenRecordset("egzersiz_programi_detay")
         ' Alanlar 0 to 8 follow grid column 0 and columns 2 to 8. The teacher name in column 1 is
         ' not stored.
@@ -323,7 +330,7 @@ Public Class Form41
             Alanlar(7).Value = Cumartesi
             Alanlar(8).Value = Pazar
 
-            rstKayit.Update(1, False)
+            rstKayit.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
 
 
         Next i
@@ -338,7 +345,9 @@ Public Class Form41
         '**************************************************************************************************
 
 
+        Finally
         objDB.Close()
+        End Try
 
         ExcelBekle.Visible = False
         MsgBox("          Egzersiz Programiniz Basariyla Guncellendi", , "Guncelleme Basarili")

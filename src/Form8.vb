@@ -27,7 +27,7 @@ Public Class Form8
         Dim Bas_Tar As Date
         Dim Bit_Tar As Date
         Dim Yeni_Yedek_Ad As String
-        Dim Kurum_Yolu As String
+        Dim Veritabani_Yolu As String
         Dim Verial() As String
         Dim i As Integer
         Dim Alan() As DAO.Field
@@ -51,18 +51,19 @@ Public Class Form8
         ReDim Verial(50)
         ' The database is looked up in the current working directory, not the program folder. If
         ' the working directory changes, OpenDatabase cannot find the file.
-        Kurum_Yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
+        Veritabani_Yolu = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         Guid_Yapisi = New Guid("00000100-0000-0010-8000-00AA006D2EA4")
         ' Creates the DAO engine. The dgv6, dgv7 and main tables are
         ' written through this engine, and the other tables through the typed adapters.
         engine = New DAO.DBEngine
-        db = engine.OpenDatabase(Kurum_Yolu)
+        db = engine.OpenDatabase(Veritabani_Yolu)
+        Try
         ReDim Alan(55)
         Array.Clear(Verial, 0, Verial.Length)
         'Yedek ismini sisteme kaydetmek icin, her yedek icin tarih ve saati atayalim.
-        Yeni_Yedek_Ad = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
-        ' Yeni_Yedek_Ad joins the time parts with no padding. For example, 2023-09-05 14:07:03.250
-        ' gives "2023951473250". It is the key that ties every row of this backup together.
+        Yeni_Yedek_Ad = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
+        ' Yeni_Yedek_Ad reads the clock once and pads each time part. For example, 2023-09-05 14:07:03.250
+        ' gives "20230905140703250". It is the key that ties every row of this backup together.
         Bas_D = Form4.DateTimePicker1.Text
         ' Assigning the picker text to a Date parses it with the current culture and throws if it
         ' cannot be parsed. Rows already inserted stay, because nothing is rolled back.
@@ -127,7 +128,7 @@ Public Class Form8
             Alan(14).Value = Verial(13)
             ' The grid row index is kept so rows can be put back in the same order.
             Alan(15).Value = i
-            Ds.Update(1)
+            Ds.Update(DAO.UpdateTypeEnum.dbUpdateRegular)
         Next i
         'yedek2-dgv7
         Ds = db.OpenRecordset("yedek2_dgv7")
@@ -141,7 +142,7 @@ Public Class Form8
             Alan(1).Value = Form4.DataGridView7.Rows(i).Cells(0).Value
             Alan(2).Value = Form4.DataGridView7.Rows(i).Cells(1).Value
             Alan(3).Value = i
-            Ds.Update(1)
+            Ds.Update(DAO.UpdateTypeEnum.dbUpdateRegular)
         Next i
         ' Clearing here stops values left from DataGridView6 rows from leaking into main-table
         ' columns that the current row does not fill.
@@ -289,14 +290,16 @@ Public Class Form8
             Alan(48).Value = Verial(47)
             Alan(49).Value = Verial(48)
             Alan(50).Value = i
-            Ds.Update(1)
+            Ds.Update(DAO.UpdateTypeEnum.dbUpdateRegular)
             'Devamsiz-raporlu-ayliksiz vs. boyanan, isleme kapatilan satirlarin yerlerini de yedekleyelim.
             If Form4.DataGridView5.Rows(i).ReadOnly = True Then
                 Yedek2_isleme_kapali_satirlarTableAdapter.Insert(Yeni_Yedek_Ad, i)
             End If
         Next i
-        ' The database is closed only when every step has succeeded.
+        Finally
+        ' The database is closed whether or not every step has succeeded.
         db.Close()
+        End Try
         'Islemler Bitti. Bekletme Mesajini Kapat.
         ExcelBekle.Visible = False
         MsgBox("Yedeginiz Basariyla Kaydedildi.!", MsgBoxStyle.OkOnly, "Islem Basarili")

@@ -46,6 +46,10 @@ Partial Public Class Form13
 
         Dyk_programlariTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(Me.VerilerDataSet.dyk_programlari, Yeni_Bitis_Tarihi, Secilen_DYK_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_DYK_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_DYK_Programi_Kodu, Yeni_Bitis_Tarihi)
         If Dyk_programlariDataGridView.Rows.Count > 0 Then Cakisma_var_mi_Kontrolu = False
+        For Ara_Gun As Integer = 1 To Yeni_Bitis_Tarihi.Subtract(Yeni_Baslangic_Tarihi).Days - 1
+            Dyk_programlariTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(Me.VerilerDataSet.dyk_programlari, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_DYK_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_DYK_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_DYK_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun))
+            If Dyk_programlariDataGridView.Rows.Count > 0 Then Cakisma_var_mi_Kontrolu = False
+        Next
 
 
         If Cakisma_var_mi_Kontrolu = False Then
@@ -71,6 +75,7 @@ Partial Public Class Form13
         Dim YolAdi As String = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         Dim workspc As DAO.DBEngine = New DAO.DBEngine
         Dim dbs As DAO.Database : dbs = workspc.OpenDatabase(YolAdi)
+        Try
         Dim rec As DAO.Recordset = dbs.OpenRecordset("dyk_programlari_detay")
         ' These Field objects belong to the recordset. Setting their Value after AddNew fills the
         ' pending new record.
@@ -101,14 +106,17 @@ Partial Public Class Form13
 
             ' Update commits the record started by AddNew. Without it, the next AddNew would drop
             ' this row.
-            rec.Update(1, False)
+            rec.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
         Next
+        Finally
+            ' Closing the database also closes its open recordset.
+            dbs.Close()
+        End Try
 
         DataGridView3.Rows.Clear()
         ' Clearing the code makes the other buttons refuse until a program is chosen again.
         Secilen_DYK_Programi_Kodu = ""
         ProgramlariDoldurDYK()
-        dbs.Close()
 
         ExcelBekle.Visible = False
         MsgBox("          D.Y.K. Programiniz Basariyla Guncellendi", MsgBoxStyle.OkOnly, "Guncelleme Basarili")
@@ -299,6 +307,10 @@ Partial Public Class Form13
 
         Acik_lise_programiTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(Me.VerilerDataSet.acik_lise_programi, Yeni_Bitis_Tarihi, Secilen_Acik_Lise_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_Acik_Lise_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_Acik_Lise_Programi_Kodu, Yeni_Bitis_Tarihi)
         If Acik_lise_programiDataGridView.Rows.Count > 0 Then Cakisma_var_mi_Kontrolu = False
+        For Ara_Gun As Integer = 1 To Yeni_Bitis_Tarihi.Subtract(Yeni_Baslangic_Tarihi).Days - 1
+            Acik_lise_programiTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(Me.VerilerDataSet.acik_lise_programi, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_Acik_Lise_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_Acik_Lise_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_Acik_Lise_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun))
+            If Acik_lise_programiDataGridView.Rows.Count > 0 Then Cakisma_var_mi_Kontrolu = False
+        Next
 
 
         If Cakisma_var_mi_Kontrolu = False Then
@@ -321,6 +333,7 @@ Partial Public Class Form13
         Dim YolAdi As String = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         Dim workspc As DAO.DBEngine = New DAO.DBEngine
         Dim dbs As DAO.Database : dbs = workspc.OpenDatabase(YolAdi)
+        Try
         Dim rec As DAO.Recordset = dbs.OpenRecordset("acik_lise_programi_detay")
         alanlar(0) = rec.Fields("program_kodu")
         alanlar(1) = rec.Fields("ogretmen_kodu")
@@ -357,14 +370,17 @@ Partial Public Class Form13
             alanlar(8).Value = Pazar
 
             ' This commits the pending new record before the next AddNew.
-            rec.Update(1, False)
+            rec.Update(DAO.UpdateTypeEnum.dbUpdateRegular, False)
         Next
+        Finally
+            ' Closing the database also closes its open recordset.
+            dbs.Close()
+        End Try
 
         DataGridView5.Rows.Clear()
         ' Clearing the code makes the other buttons refuse until a program is chosen again.
         Secilen_Acik_Lise_Programi_Kodu = ""
         ProgramlariDoldurAcikLise()
-        dbs.Close()
 
         ExcelBekle.Visible = False
         MsgBox("          Acik Lise Programiniz Basariyla Guncellendi", MsgBoxStyle.OkOnly, "Guncelleme Basarili")

@@ -53,8 +53,8 @@ Partial Public Class Form12
         Dim BIRKONTROL As Boolean = True
 
 
-        ' Cakisma_Kontrol runs once with the start date and once with the end date, and the result
-        ' is read from Dyk_programlariDataGridView. Any row shown after either call marks a clash
+        ' Cakisma_Kontrol runs with the start date, the end date and each day between them, and the
+        ' result is read from Dyk_programlariDataGridView. Any row shown after any call marks a clash
         ' with a saved program.
         Dyk_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.dyk_programlari, baslangic, baslangic, baslangic, baslangic)
 
@@ -63,6 +63,13 @@ Partial Public Class Form12
         Dyk_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.dyk_programlari, bitis, bitis, bitis, bitis)
 
         If Dyk_programlariDataGridView.Rows.Count > 0 Then BIRKONTROL = False
+
+        Dim gun As Date = baslangic.AddDays(1)
+        Do While gun < bitis AndAlso BIRKONTROL
+            Dyk_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.dyk_programlari, gun, gun, gun, gun)
+            If Dyk_programlariDataGridView.Rows.Count > 0 Then BIRKONTROL = False
+            gun = gun.AddDays(1)
+        Loop
 
         If BIRKONTROL = False Then
             MsgBox("          Secmis Oldugunuz D.Y.K. Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir D.Y.K. Programi Var. Ayni Gunlere Ait Farkli D.Y.K. Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", , "Tarih Cakismasi")
@@ -87,7 +94,7 @@ Partial Public Class Form12
         Try
             ' Any error here is ignored, so the copy below always runs. The copy overwrites its
             ' target anyway.
-            My.Computer.FileSystem.DeleteDirectory(k11 & "Tampon\peryod.mdb", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteFile(k11 & "Tampon\peryod.mdb")
         Catch Ex As Exception
         End Try
 
@@ -155,15 +162,9 @@ Partial Public Class Form12
             Exit Sub
         Else
 
-            ' The date and time parts are joined without zero padding, so the code's length
-            ' varies: hour 9 and minute 5 give "95". This value links the header row to every
-            ' detail row below.
-            Dim now2 As String = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
-            Program_Kodu = now2
-
-            ' The header row with the date range is inserted before the detail rows, and it stays
-            ' even if a detail row later fails.
-            Dyk_programlariTableAdapter.Insert(Program_Kodu, baslangic, bitis)
+            ' The date and time parts are joined zero padded, so hour 9 and minute 5 give
+            ' "0905". This value links the header row to every detail row below.
+            Program_Kodu = Now.ToString("yyyyMMddHHmmssfff", System.Globalization.CultureInfo.InvariantCulture)
 
             k10 = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
 
@@ -172,7 +173,8 @@ Partial Public Class Form12
             Dim acesw As DAO.DBEngine = New DAO.DBEngine                               '  Referansa Microsoft Office 14.0. Access Database Engine Object Library eklendi.
             Dim adb As DAO.Database
             adb = acesw.OpenDatabase(k10)
-            Dim tblrst2 As DAO.Recordset
+            Dim tblrst2 As DAO.Recordset = Nothing
+            Try
             ' The array has eleven slots, but only indexes 0 to 8 are bound: program code, teacher
             ' code, then the seven weekday columns from pazartesi to pazar.
             Dim flds(10) As DAO.Field
@@ -256,9 +258,15 @@ Partial Public Class Form12
 
                 ' Update commits the buffered record, and each loop pass adds exactly one detail
                 ' row per teacher.
-                tblrst2.Update(1)
+                tblrst2.Update(DAO.UpdateTypeEnum.dbUpdateRegular)
             Next
-            adb.Close()
+            Finally
+                If tblrst2 IsNot Nothing Then tblrst2.Close()
+                adb.Close()
+            End Try
+            ' The header row with the date range is inserted once every detail row is written, so
+            ' a failed detail row leaves no header to block a new try.
+            Dyk_programlariTableAdapter.Insert(Program_Kodu, baslangic, bitis)
             ExcelBekle.Visible = False
 
             ' The dates are joined into the message with the default Date to String conversion, so

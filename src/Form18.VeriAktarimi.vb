@@ -75,6 +75,9 @@ Partial Public Class Form18
         Dim dbID As New System.Guid("00000100-0000-0010-8000-00AA006D2EA4")
         dbE = New DAO.DBEngine
         DB = dbE.OpenDatabase(yol)
+        Try
+        DB.Execute("DELETE FROM devamsizlik_detay")
+        DB.Execute("DELETE FROM devamsizlik")
 
         ' One field array serves every table below, so it must be at least as long as the widest
         ' table. yedek2_ana_tablo binds slots 0 to 50, which is 51 fields, and ReDim fld(60) gives
@@ -153,21 +156,21 @@ Partial Public Class Form18
             fld(13) = rs.Fields("rehberlik_kulup_isle")
             For j = 0 To OgretmenlerDataGridView.Rows.Count - 1
                 rs.AddNew()
-                fld(0).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(0).Value)
-                fld(1).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(1).Value)
-                fld(2).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(2).Value)
-                fld(3).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(3).Value)
-                fld(4).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(4).Value)
-                fld(5).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(5).Value)
-                fld(6).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(6).Value)
+                fld(0).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(0).Value))
+                fld(1).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(1).Value))
+                fld(2).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(2).Value))
+                fld(3).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(3).Value))
+                fld(4).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(4).Value))
+                fld(5).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(5).Value))
+                fld(6).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(6).Value))
                 fld(7).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(7).Value)
                 fld(8).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(8).Value)
-                fld(9).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(9).Value)
-                fld(10).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(10).Value)
+                fld(9).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(9).Value))
+                fld(10).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(10).Value))
                 ' kulup is always written as "yok". Grid cell 11 is never read, so whatever the
                 ' old version held in that column is not carried over.
                 fld(11).Value = "yok"
-                fld(12).Value = Trim(OgretmenlerDataGridView.Rows(j).Cells(12).Value)
+                fld(12).Value = Trim(Convert.ToString(OgretmenlerDataGridView.Rows(j).Cells(12).Value))
                 ' rehberlik_kulup_isle is set to "E" for every copied teacher, and no grid cell is
                 ' read for it.
                 fld(13).Value = "E"
@@ -744,7 +747,9 @@ Partial Public Class Form18
             Next
         End If
         ' Closing the database also closes the recordsets opened from it and releases the file.
-        DB.Close()
+        Finally
+            DB.Close()
+        End Try
         ' The panel is hidden only after the last table is written and the file is closed. An
         ' error before this point leaves it showing.
         ExcelBekle.Visible = False
