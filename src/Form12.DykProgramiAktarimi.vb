@@ -53,7 +53,7 @@ Partial Public Class Form12
         Dim BIRKONTROL As Boolean = True
 
 
-        ' Cakisma_Kontrol runs with the start date, the end date and each day between them, and the
+        ' Cakisma_Kontrol runs with the start date, the end date and the whole range, and the
         ' result is read from Dyk_programlariDataGridView. Any row shown after any call marks a clash
         ' with a saved program.
         Dyk_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.dyk_programlari, baslangic, baslangic, baslangic, baslangic)
@@ -64,12 +64,8 @@ Partial Public Class Form12
 
         If Dyk_programlariDataGridView.Rows.Count > 0 Then BIRKONTROL = False
 
-        Dim gun As Date = baslangic.AddDays(1)
-        Do While gun < bitis AndAlso BIRKONTROL
-            Dyk_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.dyk_programlari, gun, gun, gun, gun)
-            If Dyk_programlariDataGridView.Rows.Count > 0 Then BIRKONTROL = False
-            gun = gun.AddDays(1)
-        Loop
+        Dyk_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.dyk_programlari, bitis, baslangic, baslangic, bitis)
+        If Dyk_programlariDataGridView.Rows.Count > 0 Then BIRKONTROL = False
 
         If BIRKONTROL = False Then
             MsgBox("          Secmis Oldugunuz D.Y.K. Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir D.Y.K. Programi Var. Ayni Gunlere Ait Farkli D.Y.K. Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", , "Tarih Cakismasi")

@@ -36,7 +36,7 @@ Partial Public Class Form12
         Dim uygun As Boolean
         uygun = True
 
-        ' The start date is checked here, then the end date and each day between. The result is read through
+        ' The start date is checked here, then the end date and the whole range. The result is read through
         ' the grid's row count, so the grid must reflect the table just filled.
         Ders_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.ders_programlari, baslangic_tarihi, baslangic_tarihi, baslangic_tarihi, baslangic_tarihi)
         If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
@@ -44,10 +44,8 @@ Partial Public Class Form12
         Ders_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.ders_programlari, bitis_tarihi, bitis_tarihi, bitis_tarihi, bitis_tarihi)
         ' uygun is never set back to True, so a hit on any date blocks the save.
         If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
-        For Ara_Gun As Integer = 1 To bitis_tarihi.Subtract(baslangic_tarihi).Days - 1
-            Ders_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.ders_programlari, baslangic_tarihi.AddDays(Ara_Gun), baslangic_tarihi.AddDays(Ara_Gun), baslangic_tarihi.AddDays(Ara_Gun), baslangic_tarihi.AddDays(Ara_Gun))
-            If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
-        Next
+        Ders_programlariTableAdapter.Cakisma_Kontrol(VerilerDataSet.ders_programlari, bitis_tarihi, baslangic_tarihi, baslangic_tarihi, bitis_tarihi)
+        If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
 
         If uygun = False Then
             MsgBox("          Secmis Oldugunuz Ders Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Ders Programi Var. Ayni Gunlere Ait Farkli Ders Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")

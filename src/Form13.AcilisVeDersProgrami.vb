@@ -225,7 +225,7 @@ Partial Public Class Form13
 
         Dim cakisma_yok As Boolean = True
 
-        ' The clash query runs for the start date, the end date and each day between, each time with
+        ' The clash query runs for the start date, the end date and the whole range, each time with
         ' the selected program code; rows returned by any run mark a clash.
         Ders_programlariTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(VerilerDataSet.ders_programlari, t1, Secilen_Ders_Programi_Kodu, t1, t1, Secilen_Ders_Programi_Kodu, t1, Secilen_Ders_Programi_Kodu)
         ' The result is read from Ders_programlariDataGridView, so this relies on that grid
@@ -234,10 +234,8 @@ Partial Public Class Form13
 
         Ders_programlariTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(VerilerDataSet.ders_programlari, t2, Secilen_Ders_Programi_Kodu, t2, t2, Secilen_Ders_Programi_Kodu, t2, Secilen_Ders_Programi_Kodu)
         If Ders_programlariDataGridView.Rows.Count > 0 Then cakisma_yok = False
-        For Ara_Gun As Integer = 1 To t2.Subtract(t1).Days - 1
-            Ders_programlariTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(VerilerDataSet.ders_programlari, t1.AddDays(Ara_Gun), Secilen_Ders_Programi_Kodu, t1.AddDays(Ara_Gun), t1.AddDays(Ara_Gun), Secilen_Ders_Programi_Kodu, t1.AddDays(Ara_Gun), Secilen_Ders_Programi_Kodu)
-            If Ders_programlariDataGridView.Rows.Count > 0 Then cakisma_yok = False
-        Next
+        Ders_programlariTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(VerilerDataSet.ders_programlari, t2, Secilen_Ders_Programi_Kodu, t1, t1, Secilen_Ders_Programi_Kodu, t2, Secilen_Ders_Programi_Kodu)
+        If Ders_programlariDataGridView.Rows.Count > 0 Then cakisma_yok = False
 
         If Not cakisma_yok Then
             MsgBox(New String(" ", 10) & "Secmis Oldugunuz Ders Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Ders Programi Var. Ayni Gunlere Ait Farkli Ders Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", , "Tarih Cakismasi")

@@ -46,10 +46,8 @@ Partial Public Class Form13
 
         Dyk_programlariTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(Me.VerilerDataSet.dyk_programlari, Yeni_Bitis_Tarihi, Secilen_DYK_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_DYK_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_DYK_Programi_Kodu, Yeni_Bitis_Tarihi)
         If Dyk_programlariDataGridView.Rows.Count > 0 Then Cakisma_var_mi_Kontrolu = False
-        For Ara_Gun As Integer = 1 To Yeni_Bitis_Tarihi.Subtract(Yeni_Baslangic_Tarihi).Days - 1
-            Dyk_programlariTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(Me.VerilerDataSet.dyk_programlari, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_DYK_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_DYK_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_DYK_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun))
-            If Dyk_programlariDataGridView.Rows.Count > 0 Then Cakisma_var_mi_Kontrolu = False
-        Next
+        Dyk_programlariTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(Me.VerilerDataSet.dyk_programlari, Yeni_Baslangic_Tarihi, Secilen_DYK_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_DYK_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_DYK_Programi_Kodu, Yeni_Baslangic_Tarihi)
+        If Dyk_programlariDataGridView.Rows.Count > 0 Then Cakisma_var_mi_Kontrolu = False
 
 
         If Cakisma_var_mi_Kontrolu = False Then
@@ -307,10 +305,8 @@ Partial Public Class Form13
 
         Acik_lise_programiTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(Me.VerilerDataSet.acik_lise_programi, Yeni_Bitis_Tarihi, Secilen_Acik_Lise_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_Acik_Lise_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_Acik_Lise_Programi_Kodu, Yeni_Bitis_Tarihi)
         If Acik_lise_programiDataGridView.Rows.Count > 0 Then Cakisma_var_mi_Kontrolu = False
-        For Ara_Gun As Integer = 1 To Yeni_Bitis_Tarihi.Subtract(Yeni_Baslangic_Tarihi).Days - 1
-            Acik_lise_programiTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(Me.VerilerDataSet.acik_lise_programi, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_Acik_Lise_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_Acik_Lise_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun), Secilen_Acik_Lise_Programi_Kodu, Yeni_Baslangic_Tarihi.AddDays(Ara_Gun))
-            If Acik_lise_programiDataGridView.Rows.Count > 0 Then Cakisma_var_mi_Kontrolu = False
-        Next
+        Acik_lise_programiTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(Me.VerilerDataSet.acik_lise_programi, Yeni_Baslangic_Tarihi, Secilen_Acik_Lise_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_Acik_Lise_Programi_Kodu, Yeni_Bitis_Tarihi, Secilen_Acik_Lise_Programi_Kodu, Yeni_Baslangic_Tarihi)
+        If Acik_lise_programiDataGridView.Rows.Count > 0 Then Cakisma_var_mi_Kontrolu = False
 
 
         If Cakisma_var_mi_Kontrolu = False Then

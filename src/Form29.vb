@@ -263,15 +263,13 @@ Public Class Form29
         Dim uygun As Boolean = True
         ' The query fills ders_programlari with the rows it returns for the given date. The hidden
         ' grid is bound to that table, so its row count is the clash result. The start and
-        ' end dates and each day between are tested, and a row for any one blocks the save.
+        ' end dates and the whole range are tested, and a row for any one blocks the save.
         Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bass, bass, bass, bass)
         If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
         Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bitis, bitis, bitis, bitis)
         If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
-        For Ara_Gun As Integer = 1 To bitis.Subtract(bass).Days - 1
-            Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun))
-            If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
-        Next
+        Ders_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.ders_programlari, bitis, bass, bass, bitis)
+        If Ders_programlariDataGridView.Rows.Count > 0 Then uygun = False
         If uygun = False Then
             MsgBox("          Secmis Oldugunuz Ders Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Ders Programi Var. Ayni Gunlere Ait Farkli Ders Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
             ExcelBekle.Visible = False
@@ -423,10 +421,8 @@ Public Class Form29
         If Dyk_programlariDataGridView.Rows.Count > 0 Then uygun = False
         Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bitis, bitis, bitis, bitis)
         If Dyk_programlariDataGridView.Rows.Count > 0 Then uygun = False
-        For Ara_Gun As Integer = 1 To bitis.Subtract(bass).Days - 1
-            Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun), bass.AddDays(Ara_Gun))
-            If Dyk_programlariDataGridView.Rows.Count > 0 Then uygun = False
-        Next
+        Dyk_programlariTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.dyk_programlari, bitis, bass, bass, bitis)
+        If Dyk_programlariDataGridView.Rows.Count > 0 Then uygun = False
         If uygun = False Then
             MsgBox("          Secmis Oldugunuz D.Y.K. Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir D.Y.K. Programi Var. Ayni Gunlere Ait Farkli D.Y.K. Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")
             ExcelBekle.Visible = False

@@ -117,8 +117,8 @@ Public Class Form36
 
         Dim cakisma_kaydi As Boolean = True
         ' Each call refills acik_lise_programi and the hidden grid bound to it, so its row count
-        ' shows whether the query returned anything for that one date passed in all four
-        ' parameters. Any row for the start day, the end day or a day between blocks the save.
+        ' shows whether the query returned anything: first for one date passed in all four
+        ' parameters, last for the whole range (end, start). Any row found blocks the save.
         Acik_lise_programiTableAdapter.Cakisma_Kontrol(VerilerDataSet.acik_lise_programi, Baslangic_Tarihi, Baslangic_Tarihi, Baslangic_Tarihi, Baslangic_Tarihi)
         If Acik_lise_programiDataGridView.Rows.Count > 0 Then
             cakisma_kaydi = False
@@ -128,10 +128,8 @@ Public Class Form36
         If Acik_lise_programiDataGridView.Rows.Count > 0 Then
             cakisma_kaydi = False
         End If
-        For Ara_Gun As Integer = 1 To Bitis_Tarihi.Subtract(Baslangic_Tarihi).Days - 1
-            Acik_lise_programiTableAdapter.Cakisma_Kontrol(VerilerDataSet.acik_lise_programi, Baslangic_Tarihi.AddDays(Ara_Gun), Baslangic_Tarihi.AddDays(Ara_Gun), Baslangic_Tarihi.AddDays(Ara_Gun), Baslangic_Tarihi.AddDays(Ara_Gun))
-            If Acik_lise_programiDataGridView.Rows.Count > 0 Then cakisma_kaydi = False
-        Next
+        Acik_lise_programiTableAdapter.Cakisma_Kontrol(VerilerDataSet.acik_lise_programi, Bitis_Tarihi, Baslangic_Tarihi, Baslangic_Tarihi, Bitis_Tarihi)
+        If Acik_lise_programiDataGridView.Rows.Count > 0 Then cakisma_kaydi = False
 
         If cakisma_kaydi = False Then
             MsgBox("          Secmis Oldugunuz Acik Lise Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Acik Lise Programi Var. Ayni Gunlere Ait Farkli Acik Lise Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", MsgBoxStyle.OkOnly, "Tarih Cakismasi")

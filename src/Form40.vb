@@ -126,10 +126,8 @@ Public Class Form40
         If Egzersiz_programiDataGridView.Rows.Count > 0 Then
             Cakisma_Kontrol_PK = False
         End If
-        For Ara_Gun As Integer = 1 To bit_tarih.Subtract(bas_tarih).Days - 1
-            Egzersiz_programiTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.egzersiz_programi, bas_tarih.AddDays(Ara_Gun), bas_tarih.AddDays(Ara_Gun), bas_tarih.AddDays(Ara_Gun), bas_tarih.AddDays(Ara_Gun))
-            If Egzersiz_programiDataGridView.Rows.Count > 0 Then Cakisma_Kontrol_PK = False
-        Next
+        Egzersiz_programiTableAdapter.Cakisma_Kontrol(Me.VerilerDataSet.egzersiz_programi, bit_tarih, bas_tarih, bas_tarih, bit_tarih)
+        If Egzersiz_programiDataGridView.Rows.Count > 0 Then Cakisma_Kontrol_PK = False
 
         If Cakisma_Kontrol_PK = False Then
             MsgBox("          Secmis Oldugunuz Egzersiz Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Egzersiz Programi Var. Ayni Gunlere Ait Farkli Egzersiz Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", vbOKOnly, "Tarih Cakismasi")

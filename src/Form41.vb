@@ -242,11 +242,10 @@ Public Class Form41
             Kayit_Var = 1
         End If
 
-        For i = 0 To DataGridView6.Rows.Count - 1 Step 1
-            If Trim(DataGridView6.Rows(i).Cells(0).Value) <> Trim(Secilen_Egzersiz_Programi_Kodu) And CDate(DataGridView6.Rows(i).Cells(1).Value) >= Tarih1 And CDate(DataGridView6.Rows(i).Cells(1).Value) <= Tarih2 Then
-                Kayit_Var = 1
-            End If
-        Next i
+        Egzersiz_programiTableAdapter.Cakisma_Kontrol_Guncelleme_Ekrani(VerilerDataSet.egzersiz_programi, Tarih1, Secilen_Egzersiz_Programi_Kodu, Tarih2, Secilen_Egzersiz_Programi_Kodu, Tarih2, Secilen_Egzersiz_Programi_Kodu, Tarih1)
+        If Egzersiz_programiDataGridView.Rows.Count > 0 Then
+            Kayit_Var = 1
+        End If
 
         If Kayit_Var = 1 Then
             MsgBox("          Secmis Oldugunuz Egzersiz Programi Gecerlilik Tarih Araligina Ait Bir veya Birkac Gun Icin, Daha Onceden Sisteme Kaydedilmis Baska Bir Egzersiz Programi Var. Ayni Gunlere Ait Farkli Egzersiz Programlarinin Kaydedilmesi, Hesaplamalar Sirasinda Karisikliklara Sebebiyet Verir. Lutfen Sisteme Daha Once Kaydedilmemis Gunleri Iceren Bir Tarih Araligi Seciniz.", , "Tarih Cakismasi")

@@ -320,7 +320,8 @@ Namespace verilerDataSetTableAdapters
             Return Me.Calistir("INSERT INTO "& Me.tablo &" (program_kodu, baslangic_tarihi, bitis_tarihi) VALUES (?, ?, ?)", program_kodu, baslangic_tarihi, bitis_tarihi)
         End Function
         
-        'The callers pass the same date in every place: the programmes whose range holds that date.
+        'With one date in every place: the programmes whose range holds that date. With the new range's end and
+        'start first: every programme whose range overlaps it.
         Public Overridable Function Cakisma_Kontrol(ByVal dataTable As Global.System.Data.DataTable, ByVal tarih1 As Date, ByVal tarih2 As Date, ByVal tarih3 As Date, ByVal tarih4 As Date) As Integer
             Return Me.Doldur(dataTable, "SELECT * FROM "& Me.tablo &" WHERE (baslangic_tarihi <= ? AND bitis_tarihi >= ?) OR (baslangic_tarihi = ?) OR (bitis_tarihi = ?)", tarih1, tarih2, tarih3, tarih4)
         End Function
