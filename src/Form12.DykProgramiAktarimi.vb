@@ -171,6 +171,7 @@ Partial Public Class Form12
             adb = acesw.OpenDatabase(k10)
             Dim tblrst2 As DAO.Recordset = Nothing
             Try
+            acesw.BeginTrans()
             ' The array has eleven slots, but only indexes 0 to 8 are bound: program code, teacher
             ' code, then the seven weekday columns from pazartesi to pazar.
             Dim flds(10) As DAO.Field
@@ -193,8 +194,8 @@ Partial Public Class Form12
                     e1 = 0
                 Else
                     ' CInt rounds half to even, so "2.5" becomes 2 and "3.5" becomes 4.
-                    ' Non-numeric text throws out of the handler after the header row and earlier
-                    ' detail rows have been written.
+                    ' Non-numeric text throws out of the handler; the detail rows written so far
+                    ' are rolled back.
                     e1 = CInt(DataGridView2.Rows(f).Cells(2).Value)
                 End If
                 '------------------------
@@ -252,10 +253,14 @@ Partial Public Class Form12
                 flds(7).Value = d
                 flds(8).Value = w
 
-                ' Update commits the buffered record, and each loop pass adds exactly one detail
-                ' row per teacher.
+                ' Update adds the buffered record to the open transaction, and each loop pass adds
+                ' exactly one detail row per teacher.
                 tblrst2.Update(DAO.UpdateTypeEnum.dbUpdateRegular)
             Next
+            acesw.CommitTrans()
+            Catch ex As Exception
+                acesw.Rollback()
+                Throw
             Finally
                 If tblrst2 IsNot Nothing Then tblrst2.Close()
                 adb.Close()

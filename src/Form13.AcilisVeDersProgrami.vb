@@ -248,14 +248,6 @@ Partial Public Class Form13
             Exit Sub
         End If
 
-        Ders_programlariTableAdapter.TarihGuncelle(t1, t2, Secilen_Ders_Programi_Kodu)
-
-        ' Detail rows are replaced wholesale: every row for the code is deleted and DataGridView1
-        ' is written back, so a teacher row absent from the grid is gone after saving. The date
-        ' update, this delete and the inserts below are separate operations; a failure after this
-        ' point leaves the program with only the rows inserted so far.
-        Ders_programlari_detayTableAdapter.Sil(Secilen_Ders_Programi_Kodu)
-
         Dim Pazartesi As Integer : Dim Sali As Integer : Dim Carsamba As Integer
         Dim Persembe As Integer : Dim Cuma As Integer : Dim Cumartesi As Integer
         Dim Pazar As Integer
@@ -284,6 +276,14 @@ Partial Public Class Form13
         F1(7) = R1.Fields("cumartesi")
         F1(8) = R1.Fields("pazar")
         F1(9) = R1.Fields("rehberlik_gunu")
+        Ders_programlariTableAdapter.TarihGuncelle(t1, t2, Secilen_Ders_Programi_Kodu)
+
+        ' Detail rows are replaced wholesale: every row for the code is deleted and DataGridView1
+        ' is written back, so a teacher row absent from the grid is gone after saving. The date
+        ' update and this delete run only once the database and its detail table are open, but
+        ' they and the inserts below are separate operations; a failure in the loop leaves the
+        ' program with only the rows inserted so far.
+        Ders_programlari_detayTableAdapter.Sil(Secilen_Ders_Programi_Kodu)
         ' Edited day cells hold at most three digits, so each converts to a value from 0 to 999;
         ' blank cells were already turned into "0".
         For I = 0 To DataGridView1.Rows.Count - 1

@@ -62,12 +62,6 @@ Partial Public Class Form13
             Exit Sub
         End If
 
-        ' The header dates change and the old detail rows are deleted before the new ones are
-        ' written. The grid must therefore hold every teacher row, and a teacher missing from it
-        ' loses their hours for this program.
-        Dyk_programlariTableAdapter.TarihGuncelle(Yeni_Baslangic_Tarihi, Yeni_Bitis_Tarihi, Secilen_DYK_Programi_Kodu)
-        Dyk_programlari_detayTableAdapter.Sil(Secilen_DYK_Programi_Kodu)
-
         ' The path follows the process's current directory, which must still be the folder holding
         ' veriler.MDB when this runs.
         Dim YolAdi As String = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
@@ -86,6 +80,11 @@ Partial Public Class Form13
         alanlar(6) = rec.Fields("cuma")
         alanlar(7) = rec.Fields("cumartesi")
         alanlar(8) = rec.Fields("pazar")
+        ' Once the database and its detail table are open, the header dates change and the old
+        ' detail rows are deleted before the new ones are written. The grid must therefore hold
+        ' every teacher row, and a teacher missing from it loses their hours for this program.
+        Dyk_programlariTableAdapter.TarihGuncelle(Yeni_Baslangic_Tarihi, Yeni_Bitis_Tarihi, Secilen_DYK_Programi_Kodu)
+        Dyk_programlari_detayTableAdapter.Sil(Secilen_DYK_Programi_Kodu)
         For Oncelik = 0 To DataGridView3.Rows.Count - 1
             ' Cells 2 to 8 are Monday to Sunday. An empty cell (Nothing) converts to 0.
             Pazartesi = DataGridView3.Rows(Oncelik).Cells(2).Value : Salı = DataGridView3.Rows(Oncelik).Cells(3).Value : Carsamba = DataGridView3.Rows(Oncelik).Cells(4).Value : Persembe = DataGridView3.Rows(Oncelik).Cells(5).Value : Cuma = DataGridView3.Rows(Oncelik).Cells(6).Value : Cumartesi = DataGridView3.Rows(Oncelik).Cells(7).Value : Pazar = DataGridView3.Rows(Oncelik).Cells(8).Value
@@ -321,11 +320,6 @@ Partial Public Class Form13
             Exit Sub
         End If
 
-        ' The header changes and the detail rows are deleted before they are rewritten, so every
-        ' teacher row must be in DataGridView5.
-        Acik_lise_programiTableAdapter.TarihGuncelle(Yeni_Baslangic_Tarihi, Yeni_Bitis_Tarihi, Secilen_Acik_Lise_Programi_Kodu)
-        Acik_lise_programi_detayTableAdapter.Sil(Secilen_Acik_Lise_Programi_Kodu)
-
         Dim YolAdi As String = My.Computer.FileSystem.CurrentDirectory & "\veriler.MDB"
         Dim workspc As DAO.DBEngine = New DAO.DBEngine
         Dim dbs As DAO.Database : dbs = workspc.OpenDatabase(YolAdi)
@@ -340,6 +334,10 @@ Partial Public Class Form13
         alanlar(6) = rec.Fields("cuma")
         alanlar(7) = rec.Fields("cumartesi")
         alanlar(8) = rec.Fields("pazar")
+        ' Once the database and its detail table are open, the header changes and the detail rows
+        ' are deleted before they are rewritten, so every teacher row must be in DataGridView5.
+        Acik_lise_programiTableAdapter.TarihGuncelle(Yeni_Baslangic_Tarihi, Yeni_Bitis_Tarihi, Secilen_Acik_Lise_Programi_Kodu)
+        Acik_lise_programi_detayTableAdapter.Sil(Secilen_Acik_Lise_Programi_Kodu)
         ' Every grid row is written, including teachers whose week totals zero.
         For Oncelik = 0 To DataGridView5.Rows.Count - 1
             Pazartesi = DataGridView5.Rows(Oncelik).Cells(2).Value : Salı = DataGridView5.Rows(Oncelik).Cells(3).Value : Carsamba = DataGridView5.Rows(Oncelik).Cells(4).Value : Persembe = DataGridView5.Rows(Oncelik).Cells(5).Value : Cuma = DataGridView5.Rows(Oncelik).Cells(6).Value : Cumartesi = DataGridView5.Rows(Oncelik).Cells(7).Value : Pazar = DataGridView5.Rows(Oncelik).Cells(8).Value

@@ -146,6 +146,7 @@ Public Class Form22
                         Else
                             quick_dosya = "____/__/__  |  __:__:__  |  " & quick_dosya
                         End If
+                        tarih_saat = ""
                         If quick_dosya.Contains("Š") Then
                             tarih_saat_temp = Split(quick_dosya, "Š")
                             quick_dosya = tarih_saat_temp(0)

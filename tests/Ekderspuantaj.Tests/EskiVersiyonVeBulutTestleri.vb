@@ -266,14 +266,26 @@ Public Class EskiVersiyonVeBulutTestleri
                           d.DataGridView1.CurrentCell = d.DataGridView1.Rows(0).Cells(0)
                           d.Button3.PerformClick()
                       End Sub)
+            ' Bu surumun yedeginden sonra listelenen, adinda surum bilgisi olmayan yedek onun surumunu almaz.
+            For Each ad In {"2019Ä01Ä03ž03°04°05ž53Š53.zip", "eski.zip"}
+                Call New System.Net.WebClient().UploadData(Ekderspuantaj.My.Settings.Hedef_Yolu & "?hdno=" & Uri.EscapeDataString(Form22.HDNBUL()) & "&dosya=" & Uri.EscapeDataString(ad), File.ReadAllBytes("veriler.MDB"))
+            Next
+            Diyalogda(Formlar.Form1.Label14, "Form22", AddressOf Liste_Hazir,
+                      Sub(f)
+                          Dim d = CType(f, Form22)
+                          Assert.Equal("____/__/__  |  __:__:__  |  eski", Satirlar(d)(2)(0))
+                          d.DataGridView1.CurrentCell = d.DataGridView1.Rows(2).Cells(0)
+                          d.Button3.PerformClick()
+                      End Sub)
         Finally
             Formlar.Form1.Close()
             sunucu.Kill()
         End Try
         Assert.True(yok_etiketi)
-        Assert.Equal(2, Ortam.Mesajlar.Count)
+        Assert.Equal(3, Ortam.Mesajlar.Count)
         Assert.Contains("Hicbir Yedeginiz Yoktur", Ortam.Mesajlar(0))
         Assert.Contains("Surum.52", Ortam.Mesajlar(1))
+        Assert.Contains("( Surum.)", Ortam.Mesajlar(2))
         Assert.Equal("Zeki Su", Deger("SELECT group_concat(adi) FROM ogretmenler"))
     End Sub
 
